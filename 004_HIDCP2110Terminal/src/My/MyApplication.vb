@@ -1,0 +1,38 @@
+Imports Microsoft.VisualBasic.ApplicationServices
+
+Namespace My
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' Startup runs before the main form is created, so the mode is set before FormDownload
+        ''' loads.
+        ''' </summary>
+        Private Sub Myapplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            ' Process command line args
+            ParseCommandLineArgs()
+        End Sub
+
+        Private Sub ParseCommandLineArgs()
+            Variabili.tipoFunzionamento = ""
+
+            ' The last argument decides: an unknown argument after a mode resets it to empty, and
+            ' no arguments leave it empty.
+            For Each Arg As String In My.Application.CommandLineArgs
+                Select Case Arg
+                    Case "FIW"
+                        Variabili.tipoFunzionamento = "FIW"
+                    Case "GNT"
+                        Variabili.tipoFunzionamento = "GNT"
+                    Case "DNT"
+                        Variabili.tipoFunzionamento = "DNT"
+                    Case Else
+                        Variabili.tipoFunzionamento = ""
+                End Select
+            Next Arg
+        End Sub
+
+        Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+
+        End Sub
+    End Class
+End Namespace
