@@ -15,29 +15,31 @@ namespace Nuovo32MTLite
         public static void CaricaLabel()
         {
             //LINGUA
+            // Each check reads the setting as given, not the code an earlier check wrote.
+            string setting = Globals.Language;
 
-            if (Globals.Language.Contains("ITA")) { Globals.Language = "ITA"; }
+            if (setting.Contains("ITA")) { Globals.Language = "ITA"; }
             
             // The checks are independent ifs, not else-ifs, so when the setting holds several
             // codes the last match wins. Example: "ITA-ENG" becomes "ITA" here, and then "ENG" at
             // this check, so English is loaded.
-            if (Globals.Language.Contains("ENG")) { Globals.Language = "ENG"; }
+            if (setting.Contains("ENG")) { Globals.Language = "ENG"; }
 
             // "TED" is reduced to a code but has no case below, so it loads no texts.
-            if (Globals.Language.Contains("TED")) { Globals.Language = "TED"; }
+            if (setting.Contains("TED")) { Globals.Language = "TED"; }
 
             // "SPA" is reduced but has no case below; the table is left unchanged.
-            if (Globals.Language.Contains("SPA")) { Globals.Language = "SPA"; }
+            if (setting.Contains("SPA")) { Globals.Language = "SPA"; }
             
             // "FRA" is reduced but has no case below; the table is left unchanged.
-            if (Globals.Language.Contains("FRA")) { Globals.Language = "FRA"; }
+            if (setting.Contains("FRA")) { Globals.Language = "FRA"; }
 
             // "POR" is reduced but has no case below. A setting holding both "POR" and "BRA" ends
             // as "BRA", because that check runs last.
-            if (Globals.Language.Contains("POR")) { Globals.Language = "POR"; }
+            if (setting.Contains("POR")) { Globals.Language = "POR"; }
 
             // Last check, so "BRA" overrides any earlier match.
-            if (Globals.Language.Contains("BRA")) { Globals.Language = "BRA"; }
+            if (setting.Contains("BRA")) { Globals.Language = "BRA"; }
             
             // The match is exact and case-sensitive on the reduced value. A setting such as "ita"
             // matched none of the Contains checks above, so it reaches here unchanged and loads
