@@ -192,7 +192,7 @@ Public Module AutoUpdate
     End Property
 
     Private Function GetPathInFolder(ByVal BaseFolder As String, ByVal RelativeName As String) As String
-        Dim BaseFull As String = IO.Path.GetFullPath(BaseFolder).TrimEnd("\"c) & "\"
+        Dim BaseFull As String = IO.Path.GetFullPath(BaseFolder.TrimEnd("\"c) & "\")
         Dim FullName As String = IO.Path.GetFullPath(BaseFull & RelativeName)
         If Not FullName.StartsWith(BaseFull, StringComparison.OrdinalIgnoreCase) Then
             Throw New IO.IOException("File name outside the application folder: " & RelativeName)

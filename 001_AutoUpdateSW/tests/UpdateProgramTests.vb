@@ -1,0 +1,97 @@
+''' <summary>
+''' Runs a copy of the built updater in an application folder that each test makes, under the
+''' display and MONO_IOMAP=all that test.sh sets, and dismisses its closing message box with xdotool.
+''' </summary>
+Public Class UpdateProgramTests
+    Implements IDisposable
+    Private ReadOnly root As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+    Private ReadOnly app As String = Directory.CreateDirectory(Path.Combine(root, "app")).FullName
+    Private ReadOnly remote As String = Path.Combine(root, "remote")
+
+    Private Sub MakeRemote(ByVal updateText As String, ParamArray files() As String)
+        Directory.CreateDirectory(Path.Combine(remote, "Update"))
+        If updateText IsNot Nothing Then File.WriteAllText(Path.Combine(remote, "Update", "Update.txt"), updateText)
+        For Each name As String In files
+            File.WriteAllText(Path.Combine(remote, "Update", name), "new " & name)
+        Next
+    End Sub
+
+    Private Function Xdotool(ByVal args As String) As String
+        Using p As Process = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
+
+    ''' <summary>Runs the program on the remote folder; returns whether its message box was shown.</summary>
+    Private Function RunUpdater() As Boolean
+        Dim exe As String = Path.Combine(app, "AutoUpdateSW.exe")
+        File.Copy(GetType(AutoUpdateSW.Form1).Assembly.Location, exe)
+        Dim shown As Boolean = False
+        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & remote & """") With {.UseShellExecute = False, .WorkingDirectory = app})
+            Dim watch As Stopwatch = Stopwatch.StartNew()
+            Do While Not shown AndAlso watch.ElapsedMilliseconds < 30000 AndAlso Not p.HasExited
+                Dim window As String = Xdotool("search --name ""^Update program$""")
+                If window <> "" Then
+                    Xdotool("windowfocus " & window.Split(ControlChars.Lf)(0))
+                    Xdotool("key Return")
+                    shown = True
+                End If
+                Threading.Thread.Sleep(300)
+            Loop
+            If Not p.WaitForExit(15000) Then p.Kill()
+        End Using
+        File.Delete(exe)
+        Return shown
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(root, True)
+    End Sub
+
+    Private Function AppFile(ByVal name As String) As String
+        Return File.ReadAllText(Path.Combine(app, name))
+    End Function
+
+    <Fact>
+    Public Sub Update_AppliesEveryKindOfLineAndCleansUp()
+        MakeRemote("' update list" & vbCrLf & "a.txt ' always copied" & vbCrLf & vbCrLf & "b.txt;?" & vbCrLf & "c.txt;?" & vbCrLf & "del.txt;delete" & vbCrLf & "d.txt;1.0.0.0" & vbCrLf,
+               "a.txt", "b.txt", "c.txt", "d.txt")
+        For Each name As String In {"a.txt", "b.txt", "del.txt", "d.txt"}
+            File.WriteAllText(Path.Combine(app, name), "old " & name)
+        Next
+        File.WriteAllText(Path.Combine(app, "left.ToDelete"), "from an earlier run")
+
+        Assert.True(RunUpdater())
+
+        Assert.Equal("new a.txt", AppFile("a.txt"))
+        Assert.Equal("old b.txt", AppFile("b.txt"))
+        Assert.Equal("new c.txt", AppFile("c.txt"))
+        Assert.Equal("new d.txt", AppFile("d.txt"))
+        Assert.False(File.Exists(Path.Combine(app, "del.txt")))
+        Assert.Equal({"a.txt", "b.txt", "c.txt", "d.txt"}, Directory.GetFiles(app).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+    End Sub
+
+    <Fact>
+    Public Sub Update_WithoutUpdateTxtShowsTheWarningAndChangesNothing()
+        MakeRemote(Nothing, "a.txt")
+        File.WriteAllText(Path.Combine(app, "a.txt"), "old a.txt")
+
+        Assert.True(RunUpdater())
+
+        Assert.Equal("old a.txt", AppFile("a.txt"))
+        Assert.Single(Directory.GetFiles(app))
+    End Sub
+
+    <Fact>
+    Public Sub Update_RefusesAFileOutsideTheApplicationFolder()
+        MakeRemote("..\x.txt" & vbCrLf)
+        File.WriteAllText(Path.Combine(remote, "x.txt"), "new x.txt")
+
+        Assert.True(RunUpdater())
+
+        Assert.False(File.Exists(Path.Combine(root, "x.txt")))
+        Assert.Empty(Directory.GetFiles(app))
+    End Sub
+End Class
