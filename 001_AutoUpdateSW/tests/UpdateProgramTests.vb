@@ -31,12 +31,13 @@ Public Class UpdateProgramTests
         Dim shown As Boolean = False
         Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & remote & """") With {.UseShellExecute = False, .WorkingDirectory = app})
             Dim watch As Stopwatch = Stopwatch.StartNew()
-            Do While Not shown AndAlso watch.ElapsedMilliseconds < 30000 AndAlso Not p.HasExited
-                Dim window As String = Xdotool("search --name ""^Update program$""")
+            ' Until the program ends: its message box is dismissed once it is on the screen.
+            Do While Not p.HasExited AndAlso watch.ElapsedMilliseconds < 30000
+                Dim window As String = Xdotool("search --onlyvisible --name ""^Update program$""")
                 If window <> "" Then
-                    Xdotool("windowfocus " & window.Split(ControlChars.Lf)(0))
-                    Xdotool("key Return")
                     shown = True
+                    Xdotool("windowfocus --sync " & window.Split(ControlChars.Lf)(0))
+                    Xdotool("key Return")
                 End If
                 Threading.Thread.Sleep(300)
             Loop
