@@ -609,7 +609,7 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void* OffScreen_DeletingDestructor(FOffScreen* offScreen, uint flags)
     {
-        zmw(offScreen);
+        HD32MTLoggerClient.Module1.zmw(offScreen);
         if ((flags & 1u) != 0u)
         {
             delete((void*)offScreen);

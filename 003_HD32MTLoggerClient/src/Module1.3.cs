@@ -10,7 +10,7 @@ internal partial class Module1
     /// form is the one every Assign* helper uses to copy one wrapper into another.
     /// </summary>
     [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport("", EntryPoint = "", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
+    [DllImport("mfc140.dll", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern COleDispatchDriver* aayo(COleDispatchDriver* p0, COleDispatchDriver* p1);
 
@@ -18,7 +18,7 @@ internal partial class Module1
     /// Overload that takes a raw IDispatch pointer plus an int, in place of a second wrapper.
     /// </summary>
     [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport("", EntryPoint = "", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
+    [DllImport("mfc140.dll", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern COleDispatchDriver* aayo(COleDispatchDriver* p0, IDispatch* p1, int p2);
 
@@ -26,7 +26,7 @@ internal partial class Module1
     /// Single-argument overload that acts on the wrapper p0 alone.
     /// </summary>
     [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport("", EntryPoint = "", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
+    [DllImport("mfc140.dll", CallingConvention = CallingConvention.ThisCall, SetLastError = true)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern COleDispatchDriver* aayo(COleDispatchDriver* p0);
 

@@ -8,7 +8,7 @@ internal partial class Module1
     /// Stdcall with SetLastError set, so Marshal.GetLastWin32Error reads the error from this call
     /// only if it is read before any other P/Invoke on the same thread.
     /// </summary>
-    [DllImport("", EntryPoint = "", SetLastError = true, CallingConvention = CallingConvention.StdCall)]
+    [DllImport("gdi32.dll", SetLastError = true, CallingConvention = CallingConvention.StdCall)]
     [SuppressUnmanagedCodeSecurity]
     public static extern unsafe int Rectangle(HDC__* hdc, int left, int top, int right, int bottom);
 

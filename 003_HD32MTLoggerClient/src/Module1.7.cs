@@ -1,4 +1,4 @@
-internal class Module1
+internal partial class Module1
 {
 	/// <summary>
 	/// Paste handler. It copies the clipboard text into a buffer, passes the buffer to wzl, and
@@ -303,7 +303,7 @@ internal class Module1
 		{
 			if (!constructed)
 			{
-				___CxxCallUnwindDelDtor((delegate*<void*, void>)(&lam), (void*)memory);
+				___CxxCallUnwindDelDtor((delegate*<void*, void>)(&LoggerClient.Module1.lam), (void*)memory);
 			}
 		}
 		return (CObject*)frame;

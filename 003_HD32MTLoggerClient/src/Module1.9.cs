@@ -748,7 +748,7 @@ internal partial class Module1
         {
             if (!constructed)
             {
-                ___CxxCallUnwindDelDtor((delegate*<void*, void>)&lam, (void*)memory);
+                ___CxxCallUnwindDelDtor((delegate*<void*, void>)&LoggerClient.Module1.lam, (void*)memory);
             }
         }
         return (CObject*)toolBar;

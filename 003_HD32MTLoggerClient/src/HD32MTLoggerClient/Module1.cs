@@ -921,7 +921,7 @@ namespace HD32MTLoggerClient {
                 constructed = true;
             } finally {
                 if (!constructed) {
-                    ___CxxCallUnwindDelDtor(lam, pData);
+                    ___CxxCallUnwindDelDtor(&LoggerClient.Module1.lam, pData);
                 }
             }
 

@@ -1,0 +1,436 @@
+// Declarations-only stand-in of the native MFC host of 003_HD32MTLoggerClient: the MFC, ATL, C++
+// standard library, Win32, Excel dispatch and the program's own native types that the managed half
+// names, each an empty struct (an enum where the code uses one). The host is a 32-bit Windows
+// program that cannot run here: these declarations only let the managed half build.
+internal struct AFX_MSGMAP { }
+namespace ATL {
+    internal struct CComBSTR { }
+    internal struct COleDateTime {
+        internal enum DateTimeStatus { }
+    }
+    internal struct COleDateTimeSpan { }
+    internal struct CSimpleString { }
+    internal struct CString { }
+    internal struct CTime { }
+    internal struct IAtlStringMgr { }
+    internal struct aj { }
+    internal struct at { }
+}
+internal struct AddIn { }
+internal struct AddIns { }
+internal struct Adjustments { }
+internal struct AppEvents { }
+internal struct Arc { }
+internal struct Arcs { }
+internal struct Areas { }
+internal struct Axis { }
+internal struct AxisTitle { }
+internal struct Border { }
+internal struct Borders { }
+internal struct Button { }
+internal struct Buttons { }
+internal struct C3DListCtrl { }
+internal struct CAboutDlg { }
+internal struct CArchive { }
+internal struct CAsyncSocket { }
+internal struct CAxisPropertyPage { }
+internal struct CAxisProps { }
+internal struct CBitmap { }
+internal struct CBrush { }
+internal struct CButtonST { }
+internal struct CCeXDib { }
+internal struct CCmdUI { }
+internal struct CColorDialog { }
+internal struct CComCtlWrapper {
+    internal struct ImageList_AddMasked_Type { }
+    internal struct ImageList_ReplaceIcon_Type { }
+}
+internal struct CComboBox { }
+internal struct CCommand { }
+internal struct CCommonDialog { }
+internal struct CControlBar { }
+internal struct CCoordinates { }
+internal struct CDC { }
+internal struct CDataExchange { }
+internal struct CDataItem { }
+internal struct CDialog { }
+internal struct CDlgAlgorithm { }
+internal struct CDlgBIP { }
+internal struct CDlgDewPoint { }
+internal struct CDlgDigitalIN { }
+internal struct CDlgDump { }
+internal struct CDlgETo { }
+internal struct CDlgFormula { }
+internal struct CDlgGPS { }
+internal struct CDlgHD2003 { }
+internal struct CDlgHeatIndex { }
+internal struct CDlgMODBUS { }
+internal struct CDlgMODBUSslaveRTU { }
+internal struct CDlgNTC { }
+internal struct CDlgPT100 { }
+internal struct CDlgPhotometry { }
+internal struct CDlgPsw { }
+internal struct CDlgPulseFreq { }
+internal struct CDlgRES2WDIV { }
+internal struct CDlgRES4WDIV { }
+internal struct CDlgRainGauges { }
+internal struct CDlgSERIAL { }
+internal struct CDlgSaturation { }
+internal struct CDlgSelAdderPulses { }
+internal struct CDlgTC { }
+internal struct CDlgTimePeriod { }
+internal struct CDlgUNI { }
+internal struct CDlgWindChill { }
+internal struct CDllIsolationWrapperBase { }
+internal struct CDllgSelPhotMeas { }
+internal struct CDocument { }
+internal struct CDumpContext { }
+internal struct CEdit { }
+internal struct CErrDlg { }
+internal struct CFocusEditCtrl { }
+internal struct CFont { }
+internal struct CFormView { }
+internal struct CFrameWnd { }
+internal struct CGdiObject { }
+internal struct CGraphBaseClass { }
+internal struct CGraphComboBox { }
+internal struct CGraphContainer { }
+internal struct CGraphFrame { }
+internal struct CGraphPanel { }
+internal struct CGraphPropertyPage { }
+internal struct CGraphProps { }
+internal struct CGraphPropsComboBox { }
+internal struct CGraphSettingDataFile { }
+internal struct CGraphTitlePrompt { }
+internal struct CGraphWnd { }
+internal struct CGraphicsPropertyPage { }
+internal struct CHeaderCtrl { }
+internal struct CHeaderCtrlEx { }
+internal struct CHeaderCtrlMy { }
+internal struct CImageList { }
+internal struct CItemData { }
+internal struct CLed { }
+internal struct CListCtrl { }
+internal struct CLoopPeriod { }
+internal struct CMainFrame { }
+internal struct CMenu { }
+internal struct CNumericEdit { }
+internal struct CObject { }
+internal struct COleDateTime {
+    internal struct DateTimeStatus { }
+}
+internal struct COleDispatchDriver { }
+internal struct COleSafeArray { }
+internal struct COleVariant { }
+internal struct CPalette { }
+internal struct CPen { }
+internal struct CPlex { }
+internal struct CPoint { }
+internal struct CPointViewBar { }
+internal struct CPointsCollection { }
+internal struct CPrintDialog { }
+internal struct CPrintInfo { }
+internal struct CPrintListCtrl { }
+internal struct CProgressCtrl { }
+internal struct CPropertySheet { }
+internal struct CPtrArray { }
+internal struct CRalriRiaApp { }
+internal struct CRalriRiaDoc { }
+internal struct CRalriRiaView { }
+internal struct CRect { }
+internal struct CReportCtrl { }
+internal struct CRgn { }
+internal struct CRuntimeClass { }
+internal struct CSCBButton { }
+internal struct CScrollView { }
+internal struct CSelDocToPrintDlg { }
+internal struct CSelExcelInterval { }
+internal struct CSelfPrgDlg { }
+internal struct CSerial {
+    internal struct CDCB { }
+    internal enum EEvent { }
+    internal enum EPort { }
+}
+internal struct CSerialMFC { }
+internal struct CSerialWnd { }
+internal struct CShadeButtonST { }
+internal struct CSize { }
+internal struct CSizingControlBar { }
+internal struct CSockListener { }
+internal struct CSocket { }
+internal struct CSocketClient { }
+internal struct CSocketServer { }
+internal struct CStatic { }
+internal struct CStaticDraw { }
+internal struct CStringArray { }
+internal struct CSxGroupBox { }
+internal struct CTabCtrl { }
+internal struct CTestOScopeDlg { }
+internal struct CToolBar { }
+internal struct CToolBarCtrl { }
+internal struct CToolBarImage { }
+internal struct CToolTipCtrl { }
+internal struct CTreeListCtrl { }
+internal struct CView { }
+internal struct CViewFileDlg { }
+internal struct CWaitCursor { }
+internal struct CWaitDownload { }
+internal struct CWaitExportingToExcelDlg { }
+internal struct CWaitMergeM { }
+internal struct CWaitUpload { }
+internal struct CWinApp { }
+internal struct CWnd { }
+internal struct CalloutFormat { }
+internal struct Characters { }
+internal struct ChartArea { }
+internal struct ChartEvents { }
+internal struct ChartFillFormat { }
+internal struct ChartGroup { }
+internal struct ChartObject { }
+internal struct ChartObjects { }
+internal struct ChartTitle { }
+internal struct Charts { }
+internal struct CheckBox { }
+internal struct CheckBoxes { }
+internal struct ColorFormat { }
+internal struct Comment { }
+internal struct ConnectorFormat { }
+internal struct ControlFormat { }
+internal struct Corners { }
+internal struct CustomView { }
+internal struct DataLabel { }
+internal struct DataLabels { }
+internal struct DataTable { }
+internal struct DialogSheet { }
+internal struct DialogSheets { }
+internal struct DlgAlarm { }
+internal struct DlgResizeHelper {
+    internal struct CtrlSize { }
+    internal struct EHFix { }
+    internal struct EVFix { }
+}
+internal struct DocEvents { }
+internal struct DownBars { }
+internal struct Drawing { }
+internal struct DrawingObjects { }
+internal struct Drawings { }
+internal struct DropDown { }
+internal struct DropDowns { }
+internal struct DropLines { }
+internal struct EditBox { }
+internal struct EditBoxes { }
+internal struct ErrorBars { }
+internal struct FHRuler { }
+internal struct FOffScreen { }
+internal struct FRuler { }
+internal struct FVRuler { }
+internal struct FillFormat { }
+internal struct Filter { }
+internal struct Floor { }
+internal struct Font { }
+internal struct FormatCondition { }
+internal struct FormatConditions { }
+internal struct FreeformBuilder { }
+internal struct Gridlines { }
+internal struct GroupBox { }
+internal struct GroupBoxes { }
+internal struct GroupObject { }
+internal struct GroupObjects { }
+internal struct GroupShapes { }
+internal struct HBITMAP__ { }
+internal struct HBRUSH__ { }
+internal struct HDC__ { }
+internal struct HFONT__ { }
+internal struct HICON__ { }
+internal struct HINSTANCE__ { }
+internal struct HPageBreak { }
+internal struct HPageBreaks { }
+internal struct HRGN__ { }
+internal struct HWND__ { }
+internal struct HiLoLines { }
+internal struct Hyperlink { }
+internal struct Hyperlinks { }
+internal struct IDispatch { }
+internal struct Interior { }
+internal struct Label { }
+internal struct Labels { }
+internal struct LeaderLines { }
+internal struct Legend { }
+internal struct LegendEntry { }
+internal struct LegendKey { }
+internal struct Line { }
+internal struct LineFormat { }
+internal struct Lines { }
+internal struct LinkFormat { }
+internal struct ListBox { }
+internal struct ListBoxes { }
+internal struct Mailer { }
+internal struct Menu { }
+internal struct MenuBar { }
+internal struct MenuBars { }
+internal struct MenuItem { }
+internal struct MenuItems { }
+internal struct Menus { }
+internal struct Module { }
+internal struct Modules { }
+internal struct Name { }
+internal struct OLEFormat { }
+internal struct OLEObjectEvents { }
+internal struct OLEObjects { }
+internal struct OptionButton { }
+internal struct OptionButtons { }
+internal struct Oval { }
+internal struct Ovals { }
+internal struct PORT_PARAM { }
+internal struct PageSetup { }
+internal struct Pane { }
+internal struct Parameter { }
+internal struct Parameters { }
+internal struct Phonetic { }
+internal struct Picture { }
+internal struct PictureFormat { }
+internal struct Pictures { }
+internal struct PivotCache { }
+internal struct PivotCaches { }
+internal struct PivotField { }
+internal struct PivotFormula { }
+internal struct PivotFormulas { }
+internal struct PivotItem { }
+internal struct PivotTable { }
+internal struct PlotArea { }
+internal struct Point { }
+internal struct Range { }
+internal struct RecentFile { }
+internal struct RecentFiles { }
+internal struct Rectangle { }
+internal struct Rectangles { }
+internal struct RoutingSlip { }
+internal struct SGraphChange { }
+internal struct SSinglePoint { }
+internal struct Scenario { }
+internal struct ScrollBar { }
+internal struct ScrollBars { }
+internal struct Series { }
+internal struct SeriesLines { }
+internal struct ShadowFormat { }
+internal struct Shape { }
+internal struct ShapeNode { }
+internal struct ShapeNodes { }
+internal struct ShapeRange { }
+internal struct Shapes { }
+internal struct Sheets { }
+internal struct SoundNote { }
+internal struct Spinner { }
+internal struct Spinners { }
+internal struct Style { }
+internal struct Styles { }
+internal struct TablePage { }
+internal struct TextBox { }
+internal struct TextBoxes { }
+internal struct TextEffectFormat { }
+internal struct TextFrame { }
+internal struct ThreeDFormat { }
+internal struct TickLabels { }
+internal struct Toolbar { }
+internal struct ToolbarButton { }
+internal struct ToolbarButtons { }
+internal struct Toolbars { }
+internal struct Trendline { }
+internal struct UpBars { }
+internal struct VPageBreak { }
+internal struct VPageBreaks { }
+internal struct Validation { }
+internal struct WaitDumping { }
+internal struct Walls { }
+internal struct Window { }
+internal struct Windows { }
+internal struct WorkbookEvents { }
+internal struct Workbooks { }
+internal struct WorksheetFunction { }
+internal struct Worksheets { }
+internal struct XPaneInfo { }
+internal struct XStatusBar { }
+internal struct _Application { }
+internal struct _Chart { }
+internal struct _Global { }
+internal struct _HD_ITEMA { }
+internal struct _IMAGELIST { }
+internal struct _OLEObject { }
+internal struct _QueryTable { }
+internal struct _SECURITY_ATTRIBUTES { }
+internal struct _SYSTEMTIME { }
+internal struct _Workbook { }
+internal struct _Worksheet { }
+internal struct ba { }
+internal struct bb {
+    internal struct CAssoc { }
+    internal struct CPair { }
+}
+internal struct bc {
+    internal struct CNode { }
+}
+internal struct bd { }
+internal struct eq {
+    internal struct _Node { }
+}
+internal struct sd { }
+namespace std {
+    internal struct _Container_base { }
+    internal struct _Different_checked_iterator_base_type_tag { }
+    internal struct _Iterator_base { }
+    internal struct _Nonscalar_ptr_iterator_tag { }
+    internal struct _Range_checked_iterator_tag { }
+    internal struct _Scalar_ptr_iterator_tag { }
+    internal struct _Unchanged_checked_iterator_base_type_tag { }
+    internal struct _Undefined_move_tag { }
+    internal struct aq { }
+    internal struct el { }
+    internal struct em { }
+    internal struct eq {
+        internal struct _Node { }
+    }
+    internal struct er { }
+    internal struct es { }
+    internal struct et { }
+    internal struct eu { }
+    internal struct logic_error { }
+    internal struct random_access_iterator_tag { }
+    internal struct rd { }
+    internal struct ru { }
+    internal struct runtime_error { }
+    internal struct sb { }
+    internal struct sc { }
+    internal struct vv { }
+    internal struct vw { }
+    internal struct vx { }
+    internal struct xh { }
+    internal struct xi { }
+    internal struct xj { }
+    internal struct xl { }
+    internal struct xm { }
+    internal struct xn { }
+    internal struct xs { }
+    internal struct yd { }
+}
+internal struct tagCOMPAREITEMSTRUCT { }
+internal struct tagCREATESTRUCTA { }
+internal struct tagLOGBRUSH { }
+internal struct tagLOGFONTA { }
+internal struct tagLOGPALETTE { }
+internal struct tagLVCOLUMNA { }
+internal struct tagLVFINDINFOA { }
+internal struct tagLVHITTESTINFO { }
+internal struct tagLVITEMA { }
+internal struct tagMSG { }
+internal struct tagNMHDR { }
+internal struct tagPOINT { }
+internal struct tagRECT { }
+internal struct tagTEXTMETRICA { }
+internal struct tagVARIANT { }
+internal struct tagWINDOWPOS { }
+internal struct tm { }
+internal struct tree_list_info { }
+internal struct tx { }
+internal struct ty { }
+internal struct xo { }
+internal struct yf { }
