@@ -76,4 +76,7 @@ Public Class ConnectedClient
             MessageBox.Show(ex.ToString)
         End Try
     End Sub
+    Public Sub Close()
+        mClient.Close()
+    End Sub
 End Class

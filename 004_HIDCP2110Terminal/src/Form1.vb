@@ -166,4 +166,189 @@ Partial Public Class Form1
 
     'Buffer for incoming data
     Private sBuilder As String
+    'INIZIO TERMINALE
+
+    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        Me.Text = NomeProgramma
+        clients = New List(Of ConnectedClient)
+        ShowStatusLabels()
+    End Sub
+
+    ''' <summary>
+    ''' The status labels: UART settings, transfer protocol, connection and log file.
+    ''' </summary>
+    Private Sub ShowStatusLabels()
+        ToolStripStatusLabel2.Text = m_edit_baudrate & " " & m_comboDataBits & Microsoft.VisualBasic.Left(m_comboParity, 1) & m_comboStopBits
+        ToolStripStatusLabel3.Text = transferProtocol
+        If TipoConnessione = "CONN_MODE=0" Then
+            ToolStripStatusLabel4.Text = "TCP/IP " & TcpAddress & ":" & TcpPort
+        Else
+            ToolStripStatusLabel4.Text = "HID"
+        End If
+        If LogToFileToolStripMenuItem.Checked Then
+            m_LogFile.Text = LogFileName
+        Else
+            m_LogFile.Text = "off"
+        End If
+    End Sub
+
+    Private Sub ShowConnectState(ByVal connected As Boolean)
+        m_check_connect.Checked = connected
+        If connected Then
+            m_statusBar.Text = "Connected"
+            m_statusBar.BackColor = System.Drawing.Color.Green
+        Else
+            m_statusBar.Text = "Not Connected"
+            m_statusBar.BackColor = System.Drawing.Color.Red
+        End If
+    End Sub
+
+    Private Sub m_check_connect_Click(sender As Object, e As System.EventArgs) Handles m_check_connect.Click
+        If TipoConnessione = "CONN_MODE=0" Then
+            If fg_connect_tcpServer1 Then
+                StopTcpServer()
+            Else
+                StartTcpServer()
+            End If
+            ShowConnectState(fg_connect_tcpServer1)
+        End If
+    End Sub
+
+    Private Sub StartTcpServer()
+        Try
+            listener = New TcpListener(Net.IPAddress.Parse(TcpAddress), CInt(TcpPort))
+            listener.Start()
+        Catch ex As Exception
+            Notify(ex.Message)
+            Exit Sub
+        End Try
+        fg_exit = False
+        listenThread = New Thread(AddressOf doListen)
+        listenThread.IsBackground = True
+        listenThread.Start()
+        fg_connect_tcpServer1 = True
+    End Sub
+
+    Private Sub StopTcpServer()
+        fg_exit = True
+        fg_connect_tcpServer1 = False
+        If listener IsNot Nothing Then listener.Stop()
+        If listenThread IsNot Nothing Then listenThread.Join(2000)
+        SyncLock clients
+            For Each client As ConnectedClient In clients
+                client.Close()
+            Next
+            clients.Clear()
+        End SyncLock
+        connClient = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Runs on listenThread: each accepted client becomes the current one. Stopping the listener
+    ''' ends the wait with an exception, which ends the thread.
+    ''' </summary>
+    Private Sub doListen()
+        Try
+            While Not fg_exit
+                Dim client As New ConnectedClient(listener.AcceptTcpClient(), Me)
+                AddHandler client.dataReceived, AddressOf messageReceived
+                SyncLock clients
+                    clients.Add(client)
+                End SyncLock
+                connClient = client
+            End While
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Raised on the client's read thread.
+    ''' </summary>
+    Private Sub messageReceived(ByVal sender As ConnectedClient, ByVal message As String)
+        Me.BeginInvoke(New MethodInvoker(Sub() ShowReceived(message)))
+    End Sub
+
+    Private Sub ShowReceived(ByVal message As String)
+        If IncomingCRtoCRLF.Checked Then message = System.Text.RegularExpressions.Regex.Replace(message, "\r(?!\n)", vbCrLf)
+        m_hexEditReceive.AppendText(message)
+        If LogToFileToolStripMenuItem.Checked Then
+            Try
+                IO.File.AppendAllText(LogFileFullName(), message)
+            Catch ex As Exception
+                Notify(ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub SendText(ByVal message As String)
+        If connClient Is Nothing Then
+            Notify("Not connected")
+            Exit Sub
+        End If
+        connClient.SendMessage(message)
+        If local_echo.Checked Then m_hexEditReceive.AppendText(message)
+    End Sub
+
+    Private Sub Notify(ByVal message As String)
+        LabelToView = message
+        Dim notice As New FormNotify()
+        notice.Show(Me)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As System.EventArgs) Handles Button2.Click
+        If SendCRLFToolStripMenuItem.Checked Then
+            SendText(TextBox10.Text & vbCrLf)
+        Else
+            SendText(TextBox10.Text)
+        End If
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        SendText("b")
+    End Sub
+
+    Private Sub ClearScreenToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ClearScreenToolStripMenuItem.Click
+        m_hexEditReceive.Clear()
+    End Sub
+
+    Private Function LogFileFolder() As String
+        If LogFilePath = "" Then Return Application.StartupPath
+        Return LogFilePath
+    End Function
+
+    Private Function LogFileFullName() As String
+        Return IO.Path.Combine(LogFileFolder(), LogFileName)
+    End Function
+
+    Private Sub LogToFileToolStripMenuItem_CheckedChanged(sender As Object, e As System.EventArgs) Handles LogToFileToolStripMenuItem.CheckedChanged
+        ShowStatusLabels()
+    End Sub
+
+    Private Sub SetLogFileNameToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles SetLogFileNameToolStripMenuItem.Click
+        SaveFileDialog1.InitialDirectory = LogFileFolder()
+        SaveFileDialog1.FileName = LogFileName
+        If SaveFileDialog1.ShowDialog(Me) = DialogResult.OK Then
+            LogFilePath = IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
+            LogFileName = IO.Path.GetFileName(SaveFileDialog1.FileName)
+            ShowStatusLabels()
+        End If
+    End Sub
+
+    Private Sub ShowLogfilesFolderToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ShowLogfilesFolderToolStripMenuItem.Click
+        Try
+            Process.Start(LogFileFolder())
+        Catch ex As Exception
+            Notify(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        StopTcpServer()
+    End Sub
+
+    'FINE TERMINALE
 End Class

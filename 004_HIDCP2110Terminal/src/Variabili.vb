@@ -206,12 +206,12 @@ Module Variabili
 #End Region
 
 #Region "CONFIG HID WIN32"
-    Public m_edit_baudrate As String
+    Public m_edit_baudrate As String = "115200"
     Public m_comboDeviceList As String
-    Public m_comboDataBits As String
-    Public m_comboParity As String
-    Public m_comboStopBits As String
-    Public m_comboFlowControl As String
+    Public m_comboDataBits As String = "8"
+    Public m_comboParity As String = "None"
+    Public m_comboStopBits As String = "1"
+    Public m_comboFlowControl As String = "None"
     ''' <summary>
     ''' Same value as READ_TIMER_ELAPSE; the two are independent, so changing one leaves the other
     ''' as it is.
