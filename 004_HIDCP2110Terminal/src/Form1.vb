@@ -171,7 +171,13 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = NomeProgramma
         clients = New List(Of ConnectedClient)
+        ToolStripMenuItem2.Items.Add("Xmodem")
+        ToolStripMenuItem2.SelectedItem = transferProtocol
         ShowStatusLabels()
+    End Sub
+
+    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        StartModeFiles()
     End Sub
 
     ''' <summary>
@@ -256,6 +262,7 @@ Partial Public Class Form1
                     clients.Add(client)
                 End SyncLock
                 connClient = client
+                If tipoFunzionamento <> "" Then Me.BeginInvoke(New MethodInvoker(AddressOf RunStartMode))
             End While
         Catch ex As Exception
         End Try
@@ -265,6 +272,12 @@ Partial Public Class Form1
     ''' Raised on the client's read thread.
     ''' </summary>
     Private Sub messageReceived(ByVal sender As ConnectedClient, ByVal message As String)
+        If fg_xmodem Then
+            For Each ch As Char In message
+                rxQueue.Add(CByte(AscW(ch)))
+            Next
+            Exit Sub
+        End If
         Me.BeginInvoke(New MethodInvoker(Sub() ShowReceived(message)))
     End Sub
 
@@ -347,8 +360,231 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        fg_abort_xmodem = True
         StopTcpServer()
     End Sub
 
     'FINE TERMINALE
+    'INIZIO XMODEM
+
+    ' Bytes received while a transfer runs: they go to the transfer, not to the screen.
+    Private rxQueue As New System.Collections.Concurrent.BlockingCollection(Of Byte)
+    Private fg_xmodem As Boolean
+
+    Private Sub WriteBytes(ByVal data() As Byte)
+        connClient.SendMessage(System.Text.Encoding.GetEncoding(28591).GetString(data))
+    End Sub
+
+    ''' <summary>
+    ''' Next received byte, or -1 when none comes within the time (ms).
+    ''' </summary>
+    Private Function ReadByteXmodem(ByVal milliseconds As Integer) As Integer
+        Dim b As Byte
+        If rxQueue.TryTake(b, milliseconds) Then Return b
+        Return -1
+    End Function
+
+    Private Sub PurgeXmodem()
+        Dim b As Byte
+        Do While rxQueue.TryTake(b)
+        Loop
+    End Sub
+
+    Private Sub m_sendXmodem_Click(sender As Object, e As System.EventArgs) Handles m_sendXmodem.Click
+        If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then SendFileXmodem(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub m_receiveXmodem_Click(sender As Object, e As System.EventArgs) Handles m_receiveXmodem.Click
+        If SaveFileDialog1.ShowDialog(Me) = DialogResult.OK Then ReceiveFileXmodem(SaveFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the upload of a file on BackgroundWorker1.
+    ''' </summary>
+    Friend Sub SendFileXmodem(ByVal fileName As String)
+        If Not StartXmodem() Then Exit Sub
+        fileByteReader = IO.File.ReadAllBytes(fileName)
+        ToolStripProgressBar1.Maximum = Math.Max(1, (fileByteReader.Length + BYTE_RX_XMODEM_loader - 1) \ BYTE_RX_XMODEM_loader)
+        BackgroundWorker1.WorkerReportsProgress = True
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Starts the download into a file on BackgroundWorker2.
+    ''' </summary>
+    Friend Sub ReceiveFileXmodem(ByVal fileName As String)
+        If Not StartXmodem() Then Exit Sub
+        ToolStripProgressBar1.Maximum = 100
+        BackgroundWorker2.WorkerReportsProgress = True
+        BackgroundWorker2.RunWorkerAsync(fileName)
+    End Sub
+
+    Private Function StartXmodem() As Boolean
+        If connClient Is Nothing Then
+            Notify("Not connected")
+            Return False
+        End If
+        If fg_xmodem Then Return False
+        PurgeXmodem()
+        fg_abort_xmodem = False
+        ToolStripProgressBar1.Value = 0
+        fg_xmodem = True
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Checksum XMODEM sender: waits for the receiver's NAK, sends each 128-byte block until it is
+    ''' ACKed, then EOT until it is ACKed.
+    ''' </summary>
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim c As Integer
+        ' Wait for the receiver's NAK
+        timeout_rx = 0
+        Do
+            If fg_abort_xmodem Then e.Result = "Transfer aborted" : Exit Sub
+            c = ReadByteXmodem(TIMEOUT_loader * 100)
+            If c = CAN Then e.Result = "Transfer cancelled by the receiver" : Exit Sub
+            If c = -1 Then timeout_rx += 1
+            If timeout_rx >= MAXRETRANS Then e.Result = "No answer from the receiver" : Exit Sub
+        Loop Until c = NAK
+        PurgeXmodem()
+
+        Dim blocks As Integer = (fileByteReader.Length + BYTE_RX_XMODEM_loader - 1) \ BYTE_RX_XMODEM_loader
+        For block As Integer = 0 To blocks - 1
+            xbuff(0) = SOH
+            xbuff(1) = CByte((block + 1) And &HFF)
+            xbuff(2) = CByte(255 - xbuff(1))
+            Dim sum As Integer = 0
+            For i As Integer = 0 To BYTE_RX_XMODEM_loader - 1
+                Dim index As Integer = block * BYTE_RX_XMODEM_loader + i
+                If index < fileByteReader.Length Then xbuff(3 + i) = fileByteReader(index) Else xbuff(3 + i) = CTRLZ
+                sum += xbuff(3 + i)
+            Next
+            xbuff(BUFFER_XMODEM_loader - 1) = CByte(sum And &HFF)
+
+            FlagNak = 0
+            Do
+                If fg_abort_xmodem Then WriteBytes({CAN, CAN}) : e.Result = "Transfer aborted" : Exit Sub
+                WriteBytes(xbuff)
+                c = ReadByteXmodem(TIMEOUT_loader * 100)
+                If c = CAN Then e.Result = "Transfer cancelled by the receiver" : Exit Sub
+                If c <> ACK Then FlagNak += 1
+                If FlagNak >= MAXRETRANS Then WriteBytes({CAN, CAN}) : e.Result = "Transfer failed" : Exit Sub
+            Loop Until c = ACK
+            BackgroundWorker1.ReportProgress(block + 1)
+        Next
+
+        For retry As Integer = 1 To MAXRETRANS
+            WriteBytes({EOT})
+            If ReadByteXmodem(TIMEOUT_loader * 100) = ACK Then e.Result = "Transfer completed" : Exit Sub
+        Next
+        e.Result = "Transfer failed"
+    End Sub
+
+    ''' <summary>
+    ''' Checksum XMODEM receiver: NAK starts the transfer (again each TIMEOUT_loader period until the
+    ''' first block); good blocks are written and ACKed, a repeated one only ACKed, bad ones NAKed.
+    ''' </summary>
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Dim expected As Byte = 1
+        Dim received As Integer = 0
+        Dim c As Integer
+        Using file As New IO.FileStream(CStr(e.Argument), IO.FileMode.Create)
+            WriteBytes({NAK})
+            timeout_rx = 0
+            Do
+                If fg_abort_xmodem Then WriteBytes({CAN, CAN}) : e.Result = "Transfer aborted" : Exit Sub
+                c = ReadByteXmodem(TIMEOUT_loader * 100)
+                Select Case c
+                    Case SOH
+                        xbuff(0) = SOH
+                        Dim complete As Boolean = True
+                        For i As Integer = 1 To BUFFER_XMODEM_loader - 1
+                            Dim b As Integer = ReadByteXmodem(TIMEOUT_loader * 100)
+                            If b = -1 Then complete = False : Exit For
+                            xbuff(i) = CByte(b)
+                        Next
+                        Dim sum As Integer = 0
+                        For i As Integer = 3 To BUFFER_XMODEM_loader - 2
+                            sum += xbuff(i)
+                        Next
+                        If Not complete OrElse xbuff(1) + xbuff(2) <> 255 OrElse (sum And &HFF) <> xbuff(BUFFER_XMODEM_loader - 1) Then
+                            PurgeXmodem()
+                            WriteBytes({NAK})
+                        ElseIf xbuff(1) = expected Then
+                            file.Write(xbuff, 3, BYTE_RX_XMODEM_loader)
+                            expected = CByte((expected + 1) And &HFF)
+                            received += 1
+                            timeout_rx = 0
+                            WriteBytes({ACK})
+                            BackgroundWorker2.ReportProgress(received Mod 101)
+                        ElseIf xbuff(1) = CByte((expected + 255) And &HFF) Then
+                            WriteBytes({ACK})
+                        Else
+                            WriteBytes({CAN, CAN})
+                            e.Result = "Transfer failed: block out of sequence"
+                            Exit Sub
+                        End If
+                    Case EOT
+                        WriteBytes({ACK})
+                        e.Result = "Transfer completed"
+                        Exit Sub
+                    Case CAN
+                        e.Result = "Transfer cancelled by the sender"
+                        Exit Sub
+                    Case -1
+                        timeout_rx += 1
+                        If timeout_rx >= MAXRETRANS Then e.Result = "No answer from the sender" : Exit Sub
+                        WriteBytes({NAK})
+                End Select
+            Loop
+        End Using
+    End Sub
+
+    Private Sub BackgroundWorker_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged, BackgroundWorker2.ProgressChanged
+        ToolStripProgressBar1.Value = Math.Min(e.ProgressPercentage, ToolStripProgressBar1.Maximum)
+    End Sub
+
+    Private Sub BackgroundWorker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted, BackgroundWorker2.RunWorkerCompleted
+        fg_xmodem = False
+        If e.Error IsNot Nothing Then Notify(e.Error.Message) Else Notify(CStr(e.Result))
+    End Sub
+
+    Private Sub ToolStripMenuItem2_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ToolStripMenuItem2.SelectedIndexChanged
+        transferProtocol = CStr(ToolStripMenuItem2.SelectedItem)
+        ShowStatusLabels()
+    End Sub
+
+    ''' <summary>
+    ''' FIW, DNT and GNT starts: the files are chosen at start, the connection opened at once.
+    ''' </summary>
+    Private Sub StartModeFiles()
+        If tipoFunzionamento = CMD_GNT AndAlso pathRicevoFile = "" Then
+            If SaveFileDialog1.ShowDialog(Me) = DialogResult.OK Then pathRicevoFile = SaveFileDialog1.FileName Else tipoFunzionamento = ""
+        ElseIf (tipoFunzionamento = CMD_FIW OrElse tipoFunzionamento = CMD_DNT) AndAlso LocalFile = "" Then
+            If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then LocalFile = OpenFileDialog1.FileName Else tipoFunzionamento = ""
+        End If
+        If tipoFunzionamento <> "" Then m_check_connect.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Once the device is connected: the mode's command, then its transfer.
+    ''' </summary>
+    Private Sub RunStartMode()
+        Select Case tipoFunzionamento
+            Case CMD_FIW
+                ' The upload waits for the device's NAK, which the command makes it send.
+                SendFileXmodem(LocalFile)
+                connClient.SendMessage(StrUPDATE_FIRMWARE)
+            Case CMD_DNT
+                SendFileXmodem(LocalFile)
+                connClient.SendMessage("<000>" & CMD_DNT)
+            Case CMD_GNT
+                connClient.SendMessage("<000>" & CMD_GNT)
+                ReceiveFileXmodem(pathRicevoFile)
+        End Select
+        tipoFunzionamento = ""
+    End Sub
+
+    'FINE XMODEM
 End Class

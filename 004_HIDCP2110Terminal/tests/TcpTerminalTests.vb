@@ -1,14 +1,18 @@
 Imports System.Net.Sockets
 
+<Collection("Terminal")>
 Public Class TcpTerminalTests
     Implements IDisposable
 
     Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     Private ReadOnly terminal As Terminal
 
-    Public Sub New()
+    Private ReadOnly ui As UiThread
+
+    Public Sub New(ByVal ui As UiThread)
+        Me.ui = ui
         HID_CP2110_Terminal.Variabili.LogFilePath = folder
-        terminal = New Terminal()
+        terminal = New Terminal(ui)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1,33 +1,63 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The program's terminal window, Form1's default instance, run on a UI thread of its own as the
-''' program runs it. Do runs code on that thread.
+''' The one UI thread that all the terminal tests share: under Mono, WinForms posts its asynchronous
+''' work to the first UI thread. It ends with the tests.
+''' </summary>
+<CollectionDefinition("Terminal")>
+Public NotInheritable Class UiThread
+    Implements ICollectionFixture(Of UiThread), IDisposable
+
+    Public ReadOnly Dispatcher As Form
+    Private ReadOnly thread As Threading.Thread
+
+    Public Sub New()
+        Dim ready As New Threading.ManualResetEvent(False)
+        Dim created As Form = Nothing
+        thread = New Threading.Thread(Sub()
+                                          created = New Form() With {.ShowInTaskbar = False, .Opacity = 0}
+                                          AddHandler created.Load, Sub() ready.Set()
+                                          Application.Run(created)
+                                      End Sub)
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.Start()
+        Assert.True(ready.WaitOne(30000))
+        Dispatcher = created
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dispatcher.Invoke(New MethodInvoker(AddressOf Application.ExitThread))
+        thread.Join(10000)
+    End Sub
+End Class
+
+''' <summary>
+''' The program's terminal window, Form1's default instance, shown on the shared UI thread. Do runs
+''' code on that thread.
 ''' </summary>
 Friend NotInheritable Class Terminal
     Implements IDisposable
 
+    Private ReadOnly ui As Form
     Public Form As HID_CP2110_Terminal.Form1
-    Private ReadOnly ui As Threading.Thread
 
-    Public Sub New()
-        Dim ready As New Threading.ManualResetEvent(False)
-        ui = New Threading.Thread(Sub()
-                                      Form = HID_CP2110_Terminal.My.MyProject.Forms.Form1
-                                      AddHandler Form.Shown, Sub() ready.Set()
-                                      Application.Run(Form)
-                                  End Sub)
-        ui.SetApartmentState(Threading.ApartmentState.STA)
-        ui.Start()
-        Assert.True(ready.WaitOne(30000))
+    Public Sub New(ByVal thread As UiThread)
+        ui = thread.Dispatcher
+        Dim shown As New Threading.ManualResetEvent(False)
+        ui.Invoke(New MethodInvoker(Sub()
+                                        Form = HID_CP2110_Terminal.My.MyProject.Forms.Form1
+                                        AddHandler Form.Shown, Sub() shown.Set()
+                                        Form.Show()
+                                    End Sub))
+        Assert.True(shown.WaitOne(30000))
     End Sub
 
     Public Function [Do](Of T)(ByVal work As Func(Of T)) As T
-        Return DirectCast(Form.Invoke(work), T)
+        Return DirectCast(ui.Invoke(work), T)
     End Function
 
     Public Sub [Do](ByVal work As Action)
-        Form.Invoke(work)
+        ui.Invoke(work)
     End Sub
 
     ''' <summary>Waits until the condition, checked on the UI thread, holds.</summary>
@@ -41,7 +71,6 @@ Friend NotInheritable Class Terminal
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Form.IsDisposed Then [Do](Sub() Form.Close())
-        ui.Join(10000)
+        [Do](Sub() If Not Form.IsDisposed Then Form.Close())
     End Sub
 End Class

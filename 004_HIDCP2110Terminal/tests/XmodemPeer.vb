@@ -1,0 +1,65 @@
+Imports System.Net.Sockets
+
+''' <summary>
+''' A checksum XMODEM peer on the test's side of the loopback connection.
+''' </summary>
+Friend Module XmodemPeer
+    Private Const SOH As Byte = 1, EOT As Byte = 4, ACK As Byte = 6, NAK As Byte = &H15, CAN As Byte = &H18
+
+    Private Function ReadByte(ByVal stream As NetworkStream) As Integer
+        Try
+            Return stream.ReadByte()
+        Catch ex As IOException
+            Return -1
+        End Try
+    End Function
+
+    ''' <summary>Receives a file: NAK every second until the first block, then ACK each good block.</summary>
+    Public Function Receive(ByVal stream As NetworkStream) As Byte()
+        Dim data As New List(Of Byte)
+        stream.ReadTimeout = 1000
+        stream.WriteByte(NAK)
+        Do
+            Dim c As Integer = ReadByte(stream)
+            If c = -1 AndAlso data.Count = 0 Then
+                stream.WriteByte(NAK)
+            ElseIf c = EOT Then
+                stream.WriteByte(ACK)
+                Return data.ToArray()
+            ElseIf c = SOH Then
+                Dim packet(130) As Byte
+                For i As Integer = 0 To 130
+                    packet(i) = CByte(ReadByte(stream))
+                Next
+                Assert.Equal(CByte(data.Count \ 128 + 1), packet(0))
+                Assert.Equal(255 - packet(0), CInt(packet(1)))
+                Assert.Equal(packet.Skip(2).Take(128).Sum(Function(b) CInt(b)) And &HFF, CInt(packet(130)))
+                data.AddRange(packet.Skip(2).Take(128))
+                stream.WriteByte(ACK)
+            Else
+                Throw New Xunit.Sdk.XunitException("unexpected byte " & c)
+            End If
+        Loop
+    End Function
+
+    Public Function Packet(ByVal block As Integer, ByVal data() As Byte, ByVal checksumOffset As Integer) As Byte()
+        Dim chunk() As Byte = data.Skip((block - 1) * 128).Take(128).Concat(Enumerable.Repeat(CByte(&H1A), 128)).Take(128).ToArray()
+        Return {SOH, CByte(block), CByte(255 - block)}.Concat(chunk).Concat({CByte((chunk.Sum(Function(b) CInt(b)) + checksumOffset) And &HFF)}).ToArray()
+    End Function
+
+    ''' <summary>Sends a file after the receiver's NAK; the first block goes once with a bad checksum.</summary>
+    Public Sub SendWithABadChecksumFirst(ByVal stream As NetworkStream, ByVal data() As Byte)
+        stream.ReadTimeout = 10000
+        Assert.Equal(NAK, ReadByte(stream))
+        Dim bad() As Byte = Packet(1, data, 1)
+        stream.Write(bad, 0, bad.Length)
+        Assert.Equal(NAK, ReadByte(stream))
+        For block As Integer = 1 To (data.Length + 127) \ 128
+            Dim good() As Byte = Packet(block, data, 0)
+            stream.Write(good, 0, good.Length)
+            Assert.Equal(ACK, ReadByte(stream))
+        Next
+        stream.WriteByte(EOT)
+        Assert.Equal(ACK, ReadByte(stream))
+    End Sub
+End Module
