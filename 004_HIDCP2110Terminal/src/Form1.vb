@@ -174,6 +174,8 @@ Partial Public Class Form1
         ToolStripMenuItem2.Items.Add("Xmodem")
         ToolStripMenuItem2.SelectedItem = transferProtocol
         ShowStatusLabels()
+        RefreshDeviceList()
+        RegisterDeviceChange()
     End Sub
 
     Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
@@ -217,6 +219,14 @@ Partial Public Class Form1
                 StartTcpServer()
             End If
             ShowConnectState(fg_connect_tcpServer1)
+        Else
+            If m_hidUart <> 0 Then
+                CloseHid()
+            Else
+                ConnectHid()
+                If m_hidUart <> 0 AndAlso tipoFunzionamento <> "" Then RunStartMode()
+            End If
+            ShowConnectState(m_hidUart <> 0)
         End If
     End Sub
 
@@ -294,11 +304,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SendText(ByVal message As String)
-        If connClient Is Nothing Then
+        If Not IsConnected() Then
             Notify("Not connected")
             Exit Sub
         End If
-        connClient.SendMessage(message)
+        WriteBytes(System.Text.Encoding.GetEncoding(28591).GetBytes(message))
         If local_echo.Checked Then m_hexEditReceive.AppendText(message)
     End Sub
 
@@ -361,6 +371,8 @@ Partial Public Class Form1
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         fg_abort_xmodem = True
+        If m_hidUart <> 0 Then CloseHid()
+        If m_hNotifyDevNode <> IntPtr.Zero Then Win32.UnregisterDeviceNotification(m_hNotifyDevNode)
         StopTcpServer()
     End Sub
 
@@ -372,7 +384,12 @@ Partial Public Class Form1
     Private fg_xmodem As Boolean
 
     Private Sub WriteBytes(ByVal data() As Byte)
-        connClient.SendMessage(System.Text.Encoding.GetEncoding(28591).GetString(data))
+        If m_hidUart <> 0 Then
+            Dim numBytesWritten As UInteger
+            HidUart_Write(m_hidUart, data, CUInt(data.Length), numBytesWritten)
+        Else
+            connClient.SendMessage(System.Text.Encoding.GetEncoding(28591).GetString(data))
+        End If
     End Sub
 
     ''' <summary>
@@ -420,7 +437,7 @@ Partial Public Class Form1
     End Sub
 
     Private Function StartXmodem() As Boolean
-        If connClient Is Nothing Then
+        If Not IsConnected() Then
             Notify("Not connected")
             Return False
         End If
@@ -575,16 +592,151 @@ Partial Public Class Form1
             Case CMD_FIW
                 ' The upload waits for the device's NAK, which the command makes it send.
                 SendFileXmodem(LocalFile)
-                connClient.SendMessage(StrUPDATE_FIRMWARE)
+                WriteBytes(System.Text.Encoding.ASCII.GetBytes(StrUPDATE_FIRMWARE))
             Case CMD_DNT
                 SendFileXmodem(LocalFile)
-                connClient.SendMessage("<000>" & CMD_DNT)
+                WriteBytes(System.Text.Encoding.ASCII.GetBytes("<000>" & CMD_DNT))
             Case CMD_GNT
-                connClient.SendMessage("<000>" & CMD_GNT)
+                WriteBytes(System.Text.Encoding.ASCII.GetBytes("<000>" & CMD_GNT))
                 ReceiveFileXmodem(pathRicevoFile)
         End Select
         tipoFunzionamento = ""
     End Sub
 
     'FINE XMODEM
+    'INIZIO HID CP2110
+
+    Private Function IsConnected() As Boolean
+        Return connClient IsNot Nothing OrElse m_hidUart <> 0
+    End Function
+
+    ''' <summary>
+    ''' The CP2110s found, by serial number.
+    ''' </summary>
+    Private Sub RefreshDeviceList()
+        Dim numDevices As UInteger
+        Dim serial As New System.Text.StringBuilder(256)
+        m_comboDeviceList.Items.Clear()
+        HidUart_GetNumDevices(numDevices, VID, PID)
+        For i As Integer = 0 To CInt(numDevices) - 1
+            If HidUart_GetString(CUInt(i), VID, PID, serial, HID_UART_GET_SERIAL_STR) = HID_UART_SUCCESS Then m_comboDeviceList.Items.Add(serial.ToString())
+        Next
+        If m_comboDeviceList.Items.Count > 0 Then m_comboDeviceList.SelectedIndex = 0
+        Variabili.m_comboDeviceList = m_comboDeviceList.Text
+    End Sub
+
+    Private Function GetHidString(ByVal deviceNum As UInteger, ByVal options As UInteger) As String
+        Dim text As New System.Text.StringBuilder(256)
+        HidUart_GetString(deviceNum, VID, PID, text, options)
+        Return text.ToString()
+    End Function
+
+    Private Sub ConnectHid()
+        RefreshDeviceList()
+        If m_comboDeviceList.SelectedIndex < 0 Then
+            Notify("No device found")
+            Exit Sub
+        End If
+        Dim deviceNum As UInteger = CUInt(m_comboDeviceList.SelectedIndex)
+        If HidUart_Open(m_hidUart, deviceNum, VID, PID) <> HID_UART_SUCCESS Then
+            m_hidUart = 0
+            Notify("The device cannot be opened")
+            Exit Sub
+        End If
+        HidUart_SetTimeouts(m_hidUart, READ_TIMEOUT, WRITE_TIMEOUT)
+        ApplyUartConfig()
+
+        Dim partNumber, version As Byte
+        HidUart_GetPartNumber(m_hidUart, partNumber, version)
+        m_edit_partNumber = partNumber
+        m_edit_version = version
+        m_vid.Text = GetHidString(deviceNum, HID_UART_GET_VID_STR)
+        m_pid.Text = GetHidString(deviceNum, HID_UART_GET_PID_STR)
+        m_serial.Text = GetHidString(deviceNum, HID_UART_GET_SERIAL_STR)
+        m_path.Text = GetHidString(deviceNum, HID_UART_GET_PATH_STR)
+        m_partNumber.Text = m_edit_partNumber.ToString()
+        m_version.Text = m_edit_version.ToString()
+        m_manufacturer.Text = GetHidString(deviceNum, HID_UART_GET_MANUFACTURER_STR)
+        m_product.Text = GetHidString(deviceNum, HID_UART_GET_PRODUCT_STR)
+
+        Timer1.Interval = CInt(READ_TIMER_ELAPSE)
+        Timer1.Start()
+    End Sub
+
+    Private Sub CloseHid()
+        Timer1.Stop()
+        HidUart_Close(m_hidUart)
+        m_hidUart = 0
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As System.EventArgs) Handles Timer1.Tick
+        Dim buffer(CInt(READ_SIZE) - 1) As Byte
+        Dim numBytesRead As UInteger
+        HidUart_Read(m_hidUart, buffer, READ_SIZE, numBytesRead)
+        If numBytesRead > 0 Then messageReceived(Nothing, System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, CInt(numBytesRead)))
+    End Sub
+
+    ''' <summary>
+    ''' Applies the UART settings to an open device and shows them.
+    ''' </summary>
+    Friend Sub ApplyUartConfig()
+        m_baudRate = CUInt(m_edit_baudrate)
+        If m_hidUart <> 0 Then
+            HidUart_SetUartConfig(m_hidUart, m_baudRate, CByte(CInt(m_comboDataBits) - 5), CByte(Array.IndexOf(FormUartConfig.Parities, m_comboParity)),
+                                  CByte(If(m_comboStopBits = "1", HID_UART_SHORT_STOP_BIT, HID_UART_LONG_STOP_BIT)), CByte(Array.IndexOf(FormUartConfig.FlowControls, m_comboFlowControl)))
+        End If
+        ShowStatusLabels()
+    End Sub
+
+    Private Sub ConfigurationToolStripMenuItem1_Click(sender As Object, e As System.EventArgs) Handles ConfigurationToolStripMenuItem1.Click
+        Using dialog As New FormUartConfig()
+            If dialog.ShowDialog(Me) = DialogResult.OK Then ApplyUartConfig()
+        End Using
+    End Sub
+
+    Private Sub ConnectionTypeToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ConnectionTypeToolStripMenuItem.Click
+        If fg_connect_tcpServer1 OrElse m_hidUart <> 0 Then
+            Notify("Disconnect first")
+            Exit Sub
+        End If
+        Using dialog As New FormConnectionType()
+            If dialog.ShowDialog(Me) = DialogResult.OK Then
+                ShowStatusLabels()
+                If TipoConnessione <> "CONN_MODE=0" Then RefreshDeviceList()
+            End If
+        End Using
+    End Sub
+
+    Private Sub InfoToolStripMenuItem1_Click(sender As Object, e As System.EventArgs) Handles InfoToolStripMenuItem1.Click
+        Using info As New FormInfo()
+            info.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Asks Windows for WM_DEVICECHANGE on HID devices. user32 is absent off Windows: there the list
+    ''' is refreshed on Connect only.
+    ''' </summary>
+    Private Sub RegisterDeviceChange()
+        Dim filter As New Win32.DEV_BROADCAST_DEVICEINTERFACE()
+        filter.dbcc_size = Runtime.InteropServices.Marshal.SizeOf(filter)
+        filter.dbcc_devicetype = Win32.DBT_DEVTYP_DEVICEINTERFACE
+        filter.dbcc_classguid = New Guid("4D1E55B2-F16F-11CF-88CB-001111000030")
+        Dim buffer As IntPtr = Runtime.InteropServices.Marshal.AllocHGlobal(filter.dbcc_size)
+        Try
+            Runtime.InteropServices.Marshal.StructureToPtr(filter, buffer, False)
+            m_hNotifyDevNode = Win32.RegisterDeviceNotification(Me.Handle, buffer, Win32.DEVICE_NOTIFY_WINDOW_HANDLE)
+        Catch ex As Exception
+            m_hNotifyDevNode = IntPtr.Zero
+        Finally
+            Runtime.InteropServices.Marshal.FreeHGlobal(buffer)
+        End Try
+    End Sub
+
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        If m.Msg = Win32.WM_DEVICECHANGE AndAlso (m.WParam.ToInt32() = Win32.DBT_DEVICEARRIVAL OrElse m.WParam.ToInt32() = Win32.DBT_DEVICEREMOVECOMPLETE) Then RefreshDeviceList()
+        MyBase.WndProc(m)
+    End Sub
+
+    'FINE HID CP2110
 End Class
