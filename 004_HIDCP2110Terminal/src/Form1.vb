@@ -525,7 +525,7 @@ Partial Public Class Form1
                         For i As Integer = 3 To BUFFER_XMODEM_loader - 2
                             sum += xbuff(i)
                         Next
-                        If Not complete OrElse xbuff(1) + xbuff(2) <> 255 OrElse (sum And &HFF) <> xbuff(BUFFER_XMODEM_loader - 1) Then
+                        If Not complete OrElse CInt(xbuff(1)) + xbuff(2) <> 255 OrElse (sum And &HFF) <> xbuff(BUFFER_XMODEM_loader - 1) Then
                             PurgeXmodem()
                             WriteBytes({NAK})
                         ElseIf xbuff(1) = expected Then

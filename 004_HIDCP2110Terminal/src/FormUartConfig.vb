@@ -5,7 +5,7 @@
 Public Class FormUartConfig
     Inherits Form
 
-    Friend ReadOnly ComboBaudRate As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDown}
+    Friend ReadOnly ComboBaudRate As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
     Friend ReadOnly ComboDataBits As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
     Friend ReadOnly ComboParity As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
     Friend ReadOnly ComboStopBits As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}

@@ -62,7 +62,7 @@ Public Class HidTerminalTests
         terminal.Do(Sub() form.m_check_connect.PerformClick())
         Dim dialog As FormUartConfig = OpenDialog(Of FormUartConfig)(form.ConfigurationToolStripMenuItem1)
         terminal.Do(Sub()
-                        dialog.ComboBaudRate.Text = "9600"
+                        dialog.ComboBaudRate.SelectedItem = "9600"
                         dialog.ComboParity.SelectedItem = "Even"
                         dialog.ButtonOK.PerformClick()
                     End Sub)

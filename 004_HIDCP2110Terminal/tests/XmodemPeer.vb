@@ -42,20 +42,25 @@ Friend Module XmodemPeer
         Loop
     End Function
 
-    Public Function Packet(ByVal block As Integer, ByVal data() As Byte, ByVal checksumOffset As Integer) As Byte()
+    Public Function Packet(ByVal block As Integer, ByVal data() As Byte, Optional ByVal checksumOffset As Integer = 0, Optional ByVal complement As Integer = -1) As Byte()
         Dim chunk() As Byte = data.Skip((block - 1) * 128).Take(128).Concat(Enumerable.Repeat(CByte(&H1A), 128)).Take(128).ToArray()
-        Return {SOH, CByte(block), CByte(255 - block)}.Concat(chunk).Concat({CByte((chunk.Sum(Function(b) CInt(b)) + checksumOffset) And &HFF)}).ToArray()
+        If complement = -1 Then complement = 255 - block
+        Return {SOH, CByte(block), CByte(complement)}.Concat(chunk).Concat({CByte((chunk.Sum(Function(b) CInt(b)) + checksumOffset) And &HFF)}).ToArray()
     End Function
 
-    ''' <summary>Sends a file after the receiver's NAK; the first block goes once with a bad checksum.</summary>
-    Public Sub SendWithABadChecksumFirst(ByVal stream As NetworkStream, ByVal data() As Byte)
+    ''' <summary>
+    ''' Sends a file after the receiver's NAK; the first block goes first with a bad checksum, then
+    ''' with a bad block number complement, each of which must be NAKed.
+    ''' </summary>
+    Public Sub SendWithBadPacketsFirst(ByVal stream As NetworkStream, ByVal data() As Byte)
         stream.ReadTimeout = 10000
         Assert.Equal(NAK, ReadByte(stream))
-        Dim bad() As Byte = Packet(1, data, 1)
-        stream.Write(bad, 0, bad.Length)
-        Assert.Equal(NAK, ReadByte(stream))
+        For Each bad() As Byte In {Packet(1, data, checksumOffset:=1), Packet(1, data, complement:=255)}
+            stream.Write(bad, 0, bad.Length)
+            Assert.Equal(NAK, ReadByte(stream))
+        Next
         For block As Integer = 1 To (data.Length + 127) \ 128
-            Dim good() As Byte = Packet(block, data, 0)
+            Dim good() As Byte = Packet(block, data)
             stream.Write(good, 0, good.Length)
             Assert.Equal(ACK, ReadByte(stream))
         Next

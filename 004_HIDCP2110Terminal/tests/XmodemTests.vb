@@ -52,11 +52,11 @@ Public Class XmodemTests
     End Sub
 
     <Fact>
-    Public Sub Download_BadChecksumIsNakedAndTheFileArrivesIntact()
+    Public Sub Download_BadPacketsAreNakedAndTheFileArrivesIntact()
         Using client As TcpClient = Connect()
             Dim file As String = Path.Combine(folder, "down.bin")
             terminal.Do(Sub() terminal.Form.ReceiveFileXmodem(file))
-            XmodemPeer.SendWithABadChecksumFirst(client.GetStream(), data)
+            XmodemPeer.SendWithBadPacketsFirst(client.GetStream(), data)
             WaitForResult("Transfer completed")
             Assert.Equal(Padded(), IO.File.ReadAllBytes(file))
         End Using
@@ -81,7 +81,7 @@ Public Class XmodemTests
         terminal = New Terminal(ui)
         Using client As New TcpClient("127.0.0.1", 1470)
             Assert.Equal("<000>GNT", TcpTerminalTests.ReadAvailable(client.GetStream(), 8))
-            XmodemPeer.SendWithABadChecksumFirst(client.GetStream(), data)
+            XmodemPeer.SendWithBadPacketsFirst(client.GetStream(), data)
             WaitForResult("Transfer completed")
             Assert.Equal(Padded(), IO.File.ReadAllBytes(file))
         End Using
