@@ -308,7 +308,7 @@ Partial Public Class Form1
             Notify("Not connected")
             Exit Sub
         End If
-        WriteBytes(System.Text.Encoding.GetEncoding(28591).GetBytes(message))
+        WriteText(message)
         If local_echo.Checked Then m_hexEditReceive.AppendText(message)
     End Sub
 
@@ -383,12 +383,19 @@ Partial Public Class Form1
     Private rxQueue As New System.Collections.Concurrent.BlockingCollection(Of Byte)
     Private fg_xmodem As Boolean
 
+    ' Text and bytes map one to one, so every byte value 0-255 passes unchanged.
+    Private Shared ReadOnly Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
+
+    Private Sub WriteText(ByVal message As String)
+        WriteBytes(Latin1.GetBytes(message))
+    End Sub
+
     Private Sub WriteBytes(ByVal data() As Byte)
         If m_hidUart <> 0 Then
             Dim numBytesWritten As UInteger
             HidUart_Write(m_hidUart, data, CUInt(data.Length), numBytesWritten)
         Else
-            connClient.SendMessage(System.Text.Encoding.GetEncoding(28591).GetString(data))
+            connClient.SendMessage(Latin1.GetString(data))
         End If
     End Sub
 
@@ -592,12 +599,12 @@ Partial Public Class Form1
             Case CMD_FIW
                 ' The upload waits for the device's NAK, which the command makes it send.
                 SendFileXmodem(LocalFile)
-                WriteBytes(System.Text.Encoding.ASCII.GetBytes(StrUPDATE_FIRMWARE))
+                WriteText(StrUPDATE_FIRMWARE)
             Case CMD_DNT
                 SendFileXmodem(LocalFile)
-                WriteBytes(System.Text.Encoding.ASCII.GetBytes("<000>" & CMD_DNT))
+                WriteText("<000>" & CMD_DNT)
             Case CMD_GNT
-                WriteBytes(System.Text.Encoding.ASCII.GetBytes("<000>" & CMD_GNT))
+                WriteText("<000>" & CMD_GNT)
                 ReceiveFileXmodem(pathRicevoFile)
         End Select
         tipoFunzionamento = ""
@@ -673,7 +680,7 @@ Partial Public Class Form1
         Dim buffer(CInt(READ_SIZE) - 1) As Byte
         Dim numBytesRead As UInteger
         HidUart_Read(m_hidUart, buffer, READ_SIZE, numBytesRead)
-        If numBytesRead > 0 Then messageReceived(Nothing, System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, CInt(numBytesRead)))
+        If numBytesRead > 0 Then messageReceived(Nothing, Latin1.GetString(buffer, 0, CInt(numBytesRead)))
     End Sub
 
     ''' <summary>
