@@ -35,6 +35,12 @@ Public Class XmodemTests
         Return data.Concat(Enumerable.Repeat(CByte(&H1A), 84)).ToArray()
     End Function
 
+    Private Sub StartUpload()
+        Dim file As String = Path.Combine(folder, "up.bin")
+        IO.File.WriteAllBytes(file, data)
+        terminal.Do(Sub() terminal.Form.SendFileXmodem(file))
+    End Sub
+
     Private Sub WaitForResult(ByVal result As String)
         terminal.WaitFor(Function() HID_CP2110_Terminal.Variabili.LabelToView = result)
         Assert.Equal(result, HID_CP2110_Terminal.Variabili.LabelToView)
@@ -43,9 +49,7 @@ Public Class XmodemTests
     <Fact>
     Public Sub Upload_EveryByteValueArrivesIntact()
         Using client As TcpClient = Connect()
-            Dim file As String = Path.Combine(folder, "up.bin")
-            IO.File.WriteAllBytes(file, data)
-            terminal.Do(Sub() terminal.Form.SendFileXmodem(file))
+            StartUpload()
             Assert.Equal(Padded(), XmodemPeer.Receive(client.GetStream()))
             WaitForResult("Transfer completed")
         End Using
@@ -65,9 +69,7 @@ Public Class XmodemTests
     <Fact>
     Public Sub Upload_CanFromTheReceiverAborts()
         Using client As TcpClient = Connect()
-            Dim file As String = Path.Combine(folder, "up.bin")
-            IO.File.WriteAllBytes(file, data)
-            terminal.Do(Sub() terminal.Form.SendFileXmodem(file))
+            StartUpload()
             client.GetStream().Write({&H18, &H18}, 0, 2)
             WaitForResult("Transfer cancelled by the receiver")
         End Using
