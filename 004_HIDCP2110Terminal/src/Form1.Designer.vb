@@ -427,7 +427,7 @@ Partial Class Form1
         'statusBar
         '
         Me.statusBar.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.statusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_statusBar, Me.ToolStripStatusLabel2, Me.ToolStripStatusLabel3, Me.ToolStripStatusLabel1, Me.m_LogFile, Me.ToolStripStatusLabel4})
+        Me.statusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_statusBar, Me.ToolStripStatusLabel2, Me.ToolStripStatusLabel3, Me.ToolStripStatusLabel1, Me.m_LogFile, Me.ToolStripStatusLabel4, Me.ToolStripProgressBar1})
         Me.statusBar.Location = New System.Drawing.Point(0, 592)
         Me.statusBar.Name = "statusBar"
         Me.statusBar.Size = New System.Drawing.Size(735, 24)

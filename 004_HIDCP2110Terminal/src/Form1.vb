@@ -282,7 +282,7 @@ Partial Public Class Form1
     ''' Raised on the client's read thread.
     ''' </summary>
     Private Sub messageReceived(ByVal sender As ConnectedClient, ByVal message As String)
-        If fg_xmodem Then
+        If InizioTrasmettoFile Then
             For Each ch As Char In message
                 rxQueue.Add(CByte(AscW(ch)))
             Next
@@ -296,7 +296,7 @@ Partial Public Class Form1
         m_hexEditReceive.AppendText(message)
         If LogToFileToolStripMenuItem.Checked Then
             Try
-                IO.File.AppendAllText(LogFileFullName(), message)
+                IO.File.AppendAllText(LogFileFullName(), message, Latin1)
             Catch ex As Exception
                 Notify(ex.Message)
             End Try
@@ -381,7 +381,6 @@ Partial Public Class Form1
 
     ' Bytes received while a transfer runs: they go to the transfer, not to the screen.
     Private rxQueue As New System.Collections.Concurrent.BlockingCollection(Of Byte)
-    Private fg_xmodem As Boolean
 
     ' Text and bytes map one to one, so every byte value 0-255 passes unchanged.
     Private Shared ReadOnly Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
@@ -426,8 +425,9 @@ Partial Public Class Form1
     ''' Starts the upload of a file on BackgroundWorker1.
     ''' </summary>
     Friend Sub SendFileXmodem(ByVal fileName As String)
+        Dim data() As Byte = IO.File.ReadAllBytes(fileName)
         If Not StartXmodem() Then Exit Sub
-        fileByteReader = IO.File.ReadAllBytes(fileName)
+        fileByteReader = data
         ToolStripProgressBar1.Maximum = Math.Max(1, (fileByteReader.Length + BYTE_RX_XMODEM_loader - 1) \ BYTE_RX_XMODEM_loader)
         BackgroundWorker1.WorkerReportsProgress = True
         BackgroundWorker1.RunWorkerAsync()
@@ -448,11 +448,11 @@ Partial Public Class Form1
             Notify("Not connected")
             Return False
         End If
-        If fg_xmodem Then Return False
+        If InizioTrasmettoFile Then Return False
         PurgeXmodem()
         fg_abort_xmodem = False
         ToolStripProgressBar1.Value = 0
-        fg_xmodem = True
+        InizioTrasmettoFile = True
         Return True
     End Function
 
@@ -465,11 +465,20 @@ Partial Public Class Form1
         ' Wait for the receiver's NAK
         timeout_rx = 0
         Do
-            If fg_abort_xmodem Then e.Result = "Transfer aborted" : Exit Sub
+            If fg_abort_xmodem Then
+                e.Result = "Transfer aborted"
+                Exit Sub
+            End If
             c = ReadByteXmodem(TIMEOUT_loader * 100)
-            If c = CAN Then e.Result = "Transfer cancelled by the receiver" : Exit Sub
+            If c = CAN Then
+                e.Result = "Transfer cancelled by the receiver"
+                Exit Sub
+            End If
             If c = -1 Then timeout_rx += 1
-            If timeout_rx >= MAXRETRANS Then e.Result = "No answer from the receiver" : Exit Sub
+            If timeout_rx >= MAXRETRANS Then
+                e.Result = "No answer from the receiver"
+                Exit Sub
+            End If
         Loop Until c = NAK
         PurgeXmodem()
 
@@ -488,19 +497,33 @@ Partial Public Class Form1
 
             FlagNak = 0
             Do
-                If fg_abort_xmodem Then WriteBytes({CAN, CAN}) : e.Result = "Transfer aborted" : Exit Sub
+                If fg_abort_xmodem Then
+                    WriteBytes({CAN, CAN})
+                    e.Result = "Transfer aborted"
+                    Exit Sub
+                End If
                 WriteBytes(xbuff)
                 c = ReadByteXmodem(TIMEOUT_loader * 100)
-                If c = CAN Then e.Result = "Transfer cancelled by the receiver" : Exit Sub
+                If c = CAN Then
+                    e.Result = "Transfer cancelled by the receiver"
+                    Exit Sub
+                End If
                 If c <> ACK Then FlagNak += 1
-                If FlagNak >= MAXRETRANS Then WriteBytes({CAN, CAN}) : e.Result = "Transfer failed" : Exit Sub
+                If FlagNak >= MAXRETRANS Then
+                    WriteBytes({CAN, CAN})
+                    e.Result = "Transfer failed"
+                    Exit Sub
+                End If
             Loop Until c = ACK
             BackgroundWorker1.ReportProgress(block + 1)
         Next
 
         For retry As Integer = 1 To MAXRETRANS
             WriteBytes({EOT})
-            If ReadByteXmodem(TIMEOUT_loader * 100) = ACK Then e.Result = "Transfer completed" : Exit Sub
+            If ReadByteXmodem(TIMEOUT_loader * 100) = ACK Then
+                e.Result = "Transfer completed"
+                Exit Sub
+            End If
         Next
         e.Result = "Transfer failed"
     End Sub
@@ -517,7 +540,11 @@ Partial Public Class Form1
             WriteBytes({NAK})
             timeout_rx = 0
             Do
-                If fg_abort_xmodem Then WriteBytes({CAN, CAN}) : e.Result = "Transfer aborted" : Exit Sub
+                If fg_abort_xmodem Then
+                    WriteBytes({CAN, CAN})
+                    e.Result = "Transfer aborted"
+                    Exit Sub
+                End If
                 c = ReadByteXmodem(TIMEOUT_loader * 100)
                 Select Case c
                     Case SOH
@@ -525,7 +552,10 @@ Partial Public Class Form1
                         Dim complete As Boolean = True
                         For i As Integer = 1 To BUFFER_XMODEM_loader - 1
                             Dim b As Integer = ReadByteXmodem(TIMEOUT_loader * 100)
-                            If b = -1 Then complete = False : Exit For
+                            If b = -1 Then
+                                complete = False
+                                Exit For
+                            End If
                             xbuff(i) = CByte(b)
                         Next
                         Dim sum As Integer = 0
@@ -558,7 +588,10 @@ Partial Public Class Form1
                         Exit Sub
                     Case -1
                         timeout_rx += 1
-                        If timeout_rx >= MAXRETRANS Then e.Result = "No answer from the sender" : Exit Sub
+                        If timeout_rx >= MAXRETRANS Then
+                            e.Result = "No answer from the sender"
+                            Exit Sub
+                        End If
                         WriteBytes({NAK})
                 End Select
             Loop
@@ -570,7 +603,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted, BackgroundWorker2.RunWorkerCompleted
-        fg_xmodem = False
+        InizioTrasmettoFile = False
         If e.Error IsNot Nothing Then Notify(e.Error.Message) Else Notify(CStr(e.Result))
     End Sub
 
@@ -595,7 +628,9 @@ Partial Public Class Form1
     ''' Once the device is connected: the mode's command, then its transfer.
     ''' </summary>
     Private Sub RunStartMode()
-        Select Case tipoFunzionamento
+        Dim mode As String = tipoFunzionamento
+        tipoFunzionamento = ""
+        Select Case mode
             Case CMD_FIW
                 ' The upload waits for the device's NAK, which the command makes it send.
                 SendFileXmodem(LocalFile)
@@ -607,7 +642,6 @@ Partial Public Class Form1
                 WriteText("<000>" & CMD_GNT)
                 ReceiveFileXmodem(pathRicevoFile)
         End Select
-        tipoFunzionamento = ""
     End Sub
 
     'FINE XMODEM
@@ -618,17 +652,23 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' The CP2110s found, by serial number.
+    ''' The CP2110s found, by serial number. The user's pick stays selected while it is found, the
+    ''' first one otherwise.
     ''' </summary>
     Private Sub RefreshDeviceList()
         Dim numDevices As UInteger
         Dim serial As New System.Text.StringBuilder(256)
+        Dim pick As String = Variabili.m_comboDeviceList
         m_comboDeviceList.Items.Clear()
         HidUart_GetNumDevices(numDevices, VID, PID)
         For i As Integer = 0 To CInt(numDevices) - 1
             If HidUart_GetString(CUInt(i), VID, PID, serial, HID_UART_GET_SERIAL_STR) = HID_UART_SUCCESS Then m_comboDeviceList.Items.Add(serial.ToString())
         Next
-        If m_comboDeviceList.Items.Count > 0 Then m_comboDeviceList.SelectedIndex = 0
+        If m_comboDeviceList.Items.Count > 0 Then m_comboDeviceList.SelectedIndex = Math.Max(0, m_comboDeviceList.FindStringExact(pick))
+        Variabili.m_comboDeviceList = m_comboDeviceList.Text
+    End Sub
+
+    Private Sub m_comboDeviceList_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles m_comboDeviceList.SelectedIndexChanged
         Variabili.m_comboDeviceList = m_comboDeviceList.Text
     End Sub
 

@@ -21,14 +21,10 @@ Public Module HidUart
     ' UART settings: data bits 5 to 8 are 0 to 3, then parity, stop bits and flow control.
     Public Const HID_UART_EIGHT_DATA_BITS As Byte = &H3
     Public Const HID_UART_NO_PARITY As Byte = &H0
-    Public Const HID_UART_ODD_PARITY As Byte = &H1
     Public Const HID_UART_EVEN_PARITY As Byte = &H2
-    Public Const HID_UART_MARK_PARITY As Byte = &H3
-    Public Const HID_UART_SPACE_PARITY As Byte = &H4
     Public Const HID_UART_SHORT_STOP_BIT As Byte = &H0
     Public Const HID_UART_LONG_STOP_BIT As Byte = &H1
     Public Const HID_UART_NO_FLOW_CONTROL As Byte = &H0
-    Public Const HID_UART_RTS_CTS_FLOW_CONTROL As Byte = &H1
 
     ''' <summary>
     ''' The simulated CP2110. Connected is False while it is unplugged.
@@ -75,13 +71,20 @@ Public Module HidUart
         If deviceNum <> 0 OrElse Not Found(vid, pid) Then Return HID_UART_DEVICE_NOT_FOUND
         deviceString.Clear()
         Select Case options
-            Case HID_UART_GET_VID_STR : deviceString.Append(Device.Vid.ToString("X4"))
-            Case HID_UART_GET_PID_STR : deviceString.Append(Device.Pid.ToString("X4"))
-            Case HID_UART_GET_PATH_STR : deviceString.Append(Device.Path)
-            Case HID_UART_GET_SERIAL_STR : deviceString.Append(Device.Serial)
-            Case HID_UART_GET_MANUFACTURER_STR : deviceString.Append(Device.Manufacturer)
-            Case HID_UART_GET_PRODUCT_STR : deviceString.Append(Device.Product)
-            Case Else : Return HID_UART_INVALID_PARAMETER
+            Case HID_UART_GET_VID_STR
+                deviceString.Append(Device.Vid.ToString("X4"))
+            Case HID_UART_GET_PID_STR
+                deviceString.Append(Device.Pid.ToString("X4"))
+            Case HID_UART_GET_PATH_STR
+                deviceString.Append(Device.Path)
+            Case HID_UART_GET_SERIAL_STR
+                deviceString.Append(Device.Serial)
+            Case HID_UART_GET_MANUFACTURER_STR
+                deviceString.Append(Device.Manufacturer)
+            Case HID_UART_GET_PRODUCT_STR
+                deviceString.Append(Device.Product)
+            Case Else
+                Return HID_UART_INVALID_PARAMETER
         End Select
         Return HID_UART_SUCCESS
     End Function
@@ -111,15 +114,11 @@ Public Module HidUart
         If Not Opened(device) Then Return HID_UART_INVALID_HANDLE
         If baudRate < 300 OrElse baudRate > 1000000 OrElse dataBits > 3 OrElse parity > 4 OrElse stopBits > 1 OrElse flowControl > 1 Then Return HID_UART_INVALID_PARAMETER
         With HidUart.Device
-            .BaudRate = baudRate : .DataBits = dataBits : .Parity = parity : .StopBits = stopBits : .FlowControl = flowControl
-        End With
-        Return HID_UART_SUCCESS
-    End Function
-
-    Public Function HidUart_GetUartConfig(ByVal device As UInteger, ByRef baudRate As UInteger, ByRef dataBits As Byte, ByRef parity As Byte, ByRef stopBits As Byte, ByRef flowControl As Byte) As Integer
-        If Not Opened(device) Then Return HID_UART_INVALID_HANDLE
-        With HidUart.Device
-            baudRate = .BaudRate : dataBits = .DataBits : parity = .Parity : stopBits = .StopBits : flowControl = .FlowControl
+            .BaudRate = baudRate
+            .DataBits = dataBits
+            .Parity = parity
+            .StopBits = stopBits
+            .FlowControl = flowControl
         End With
         Return HID_UART_SUCCESS
     End Function
