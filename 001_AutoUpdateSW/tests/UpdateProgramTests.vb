@@ -51,6 +51,15 @@ Public Class UpdateProgramTests
         Directory.Delete(root, True)
     End Sub
 
+    ''' <summary>An empty assembly in the application folder whose version resource carries the file version.</summary>
+    Private Sub WriteVersioned(ByVal name As String, ByVal version As String)
+        Dim builder As AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName(Path.GetFileNameWithoutExtension(name)), AssemblyBuilderAccess.Save, app)
+        builder.SetCustomAttribute(New CustomAttributeBuilder(GetType(AssemblyFileVersionAttribute).GetConstructor({GetType(String)}), {version}))
+        builder.DefineDynamicModule(name, name)
+        builder.DefineVersionInfoResource()
+        builder.Save(name)
+    End Sub
+
     Private Function AppFile(ByVal name As String) As String
         Return File.ReadAllText(Path.Combine(app, name))
     End Function
@@ -72,6 +81,20 @@ Public Class UpdateProgramTests
         Assert.Equal("new d.txt", AppFile("d.txt"))
         Assert.False(File.Exists(Path.Combine(app, "del.txt")))
         Assert.Equal({"a.txt", "b.txt", "c.txt", "d.txt"}, Directory.GetFiles(app).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+    End Sub
+
+    <Fact>
+    Public Sub Update_AVersionReplacesOnlyAnOlderFile()
+        WriteVersioned("older.dll", "1.2.0.0")
+        WriteVersioned("newer.dll", "1.10.0.0")
+        WriteVersioned("same.dll", "1.2.0.0")
+        MakeRemote("older.dll;1.10.0.0" & vbCrLf & "newer.dll;1.2.0.0" & vbCrLf & "same.dll;1.2.0.0" & vbCrLf, "older.dll", "newer.dll", "same.dll")
+
+        Assert.True(RunUpdater())
+
+        Assert.Equal("new older.dll", AppFile("older.dll"))
+        Assert.Equal("1.10.0.0", FileVersionInfo.GetVersionInfo(Path.Combine(app, "newer.dll")).FileVersion)
+        Assert.Equal("1.2.0.0", FileVersionInfo.GetVersionInfo(Path.Combine(app, "same.dll")).FileVersion)
     End Sub
 
     <Fact>

@@ -25,22 +25,11 @@ Public Class HidTerminalTests
         SLABHIDtoUART.HidUart.Device.Connected = True
     End Sub
 
-    ''' <summary>Clicks a menu item whose handler opens a modal dialog; returns the dialog.</summary>
-    Private Function OpenDialog(Of T As Form)(ByVal item As ToolStripMenuItem) As T
-        form.BeginInvoke(New MethodInvoker(AddressOf item.PerformClick))
-        Dim dialog As T = Nothing
-        Assert.True(terminal.WaitFor(Function()
-                                         dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                         Return dialog IsNot Nothing AndAlso dialog.Visible
-                                     End Function))
-        Return dialog
-    End Function
-
     <Fact>
     Public Sub Connect_FillsTheDeviceInformationThatInfoHidShows()
         terminal.Do(Sub() form.m_check_connect.PerformClick())
         Assert.Equal("Connected", terminal.Do(Function() form.m_statusBar.Text))
-        Dim info As FormInfo = OpenDialog(Of FormInfo)(form.InfoToolStripMenuItem1)
+        Dim info As FormInfo = terminal.OpenDialog(Of FormInfo)(form.InfoToolStripMenuItem1)
         Assert.Equal({"10C4", "EA80", "0001", "10", "1", "Silicon Laboratories", "CP2110 HID USB-to-UART Bridge"},
                      terminal.Do(Function() {info.m_vid.Text, info.m_pid.Text, info.m_serial.Text, info.m_partNumber.Text, info.m_version.Text, info.m_manufacturer.Text, info.m_product.Text}))
         terminal.Do(Sub() info.Close())
@@ -60,11 +49,11 @@ Public Class HidTerminalTests
     <Fact>
     Public Sub UartConfiguration_ReachesTheDeviceAndTheStatusLabel()
         terminal.Do(Sub() form.m_check_connect.PerformClick())
-        Dim dialog As FormUartConfig = OpenDialog(Of FormUartConfig)(form.ConfigurationToolStripMenuItem1)
+        Dim dialog As FormUartConfig = terminal.OpenDialog(Of FormUartConfig)(form.ConfigurationToolStripMenuItem1)
         terminal.Do(Sub()
-                        dialog.ComboBaudRate.SelectedItem = "9600"
-                        dialog.ComboParity.SelectedItem = "Even"
-                        dialog.ButtonOK.PerformClick()
+                        dialog.m_comboBaudRate.SelectedItem = "9600"
+                        dialog.m_comboParity.SelectedItem = "Even"
+                        dialog.Button1.PerformClick()
                     End Sub)
         Assert.True(terminal.WaitFor(Function() form.ToolStripStatusLabel2.Text = "9600 8E1"))
         Assert.Equal(9600UI, SLABHIDtoUART.HidUart.Device.BaudRate)

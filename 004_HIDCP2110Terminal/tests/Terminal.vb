@@ -12,6 +12,11 @@ Public NotInheritable Class UiThread
     Private ReadOnly thread As Threading.Thread
 
     Public Sub New()
+        ' The terminal listens on a port that is free on this machine, not on the fixed 1470.
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        HID_CP2110_Terminal.Variabili.TcpPort = CType(free.LocalEndpoint, Net.IPEndPoint).Port.ToString()
+        free.Stop()
         Dim ready As New Threading.ManualResetEvent(False)
         Dim created As Form = Nothing
         thread = New Threading.Thread(Sub()
@@ -68,6 +73,17 @@ Friend NotInheritable Class Terminal
             Threading.Thread.Sleep(50)
         Loop
         Return True
+    End Function
+
+    ''' <summary>Clicks a menu item whose handler opens a modal dialog; returns the dialog.</summary>
+    Public Function OpenDialog(Of T As Form)(ByVal item As ToolStripMenuItem) As T
+        Form.BeginInvoke(New MethodInvoker(AddressOf item.PerformClick))
+        Dim dialog As T = Nothing
+        Assert.True(WaitFor(Function()
+                                dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                Return dialog IsNot Nothing AndAlso dialog.Visible
+                            End Function))
+        Return dialog
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

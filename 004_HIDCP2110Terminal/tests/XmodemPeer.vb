@@ -14,15 +14,20 @@ Friend Module XmodemPeer
         End Try
     End Function
 
-    ''' <summary>Receives a file: NAK every second until the first block, then ACK each good block.</summary>
+    ''' <summary>
+    ''' Receives a file: NAK every second until the first block, ten times at most, then ACK each good
+    ''' block.
+    ''' </summary>
     Public Function Receive(ByVal stream As NetworkStream) As Byte()
         Dim data As New List(Of Byte)
+        Dim naks As Integer = 1
         stream.ReadTimeout = 1000
         stream.WriteByte(NAK)
         Do
             Dim c As Integer = ReadByte(stream)
-            If c = -1 AndAlso data.Count = 0 Then
+            If c = -1 AndAlso data.Count = 0 AndAlso naks < 10 Then
                 stream.WriteByte(NAK)
+                naks += 1
             ElseIf c = EOT Then
                 stream.WriteByte(ACK)
                 Return data.ToArray()
@@ -49,13 +54,13 @@ Friend Module XmodemPeer
     End Function
 
     ''' <summary>
-    ''' Sends a file after the receiver's NAK; the first block goes first with a bad checksum, then
-    ''' with a bad block number complement, each of which must be NAKed.
+    ''' Sends a file after the receiver's NAK; the bad packets given go first, each of which must be
+    ''' NAKed.
     ''' </summary>
-    Public Sub SendWithBadPacketsFirst(ByVal stream As NetworkStream, ByVal data() As Byte)
+    Public Sub Send(ByVal stream As NetworkStream, ByVal data() As Byte, ParamArray badPackets()() As Byte)
         stream.ReadTimeout = 10000
         Assert.Equal(NAK, ReadByte(stream))
-        For Each bad() As Byte In {Packet(1, data, checksumOffset:=1), Packet(1, data, complement:=255)}
+        For Each bad() As Byte In badPackets
             stream.Write(bad, 0, bad.Length)
             Assert.Equal(NAK, ReadByte(stream))
         Next

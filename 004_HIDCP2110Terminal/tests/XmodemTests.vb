@@ -20,13 +20,14 @@ Public Class XmodemTests
         Directory.Delete(folder, True)
         HID_CP2110_Terminal.Variabili.tipoFunzionamento = ""
         HID_CP2110_Terminal.Variabili.pathRicevoFile = ""
+        HID_CP2110_Terminal.Variabili.LocalFile = ""
     End Sub
 
     Private Function Connect() As TcpClient
         HID_CP2110_Terminal.Variabili.LogFilePath = folder
         terminal = New Terminal(ui)
         terminal.Do(Sub() terminal.Form.m_check_connect.PerformClick())
-        Dim client As New TcpClient("127.0.0.1", 1470)
+        Dim client As New TcpClient("127.0.0.1", CInt(HID_CP2110_Terminal.Variabili.TcpPort))
         Threading.Thread.Sleep(300)
         Return client
     End Function
@@ -60,9 +61,19 @@ Public Class XmodemTests
         Using client As TcpClient = Connect()
             Dim file As String = Path.Combine(folder, "down.bin")
             terminal.Do(Sub() terminal.Form.ReceiveFileXmodem(file))
-            XmodemPeer.SendWithBadPacketsFirst(client.GetStream(), data)
+            XmodemPeer.Send(client.GetStream(), data, XmodemPeer.Packet(1, data, checksumOffset:=1), XmodemPeer.Packet(1, data, complement:=255))
             WaitForResult("Transfer completed")
             Assert.Equal(Padded(), IO.File.ReadAllBytes(file))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Upload_AFileThatCannotBeReadLeavesNoTransferRunning()
+        Using client As TcpClient = Connect()
+            Assert.IsType(Of FileNotFoundException)(terminal.Do(Function() Record.Exception(Sub() terminal.Form.SendFileXmodem(Path.Combine(folder, "gone.bin")))))
+            StartUpload()
+            Assert.Equal(Padded(), XmodemPeer.Receive(client.GetStream()))
+            WaitForResult("Transfer completed")
         End Using
     End Sub
 
@@ -81,11 +92,25 @@ Public Class XmodemTests
         HID_CP2110_Terminal.Variabili.tipoFunzionamento = "GNT"
         HID_CP2110_Terminal.Variabili.pathRicevoFile = file
         terminal = New Terminal(ui)
-        Using client As New TcpClient("127.0.0.1", 1470)
+        Using client As New TcpClient("127.0.0.1", CInt(HID_CP2110_Terminal.Variabili.TcpPort))
             Assert.Equal("<000>GNT", TcpTerminalTests.ReadAvailable(client.GetStream(), 8))
-            XmodemPeer.SendWithBadPacketsFirst(client.GetStream(), data)
+            XmodemPeer.Send(client.GetStream(), data)
             WaitForResult("Transfer completed")
             Assert.Equal(Padded(), IO.File.ReadAllBytes(file))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FiwStart_SendsTheCommandThenUploadsTheFile()
+        Dim file As String = Path.Combine(folder, "fiw.bin")
+        IO.File.WriteAllBytes(file, data)
+        HID_CP2110_Terminal.Variabili.tipoFunzionamento = "FIW"
+        HID_CP2110_Terminal.Variabili.LocalFile = file
+        terminal = New Terminal(ui)
+        Using client As New TcpClient("127.0.0.1", CInt(HID_CP2110_Terminal.Variabili.TcpPort))
+            Assert.Equal("<000>FIW", TcpTerminalTests.ReadAvailable(client.GetStream(), 8))
+            Assert.Equal(Padded(), XmodemPeer.Receive(client.GetStream()))
+            WaitForResult("Transfer completed")
         End Using
     End Sub
 End Class
