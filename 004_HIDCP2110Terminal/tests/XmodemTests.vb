@@ -71,9 +71,9 @@ Public Class XmodemTests
     Public Sub Upload_AFileThatCannotBeReadLeavesNoTransferRunning()
         Using client As TcpClient = Connect()
             Assert.IsType(Of FileNotFoundException)(terminal.Do(Function() Record.Exception(Sub() terminal.Form.SendFileXmodem(Path.Combine(folder, "gone.bin")))))
-            StartUpload()
-            Assert.Equal(Padded(), XmodemPeer.Receive(client.GetStream()))
-            WaitForResult("Transfer completed")
+            ' With no transfer running, received text goes to the screen again.
+            client.GetStream().Write(Text.Encoding.ASCII.GetBytes("hello"), 0, 5)
+            Assert.True(terminal.WaitFor(Function() terminal.Form.m_hexEditReceive.Text.Contains("hello")))
         End Using
     End Sub
 
