@@ -90,7 +90,7 @@ Public Module AutoUpdate
                 Delete_Current_File = False
                 Copy_New_File = False
 
-                FullFileNameTemp = System.Windows.Forms.Application.StartupPath & "\" & System.DateTime.Now.TimeOfDay.TotalMilliseconds
+                FullFileNameTemp = System.Windows.Forms.Application.StartupPath & "\" & System.Guid.NewGuid.ToString
                 FullFileName = GetPathInFolder(System.Windows.Forms.Application.StartupPath, RigheFileDaFare(0).Trim)
                 FileExist = IO.File.Exists(FullFileName)
 

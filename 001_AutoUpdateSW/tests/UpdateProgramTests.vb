@@ -24,12 +24,21 @@ Public Class UpdateProgramTests
         End Using
     End Function
 
-    ''' <summary>Runs the program on the remote folder; returns whether its message box was shown.</summary>
-    Private Function RunUpdater() As Boolean
+    ''' <summary>
+    ''' Runs the program on the remote folder; returns whether its message box was shown. With a stopped
+    ''' clock, faketime gives the program one time of day throughout, as if it all ran within one tick.
+    ''' </summary>
+    Private Function RunUpdater(Optional ByVal stoppedClock As Boolean = False) As Boolean
         Dim exe As String = Path.Combine(app, "AutoUpdateSW.exe")
         File.Copy(GetType(AutoUpdateSW.Form1).Assembly.Location, exe)
         Dim shown As Boolean = False
-        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & remote & """") With {.UseShellExecute = False, .WorkingDirectory = app})
+        Dim start As New ProcessStartInfo("mono", """" & exe & """ """ & remote & """") With {.UseShellExecute = False, .WorkingDirectory = app}
+        If stoppedClock Then
+            start.Arguments = "-f ""2026-12-15 10:00:00"" mono " & start.Arguments
+            start.FileName = "faketime"
+            start.EnvironmentVariables("FAKETIME_DONT_FAKE_MONOTONIC") = "1"
+        End If
+        Using p As Process = Process.Start(start)
             Dim watch As Stopwatch = Stopwatch.StartNew()
             ' Until the program ends: its message box is dismissed once it is on the screen.
             Do While Not p.HasExited AndAlso watch.ElapsedMilliseconds < 30000
@@ -81,6 +90,18 @@ Public Class UpdateProgramTests
         Assert.Equal("new d.txt", AppFile("d.txt"))
         Assert.False(File.Exists(Path.Combine(app, "del.txt")))
         Assert.Equal({"a.txt", "b.txt", "c.txt", "d.txt"}, Directory.GetFiles(app).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+    End Sub
+
+    <Fact>
+    Public Sub Update_FilesHandledWithinOneClockTickAllApply()
+        MakeRemote("a.txt" & vbCrLf & "del.txt;delete" & vbCrLf, "a.txt")
+        File.WriteAllText(Path.Combine(app, "a.txt"), "old a.txt")
+        File.WriteAllText(Path.Combine(app, "del.txt"), "old del.txt")
+
+        Assert.True(RunUpdater(stoppedClock:=True))
+
+        Assert.Equal("new a.txt", AppFile("a.txt"))
+        Assert.Single(Directory.GetFiles(app))
     End Sub
 
     <Fact>
