@@ -835,6 +835,7 @@ internal unsafe partial class Module1 {
         return *(int*)((byte*)self + 8);
     }
     internal static int aaou(CSerial* self) {
+        *(int*)((byte*)self + 8) = 0;
         if (*(int*)((byte*)self + 12) == 0) {
             *(int*)((byte*)self + 8) = 6;
             return 6;

@@ -862,10 +862,10 @@ internal partial class Module1
             // its unsigned form for the range checks.
             sbyte c = (sbyte)(*(int*)((nint)pMsg + 8));
             byte f = (byte)c;
-            // Character 45 with Shift held or 118 with Control held counts as a paste; the high
-            // bit of GetKeyState shows a key is down.
-            bool paste = (c == 45 && (ushort)(GetKeyState(16) & 32768) != 0)
-                || (c == 118 && (ushort)(GetKeyState(17) & 32768) != 0);
+            // Control+V arrives as character 22 and counts as a paste while Control is held; the
+            // high bit of GetKeyState shows a key is down. Shift+Insert sends no character, so the
+            // control pastes it itself.
+            bool paste = c == 22 && (ushort)(GetKeyState(17) & 32768) != 0;
             // A paste is sent as WM_PASTE (770) to the control itself and the typed character is
             // dropped, so pasted text skips the per-character checks below.
             if (paste)

@@ -140,8 +140,8 @@ internal unsafe partial class Module1
     }
 
     /// <summary>
-    /// Acts only when the field at +104 is 2. Every item after the start item is unchecked through
-    /// abam; items before it are never touched.
+    /// Acts only when the field at +104 is 2. Every item other than the start item is unchecked
+    /// through abam.
     /// </summary>
     internal static void EnsureSingleCheck(CReportCtrl* b, int nItem)
     {
@@ -162,12 +162,12 @@ internal unsafe partial class Module1
             if (f >= 0)
             {
                 int h = SendMessageA(*(int*)((byte*)b + 32), 4100, 0, 0);
-                c = f + 1;
+                c = 0;
                 if (c < h)
                 {
                     do
                     {
-                        if (Module1.abar((CListCtrl*)b, c) != 0)
+                        if (c != f && Module1.abar((CListCtrl*)b, c) != 0)
                         {
                             Module1.abam((CListCtrl*)b, c, 0);
                         }
@@ -1260,10 +1260,9 @@ internal unsafe partial class Module1
 
     internal static int SelfPrgPreTranslateMessage(CSelfPrgDlg* b, tagMSG* pMsg)
     {
-        // Only the low byte of wParam is compared, so 27 and 283 both match (283 & 0xFF = 27).
-        // Such a key is swallowed for every message except 258; a 258 message carrying it still
-        // goes through abba.
-        if (*(int*)((byte*)pMsg + 4) != 258 && (sbyte) (*(int*)((byte*)pMsg + 8)) == 27)
+        // Escape pressed (WM_KEYDOWN 256 with VK_ESCAPE 27) is swallowed, so it does not close the
+        // dialog; every other message goes through abba.
+        if (*(int*)((byte*)pMsg + 4) == 256 && *(int*)((byte*)pMsg + 8) == 27)
         {
             return 1;
         }

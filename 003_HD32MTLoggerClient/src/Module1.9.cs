@@ -560,10 +560,8 @@ internal partial class Module1
 
     internal static unsafe HBRUSH__* GroupBox_CtlColor(CSxGroupBox* groupBox, CDC* pDC, uint nCtlColor)
     {
-        // The whole parent is invalidated on each color request, and no brush is returned, so the
-        // default background is used.
-        CWnd* parent = aaxq(GetParent((HWND__*)*(int*)((nint)groupBox + 32)));
-        InvalidateRect((HWND__*)*(int*)((nint)parent + 32), null, 1);
+        // No brush is returned, so the default background is used. The parent is not invalidated
+        // here: the request comes while the group box paints, so that would start painting again.
         return null;
     }
 

@@ -263,7 +263,7 @@ internal partial class Module1
         SendMessageA(*(int*)((nint)pThis + 32), 4097u, 0u, (int)cr);
 
     internal static unsafe int CListCtrl_GetColumnWidth(CListCtrl* pThis, int nCol) => 
-        SendMessageA(*(int*)((nint)pThis + 32), 4124u, (uint)nCol, 0);
+        SendMessageA(*(int*)((nint)pThis + 32), 4125u, (uint)nCol, 0);
 
     internal static unsafe CRuntimeClass* CDlgETo_GetBaseClass() => 
         CDialog_GetThisClass();

@@ -359,12 +359,12 @@ namespace HD32MTLoggerClient {
         }
 
         /// <summary>
-        /// Converts a v value back to x as (value - v1) / slope + x1. When x1 equals x2 the slope
-        /// is 0, so x1 is returned to avoid dividing by zero. Example: x 0..10 mapped to v 100..200
-        /// gives a slope of 10, so v 150 becomes x 5.
+        /// Converts a v value back to x as (value - v1) / slope + x1. When x1 equals x2, or v1
+        /// equals v2, the slope is 0, so x1 is returned to avoid dividing by zero. Example: x 0..10
+        /// mapped to v 100..200 gives a slope of 10, so v 150 becomes x 5.
         /// </summary>
         internal unsafe static double zkn(CCoordinates* b, double value) {
-            if ((*(double*)b) == *(double*)((byte*)b + 8)) {
+            if (*(double*)((byte*)b + 32) == 0.0) {
                 return *(double*)b;
             }
             return (value - *(double*)((byte*)b + 16)) / *(double*)((byte*)b + 32) + *(double*)b;
