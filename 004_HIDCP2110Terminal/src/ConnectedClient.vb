@@ -3,8 +3,8 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' Reading starts in the constructor, so data can be raised before a caller has attached a
-''' dataReceived handler.
+''' Reading starts in the constructor, after the parent form's handler is attached to dataReceived,
+''' so no data is raised before it can be received. The client is closed when reading ends.
 ''' </summary>
 Public Class ConnectedClient
 
@@ -20,6 +20,7 @@ Public Class ConnectedClient
     Public Sub New(ByVal client As TcpClient, ByVal parentForm As Form1)
         mParentForm = parentForm
         mClient = client
+        AddHandler dataReceived, AddressOf parentForm.messageReceived
         readThread = New Thread(AddressOf Me.doRead)
         readThread.IsBackground = True
         readThread.Start()
@@ -63,6 +64,7 @@ Public Class ConnectedClient
             End While
         Catch ex As Exception
         End Try
+        mClient.Close()
     End Sub
     Public Sub SendMessage(ByVal msg As String)
         Try

@@ -267,7 +267,6 @@ Partial Public Class Form1
         Try
             While Not fg_exit
                 Dim client As New ConnectedClient(listener.AcceptTcpClient(), Me)
-                AddHandler client.dataReceived, AddressOf messageReceived
                 SyncLock clients
                     clients.Add(client)
                 End SyncLock
@@ -281,7 +280,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Raised on the client's read thread.
     ''' </summary>
-    Private Sub messageReceived(ByVal sender As ConnectedClient, ByVal message As String)
+    Friend Sub messageReceived(ByVal sender As ConnectedClient, ByVal message As String)
         If InizioTrasmettoFile Then
             For Each ch As Char In message
                 rxQueue.Add(CByte(AscW(ch)))

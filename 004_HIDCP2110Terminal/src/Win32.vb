@@ -62,7 +62,7 @@ Public Class Win32
         Public dbch_handle As IntPtr
         Public dbch_hdevnotify As IntPtr
         Public dbch_eventguid As Guid
-        Public dbch_nameoffset As Long
+        Public dbch_nameoffset As Integer
         Public dbch_data As Byte
         Public dbch_data1 As Byte
     End Structure
