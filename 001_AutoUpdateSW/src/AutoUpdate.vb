@@ -4,14 +4,9 @@ Public Module AutoUpdate
     Dim m_ErrorMessage As String = Dizionario.StringaTesto(1113)
 
     Public Function updateProgram(Optional ByVal RemotePath As String = "") As Boolean
-        Dim RemotePath2 As String
-        Dim My_Asm_Name As String
-        Dim RemoteFileName As String
-        Dim wc As Net.WebClient
+        Dim RemoteUpdatePath As String
         Dim UpdateText As String
         Dim RigaOrig As String
-        Dim RigaOrig2 As String
-        Dim RigaOrig3 As String
         Dim FullFileName As String
         Dim Delete_Current_File As Boolean
         Dim Copy_New_File As Boolean
@@ -29,17 +24,12 @@ Public Module AutoUpdate
         'Imposto variabile di ritono
         updateProgram = False
 
-        'Prendo nome file
-        My_Asm_Name = Reflection.Assembly.GetEntryAssembly.GetName.Name
-
         'Estensione file da cancellare
         FileToDelete = ".ToDelete"
 
         'remote file name & path
-        RemotePath2 = RemotePath & "\Update\"
+        RemoteUpdatePath = RemotePath & "\Update\"
 
-        'WebClient Class creation
-        wc = New Net.WebClient
         Try
             'verifica se ci sono file da cancellare
             Dim FileName_CancellaFile As String = Dir(Application.StartupPath & "\Update\*" & FileToDelete)
@@ -55,7 +45,7 @@ Public Module AutoUpdate
             Loop
 
             'Get Remote file Content
-            UpdateText = IO.File.ReadAllText(RemotePath2 & AutoUpdate.UpdateFileName)
+            UpdateText = IO.File.ReadAllText(RemoteUpdatePath & AutoUpdate.UpdateFileName)
 
             'Rimuovo a capo, utile per il prossimo controllo
             'Tolgo comment
@@ -80,7 +70,7 @@ Public Module AutoUpdate
             Next
 
             RigheFile = Split(UpdateText, vbCr)
-            Dim RigheFileDaFare() As String = Split(RigheFile(0), ";")
+            Dim RigheFileDaFare() As String
 
 
             For Each RigaOrig In RigheFile
@@ -117,7 +107,7 @@ Public Module AutoUpdate
 
                 'Start Replacement
                 If Copy_New_File Then
-                    System.IO.File.Copy(RemotePath2 & RigheFileDaFare(0), FullFileNameTemp)
+                    System.IO.File.Copy(RemoteUpdatePath & RigheFileDaFare(0), FullFileNameTemp)
                 End If
 
                 If Delete_Current_File Then
