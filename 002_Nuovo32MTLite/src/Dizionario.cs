@@ -86,7 +86,7 @@ namespace Nuovo32MTLite
                     Globals.StringaTesto[135] = "Avvio Programma";
                     Globals.StringaTesto[136] = "Fine Programma";
                     // From here to slot 182 the Italian case uses English text, so the two cases
-                    // match in these slots.
+                    // match in these slots, except slots 152, 158 and 159.
                     Globals.StringaTesto[137] = "Client Lock";
                     Globals.StringaTesto[138] = "Options";
                     Globals.StringaTesto[139] = "Minimize to system tray";
@@ -160,8 +160,8 @@ namespace Nuovo32MTLite
                     Globals.StringaTesto[122] = "Send";
                     Globals.StringaTesto[123] = "Remove selected";
                     Globals.StringaTesto[124] = "Clean";
-                    // Slots 126 to 128 are the same in both languages.
                     Globals.StringaTesto[125] = "Dump";
+                    // Slots 126 to 128 are the same in both languages.
                     Globals.StringaTesto[126] = "Mod:";
                     Globals.StringaTesto[127] = "Sn:";
                     Globals.StringaTesto[128] = "Fw:";
@@ -210,7 +210,7 @@ namespace Nuovo32MTLite
                     Globals.StringaTesto[171] = "Next download";
                     Globals.StringaTesto[172] = "Scheduler disabled";
                     Globals.StringaTesto[173] = "Help";
-                    // Keep this equal to slot 99 of the Italian case.
+                    // Keep this equal to slot 174 of the Italian case.
                     Globals.StringaTesto[174] = "Do you really want to exit HD32MTLite?";
                     Globals.StringaTesto[175] = "Serial timeout";
                     Globals.StringaTesto[176] = "Serial connection";
