@@ -61,7 +61,7 @@ Partial Class Form1
         Me.m_sendXmodem = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_receiveXmodem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TransferProtocolToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripComboBox()
+        Me.TransferProtocolToolStripComboBox = New System.Windows.Forms.ToolStripComboBox()
         Me.ConfigurationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConfigurationToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -592,16 +592,16 @@ Partial Class Form1
         '
         'TransferProtocolToolStripMenuItem
         '
-        Me.TransferProtocolToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2})
+        Me.TransferProtocolToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TransferProtocolToolStripComboBox})
         Me.TransferProtocolToolStripMenuItem.Name = "TransferProtocolToolStripMenuItem"
         Me.TransferProtocolToolStripMenuItem.Size = New System.Drawing.Size(165, 22)
         Me.TransferProtocolToolStripMenuItem.Text = "Transfer protocol"
         '
-        'ToolStripMenuItem2
+        'TransferProtocolToolStripComboBox
         '
-        Me.ToolStripMenuItem2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(152, 23)
+        Me.TransferProtocolToolStripComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.TransferProtocolToolStripComboBox.Name = "TransferProtocolToolStripComboBox"
+        Me.TransferProtocolToolStripComboBox.Size = New System.Drawing.Size(152, 23)
         '
         'ConfigurationToolStripMenuItem
         '

@@ -56,7 +56,7 @@ Partial Public Class Form1
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TransferProtocolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents TransferProtocolToolStripComboBox As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents m_product As System.Windows.Forms.TextBox
     Friend WithEvents m_manufacturer As System.Windows.Forms.TextBox
     Friend WithEvents m_version As System.Windows.Forms.TextBox
@@ -171,8 +171,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = NomeProgramma
         clients = New List(Of ConnectedClient)
-        ToolStripMenuItem2.Items.Add("Xmodem")
-        ToolStripMenuItem2.SelectedItem = transferProtocol
+        TransferProtocolToolStripComboBox.Items.Add("Xmodem")
+        TransferProtocolToolStripComboBox.SelectedItem = transferProtocol
         ShowStatusLabels()
         RefreshDeviceList()
         RegisterDeviceChange()
@@ -606,8 +606,8 @@ Partial Public Class Form1
         If e.Error IsNot Nothing Then Notify(e.Error.Message) Else Notify(CStr(e.Result))
     End Sub
 
-    Private Sub ToolStripMenuItem2_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ToolStripMenuItem2.SelectedIndexChanged
-        transferProtocol = CStr(ToolStripMenuItem2.SelectedItem)
+    Private Sub TransferProtocolToolStripComboBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles TransferProtocolToolStripComboBox.SelectedIndexChanged
+        transferProtocol = CStr(TransferProtocolToolStripComboBox.SelectedItem)
         ShowStatusLabels()
     End Sub
 
