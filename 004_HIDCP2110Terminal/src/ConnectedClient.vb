@@ -39,7 +39,6 @@ Public Class ConnectedClient
     Private Sub doRead()
         Dim size As Integer
         Dim buffer() As Byte = New Byte(8192) {}
-        Dim sb As New System.Text.StringBuilder
 
         Try
             While True
@@ -55,8 +54,6 @@ Public Class ConnectedClient
                     ' Raised on the read thread, so handlers must marshal to the UI thread before
                     ' touching controls.
                     RaiseEvent dataReceived(Me, msg)
-
-                    sb.Append(msg)
 
                 Else
                     Exit While

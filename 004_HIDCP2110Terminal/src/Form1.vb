@@ -1,8 +1,6 @@
 Imports System.ComponentModel
 Imports System.Threading
-Imports System.IO.IsolatedStorage
 Imports System.Net.Sockets
-Imports Microsoft.Win32
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
