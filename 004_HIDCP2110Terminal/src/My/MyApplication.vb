@@ -7,7 +7,7 @@ Namespace My
         ''' Startup runs before the main form is created, so the mode is set before FormDownload
         ''' loads.
         ''' </summary>
-        Private Sub Myapplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             ' Process command line args
             ParseCommandLineArgs()
         End Sub
@@ -19,12 +19,12 @@ Namespace My
             ' no arguments leave it empty.
             For Each Arg As String In My.Application.CommandLineArgs
                 Select Case Arg
-                    Case "FIW"
-                        Variabili.tipoFunzionamento = "FIW"
-                    Case "GNT"
-                        Variabili.tipoFunzionamento = "GNT"
-                    Case "DNT"
-                        Variabili.tipoFunzionamento = "DNT"
+                    Case CMD_FIW
+                        Variabili.tipoFunzionamento = CMD_FIW
+                    Case CMD_GNT
+                        Variabili.tipoFunzionamento = CMD_GNT
+                    Case CMD_DNT
+                        Variabili.tipoFunzionamento = CMD_DNT
                     Case Else
                         Variabili.tipoFunzionamento = ""
                 End Select
