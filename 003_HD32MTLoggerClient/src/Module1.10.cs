@@ -16,7 +16,7 @@ internal partial class Module1
         }
         try
         {
-            return (CObject*)zoh(memory);
+            return (CObject*)GraphicsPropertyPage_Construct(memory);
         }
         catch
         {
@@ -27,12 +27,12 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* GraphicsPropertyPage_GetBaseClass()
     {
-        return abcs();
+        return CPropertyPage_GetThisClass();
     }
 
     internal static unsafe void GraphPropsComboBox_Destruct(CGraphPropsComboBox* comboBox)
     {
-        zqs((CGraphComboBox*)comboBox);
+        GraphComboBox_Destruct((CGraphComboBox*)comboBox);
     }
 
     internal static unsafe void GraphicsPropertyPage_DoDataExchange(CGraphicsPropertyPage* page, CDataExchange* pDX)
@@ -40,17 +40,17 @@ internal partial class Module1
         // Control 1021 is subclassed to the combo member at offset 160, whose window handle is
         // read at offset 192 on selection changes.
         DDX_Control(pDX, 1021, (CWnd*)((nint)page + 160));
-        DDX_Text(pDX, 1002, (ATL.aj*)((nint)page + 252));
+        DDX_Text(pDX, 1002, (ATL.CString*)((nint)page + 252));
     }
 
     internal static unsafe AFX_MSGMAP* GraphicsPropertyPage_GetMessageMap(CGraphicsPropertyPage* page)
     {
-        return zop();
+        return CGraphicsPropertyPage_GetThisMessageMap();
     }
 
     internal static unsafe void ColorDialog_Destruct(CColorDialog* dialog)
     {
-        aatx((CDialog*)dialog);
+        CDialog_Destruct((CDialog*)dialog);
     }
 
     internal static unsafe void GraphicsPropertyPage_OnGraphSelChange(CGraphicsPropertyPage* page)
@@ -63,15 +63,15 @@ internal partial class Module1
 
     internal static unsafe void GraphTitlePrompt_DoDataExchange(CGraphTitlePrompt* prompt, CDataExchange* pDX)
     {
-        DDX_Text(pDX, 1006, (ATL.aj*)((nint)prompt + 116));
+        DDX_Text(pDX, 1006, (ATL.CString*)((nint)prompt + 116));
     }
 
     internal static unsafe AFX_MSGMAP* GraphTitlePrompt_GetMessageMap(CGraphTitlePrompt* prompt)
     {
-        return zpe();
+        return CGraphTitlePrompt_GetThisMessageMap();
     }
 
-    internal static unsafe int GraphPropsArray_GetSize(xo* array)
+    internal static unsafe int GraphPropsArray_GetSize(GraphPropsArray* array)
     {
         return *(int*)((nint)array + 8);
     }
@@ -80,7 +80,7 @@ internal partial class Module1
     /// Out-of-range indexes, including negatives and index == size, raise an invalid-argument
     /// exception instead of returning a pointer.
     /// </summary>
-    internal static unsafe CGraphProps** GraphPropsArray_ElementAt(xo* array, int nIndex)
+    internal static unsafe CGraphProps** GraphPropsArray_ElementAt(GraphPropsArray* array, int nIndex)
     {
         if (nIndex >= 0 && nIndex < *(int*)((nint)array + 8))
         {
@@ -94,14 +94,14 @@ internal partial class Module1
     /// Appends by setting the element at index == current size, so the new element's index is the
     /// old size.
     /// </summary>
-    internal static unsafe int GraphPropsArray_Add(xo* array, CGraphProps* newElement)
+    internal static unsafe int GraphPropsArray_Add(GraphPropsArray* array, CGraphProps* newElement)
     {
         int index = *(int*)((nint)array + 8);
-        zpn(array, index, newElement);
+        GraphPropsArray_SetAtGrow(array, index, newElement);
         return index;
     }
 
-    internal static unsafe void GraphPropsArray_Serialize(xo* array, CArchive* archive)
+    internal static unsafe void GraphPropsArray_Serialize(GraphPropsArray* array, CArchive* archive)
     {
         // Bit 0 of the archive mode word marks loading; when it is clear the archive is storing,
         // so the count is written, otherwise it is read and the array resized before the elements
@@ -109,14 +109,14 @@ internal partial class Module1
         bool isStoring = (*(int*)((nint)archive + 24) & 1) == 0;
         if (isStoring)
         {
-            aatr(archive, (uint)*(int*)((nint)array + 8));
+            CArchive_WriteCount(archive, (uint)*(int*)((nint)array + 8));
         }
         else
         {
-            uint count = aatq(archive);
+            uint count = CArchive_ReadCount(archive);
             // The array is resized to the stored count before reading, so the element buffer and
             // count read just below already match the archive contents.
-            zpm(array, (int)count, -1);
+            GraphPropsArray_SetSize(array, (int)count, -1);
         }
         // Buffer and count are read after the resize, because loading may have reallocated the
         // element storage.
@@ -144,9 +144,9 @@ internal partial class Module1
             uint chunkBytes = chunk * 4u;
             if (isStoring)
             {
-                aatt(ar, (void*)current, chunkBytes);
+                CArchive_Write(ar, (void*)current, chunkBytes);
             }
-            else if (aats(ar, (void*)current, chunkBytes) != chunkBytes)
+            else if (CArchive_Read(ar, (void*)current, chunkBytes) != chunkBytes)
             {
                 AfxThrowArchiveException(ArchiveEndOfFile, 0);
                 return;
@@ -167,9 +167,9 @@ internal partial class Module1
         uint owner = (uint)*(int*)((nint)window + 56);
         if (owner != 0u)
         {
-            return aaxq(owner);
+            return CWnd_FromHandle(owner);
         }
-        return aaxq(GetParent(*(int*)((nint)window + 32)));
+        return CWnd_FromHandle(GetParent(*(int*)((nint)window + 32)));
     }
 
     internal static unsafe int GraphProps_HasCachedTools(CGraphProps* props)
@@ -197,8 +197,8 @@ internal partial class Module1
     internal static unsafe void GraphProps_CopyFrom(CGraphProps* props, CGraphProps* grprop)
     {
         *(int*)((nint)props + 72) = *(int*)((nint)grprop + 72);
-        zpz(props, (uint)*(int*)((nint)grprop + 84));
-        aatd((ATL.aj*)((nint)props + 88), (ATL.aj*)((nint)grprop + 88));
+        GraphProps_SetColor(props, (uint)*(int*)((nint)grprop + 84));
+        CString_Assign((ATL.CString*)((nint)props + 88), (ATL.CString*)((nint)grprop + 88));
         *(int*)((nint)props + 92) = *(int*)((nint)grprop + 92);
         *(int*)((nint)props + 96) = *(int*)((nint)grprop + 96);
     }
@@ -208,13 +208,13 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void AxisProps_SetTitle(CAxisProps* axis, sbyte* title)
     {
-        aatd((ATL.aj*)axis, title);
+        CString_Assign((ATL.CString*)axis, title);
         zqh(axis);
     }
 
     internal static unsafe void AxisProps_SetUOM(CAxisProps* axis, sbyte* newUOM)
     {
-        aatd((ATL.aj*)((nint)axis + 4), newUOM);
+        CString_Assign((ATL.CString*)((nint)axis + 4), newUOM);
         zqh(axis);
     }
 
@@ -224,7 +224,7 @@ internal partial class Module1
         zqh(axis);
     }
 
-    internal static unsafe void PointVector_Tidy(std.rd* vector)
+    internal static unsafe void PointVector_Tidy(std.PointVector* vector)
     {
         uint storage = (uint)*(int*)((nint)vector + 4);
         if (storage != 0u)
@@ -236,7 +236,7 @@ internal partial class Module1
         *(int*)((nint)vector + 12) = 0;
     }
 
-    internal static unsafe void PointVector_Release(std.rd* vector)
+    internal static unsafe void PointVector_Release(std.PointVector* vector)
     {
         uint storage = (uint)*(int*)((nint)vector + 4);
         if (storage != 0u)
@@ -248,16 +248,16 @@ internal partial class Module1
         *(int*)((nint)vector + 12) = 0;
     }
 
-    internal static unsafe void PointVector_DestroyRange(std.rd* vector, SSinglePoint* _First, SSinglePoint* _Last)
+    internal static unsafe void PointVector_DestroyRange(std.PointVector* vector, SSinglePoint* _First, SSinglePoint* _Last)
     {
     }
 
-    internal static unsafe void PointAllocator_Deallocate(std.xs* allocator, SSinglePoint* _Ptr, uint count)
+    internal static unsafe void PointAllocator_Deallocate(std.PointAllocator* allocator, SSinglePoint* _Ptr, uint count)
     {
         delete((void*)_Ptr);
     }
 
-    internal static unsafe void DestroyPointRange(SSinglePoint* _First, SSinglePoint* _Last, std.xs* _Al)
+    internal static unsafe void DestroyPointRange(SSinglePoint* _First, SSinglePoint* _Last, std.PointAllocator* _Al)
     {
     }
 
@@ -266,11 +266,11 @@ internal partial class Module1
         return default(std._Nonscalar_ptr_iterator_tag);
     }
 
-    internal static unsafe void DestroyPointRange(SSinglePoint* _First, SSinglePoint* _Last, std.xs* _Al, std._Nonscalar_ptr_iterator_tag category)
+    internal static unsafe void DestroyPointRange(SSinglePoint* _First, SSinglePoint* _Last, std.PointAllocator* _Al, std._Nonscalar_ptr_iterator_tag category)
     {
     }
 
-    internal static unsafe void PointAllocator_Destroy(std.xs* allocator, SSinglePoint* _Ptr)
+    internal static unsafe void PointAllocator_Destroy(std.PointAllocator* allocator, SSinglePoint* _Ptr)
     {
     }
 
@@ -280,7 +280,7 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* GraphComboBox_GetMessageMap(CGraphComboBox* comboBox)
     {
-        return zqu();
+        return CGraphComboBox_GetThisMessageMap();
     }
 
     internal static unsafe int DC_DrawRectangle(CDC* dc, tagRECT* lpRect)
@@ -301,17 +301,17 @@ internal partial class Module1
 
     internal static unsafe void VRuler_Destruct(FVRuler* ruler)
     {
-        aabg((FRuler*)ruler);
+        Ruler_Destruct((FRuler*)ruler);
     }
 
     internal static unsafe void HRuler_Destruct(FHRuler* ruler)
     {
-        aabg((FRuler*)ruler);
+        Ruler_Destruct((FRuler*)ruler);
     }
 
     internal static unsafe AFX_MSGMAP* GraphContainer_GetMessageMap(CGraphContainer* container)
     {
-        return zri();
+        return CGraphContainer_GetThisMessageMap();
     }
 
     /// <summary>
@@ -351,7 +351,7 @@ internal partial class Module1
 
     internal static unsafe CDC* Wnd_GetWindowDC(CWnd* window)
     {
-        return aaxp(GetWindowDC(*(int*)((nint)window + 32)));
+        return DC_FromHandle(GetWindowDC(*(int*)((nint)window + 32)));
     }
 
     internal static unsafe int Wnd_ReleaseDC(CWnd* window, CDC* pDC)
@@ -361,7 +361,7 @@ internal partial class Module1
 
     internal static unsafe CDC* Wnd_GetDC(CWnd* window)
     {
-        return aaxp(GetDC(*(int*)((nint)window + 32)));
+        return DC_FromHandle(GetDC(*(int*)((nint)window + 32)));
     }
 
     internal static unsafe CObject* CreateGraphFrame()
@@ -373,7 +373,7 @@ internal partial class Module1
         }
         try
         {
-            return (CObject*)zrz(memory, 1);
+            return (CObject*)GraphFrame_Construct(memory, 1);
         }
         catch
         {
@@ -384,12 +384,12 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* GraphFrame_GetBaseClass()
     {
-        return abag();
+        return CFrameWnd_GetThisClass();
     }
 
     internal static unsafe AFX_MSGMAP* GraphFrame_GetMessageMap(CGraphFrame* frame)
     {
-        return zsd();
+        return CGraphFrame_GetThisMessageMap();
     }
 
     /// <summary>
@@ -398,7 +398,7 @@ internal partial class Module1
     internal static unsafe int GraphFrame_Create(CGraphFrame* frame, sbyte* lpszWindowName, tagRECT* rect, CWnd* pParentWnd, int bOwnTimer, uint dwStyle)
     {
         *(int*)((nint)frame + 1360) = bOwnTimer;
-        return abda((CFrameWnd*)frame, 0, lpszWindowName, dwStyle, rect, pParentWnd, 0, 0u, 0);
+        return CFrameWnd_Create((CFrameWnd*)frame, 0, lpszWindowName, dwStyle, rect, pParentWnd, 0, 0u, 0);
     }
 
     internal static unsafe int GraphFrame_OnEraseBkgnd(CGraphFrame* frame, CDC* pDC)
@@ -408,7 +408,7 @@ internal partial class Module1
 
     internal static unsafe void GraphFrame_BroadcastMessage(CGraphFrame* frame, uint message_id, void* param)
     {
-        zrm((CGraphContainer*)((nint)frame + 224), message_id, param);
+        GraphContainer_BroadcastMessage((CGraphContainer*)((nint)frame + 224), message_id, param);
         // Child windows receive the broadcast through the private message 50000, with the original
         // message id as wParam.
         SendMessageA(*(int*)((nint)frame + 928), 50000u, message_id, param);
@@ -416,7 +416,7 @@ internal partial class Module1
 
     internal static unsafe void GraphFrame_UpdateWindows(CGraphFrame* frame, uint what_to_update)
     {
-        zrn((CGraphContainer*)((nint)frame + 224), what_to_update);
+        GraphContainer_UpdateWindows((CGraphContainer*)((nint)frame + 224), what_to_update);
         // Notification 10 on message 50000 carries the update mask to the point-view window after
         // the container has updated.
         SendMessageA(*(int*)((nint)frame + 928), 50000u, 10u, (int)what_to_update);
@@ -457,11 +457,11 @@ internal partial class Module1
         CControlBar* pointView = (CControlBar*)((nint)frame + 896);
         if ((pview_operations & 1u) != 0u)
         {
-            abcw((CFrameWnd*)frame, pointView, 1, 0);
+            CFrameWnd_ShowControlBar((CFrameWnd*)frame, pointView, 1, 0);
         }
         if ((pview_operations & 2u) != 0u)
         {
-            abcw((CFrameWnd*)frame, pointView, 0, 0);
+            CFrameWnd_ShowControlBar((CFrameWnd*)frame, pointView, 0, 0);
         }
         if ((pview_operations & 4u) != 0u)
         {
@@ -475,7 +475,7 @@ internal partial class Module1
 
     internal static unsafe void GraphFrame_OnTimer(CGraphFrame* frame, uint nIDEvent)
     {
-        aauz((CWnd*)frame);
+        CWnd_Default((CWnd*)frame);
         // Only timer id 74565 triggers the idle command-UI update; other timer ids just get
         // default handling.
         if (nIDEvent == 74565u)
@@ -487,7 +487,7 @@ internal partial class Module1
 
     internal static unsafe void GraphFrame_DrawToDC(CGraphFrame* frame, CDC* dest_dc, CRect* rect_to_draw)
     {
-        zrr((CGraphContainer*)((nint)frame + 224), dest_dc, rect_to_draw);
+        GraphContainer_DrawToDC((CGraphContainer*)((nint)frame + 224), dest_dc, rect_to_draw);
     }
 
     internal static unsafe int Wnd_IsWindowVisible(CWnd* window)
@@ -549,7 +549,7 @@ internal partial class Module1
 
     internal static unsafe sbyte* AxisProps_GetUOM(CAxisProps* axis)
     {
-        return aaup((ATL.at*)((nint)axis + 4));
+        return CSimpleString_GetString((ATL.CSimpleString*)((nint)axis + 4));
     }
 
     /// <summary>
@@ -569,7 +569,7 @@ internal partial class Module1
         }
         try
         {
-            return lmw(memory, 0, 1, (uint)*(int*)((nint)props + 84));
+            return Pen_Construct(memory, 0, 1, (uint)*(int*)((nint)props + 84));
         }
         catch
         {
@@ -595,7 +595,7 @@ internal partial class Module1
         }
         try
         {
-            return xac(memory, (uint)*(int*)((nint)props + 84));
+            return Brush_Construct(memory, (uint)*(int*)((nint)props + 84));
         }
         catch
         {
@@ -609,7 +609,7 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void* OffScreen_DeletingDestructor(FOffScreen* offScreen, uint flags)
     {
-        HD32MTLoggerClient.Module1.zmw(offScreen);
+        HD32MTLoggerClient.Module1.OffScreen_Destruct(offScreen);
         if ((flags & 1u) != 0u)
         {
             delete((void*)offScreen);
@@ -619,7 +619,7 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* GraphPanel_GetMessageMap(CGraphPanel* panel)
     {
-        return zuj();
+        return CGraphPanel_GetThisMessageMap();
     }
 
     internal static unsafe int GraphPanel_OnEraseBkgnd(CGraphPanel* panel, CDC* pDC)
@@ -647,14 +647,14 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void GraphPanel_SetMinX(CGraphPanel* panel, double x, int bRedraw)
     {
-        double smaller = zvb(panel) < zvc(panel) ? zvb(panel) : zvc(panel);
-        if (smaller == zvb(panel))
+        double smaller = GraphPanel_GetX1(panel) < GraphPanel_GetX2(panel) ? GraphPanel_GetX1(panel) : GraphPanel_GetX2(panel);
+        if (smaller == GraphPanel_GetX1(panel))
         {
-            zva(panel, x, zvc(panel), zvd(panel), zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, x, GraphPanel_GetX2(panel), GraphPanel_GetY1(panel), GraphPanel_GetY2(panel), bRedraw);
         }
         else
         {
-            zva(panel, zvb(panel), x, zvd(panel), zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), x, GraphPanel_GetY1(panel), GraphPanel_GetY2(panel), bRedraw);
         }
     }
 
@@ -663,14 +663,14 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void GraphPanel_SetMaxX(CGraphPanel* panel, double x, int bRedraw)
     {
-        double larger = zvb(panel) > zvc(panel) ? zvb(panel) : zvc(panel);
-        if (larger == zvb(panel))
+        double larger = GraphPanel_GetX1(panel) > GraphPanel_GetX2(panel) ? GraphPanel_GetX1(panel) : GraphPanel_GetX2(panel);
+        if (larger == GraphPanel_GetX1(panel))
         {
-            zva(panel, x, zvc(panel), zvd(panel), zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, x, GraphPanel_GetX2(panel), GraphPanel_GetY1(panel), GraphPanel_GetY2(panel), bRedraw);
         }
         else
         {
-            zva(panel, zvb(panel), x, zvd(panel), zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), x, GraphPanel_GetY1(panel), GraphPanel_GetY2(panel), bRedraw);
         }
     }
 
@@ -679,36 +679,36 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void GraphPanel_SetMinY(CGraphPanel* panel, double y, int bRedraw)
     {
-        double smaller = zvd(panel) < zve(panel) ? zvd(panel) : zve(panel);
-        if (smaller == zvd(panel))
+        double smaller = GraphPanel_GetY1(panel) < GraphPanel_GetY2(panel) ? GraphPanel_GetY1(panel) : GraphPanel_GetY2(panel);
+        if (smaller == GraphPanel_GetY1(panel))
         {
-            zva(panel, zvb(panel), zvc(panel), y, zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), GraphPanel_GetX2(panel), y, GraphPanel_GetY2(panel), bRedraw);
         }
         else
         {
-            zva(panel, zvb(panel), zvc(panel), zvd(panel), y, bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), GraphPanel_GetX2(panel), GraphPanel_GetY1(panel), y, bRedraw);
         }
     }
 
     internal static unsafe void GraphPanel_SetMaxY(CGraphPanel* panel, double y, int bRedraw)
     {
-        double larger = zvd(panel) > zve(panel) ? zvd(panel) : zve(panel);
-        if (larger == zvd(panel))
+        double larger = GraphPanel_GetY1(panel) > GraphPanel_GetY2(panel) ? GraphPanel_GetY1(panel) : GraphPanel_GetY2(panel);
+        if (larger == GraphPanel_GetY1(panel))
         {
-            zva(panel, zvb(panel), zvc(panel), y, zve(panel), bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), GraphPanel_GetX2(panel), y, GraphPanel_GetY2(panel), bRedraw);
         }
         else
         {
-            zva(panel, zvb(panel), zvc(panel), zvd(panel), y, bRedraw);
+            GraphPanel_SetAxisRange(panel, GraphPanel_GetX1(panel), GraphPanel_GetX2(panel), GraphPanel_GetY1(panel), y, bRedraw);
         }
     }
 
     internal static unsafe void GraphPanel_GetAxisRange(CGraphPanel* panel, double* x1, double* x2, double* y1, double* y2)
     {
-        *x1 = zvb(panel);
-        *x2 = zvc(panel);
-        *y1 = zvd(panel);
-        *y2 = zve(panel);
+        *x1 = GraphPanel_GetX1(panel);
+        *x2 = GraphPanel_GetX2(panel);
+        *y1 = GraphPanel_GetY1(panel);
+        *y2 = GraphPanel_GetY2(panel);
     }
 
     internal static unsafe uint GraphPanel_GetGraphFlags(CGraphPanel* panel)
@@ -726,7 +726,7 @@ internal partial class Module1
             *(int*)((nint)panel + 132) = (int)new_flags;
             if (bRedraw != 0)
             {
-                zuq(panel, 0);
+                GraphPanel_Redraw(panel, 0);
             }
         }
         return oldFlags;
@@ -738,7 +738,7 @@ internal partial class Module1
         {
             return 1;
         }
-        return aauz((CWnd*)panel);
+        return CWnd_Default((CWnd*)panel);
     }
 
     internal static unsafe void GraphPanel_OnButtonUp(CGraphPanel* panel, uint nFlags, CPoint point)
@@ -747,14 +747,14 @@ internal partial class Module1
         {
             zvp(panel);
         }
-        aauz((CWnd*)panel);
+        CWnd_Default((CWnd*)panel);
     }
 
     internal static unsafe int GraphPanel_PreTranslateMessage(CGraphPanel* panel, tagMSG* pMsg)
     {
         // TTM_RELAYEVENT
         SendMessageA(*(int*)((nint)panel + 212), 1031u, 0u, pMsg);
-        return aawt((CWnd*)panel, pMsg);
+        return CWnd_PreTranslateMessage((CWnd*)panel, pMsg);
     }
 
     internal static unsafe void GraphPanel_ToggleGraphFlag(CGraphPanel* panel, uint graph_flag, int bUpdate)
@@ -782,7 +782,7 @@ internal partial class Module1
         }
         try
         {
-            return (CObject*)zwe(memory);
+            return (CObject*)GraphPropertyPage_Construct(memory);
         }
         catch
         {
@@ -793,7 +793,7 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* GraphPropertyPage_GetBaseClass()
     {
-        return abcs();
+        return CPropertyPage_GetThisClass();
     }
 
     internal static unsafe void GraphPropertyPage_DoDataExchange(CGraphPropertyPage* page, CDataExchange* pDX)
@@ -809,10 +809,10 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* GraphPropertyPage_GetMessageMap(CGraphPropertyPage* page)
     {
-        return zwj();
+        return CGraphPropertyPage_GetThisMessageMap();
     }
 
-    internal static unsafe uint PointVector_GetSize(std.rd* vector)
+    internal static unsafe uint PointVector_GetSize(std.PointVector* vector)
     {
         uint first = (uint)*(int*)((nint)vector + 4);
         if (first == 0u)
@@ -824,7 +824,7 @@ internal partial class Module1
         return (uint)(*(int*)((nint)vector + 8) - (int)first >> 4);
     }
 
-    internal static unsafe std.ru* PointVector_Begin(std.rd* vector, std.ru* result)
+    internal static unsafe std.PointIterator* PointVector_Begin(std.PointVector* vector, std.PointIterator* result)
     {
         SSinglePoint* first = (SSinglePoint*)*(int*)((nint)vector + 4);
         *(int*)result = 0;
@@ -839,7 +839,7 @@ internal partial class Module1
         return result;
     }
 
-    internal static unsafe std.ru* PointIterator_Construct(std.ru* iterator, SSinglePoint* _Ptr, std._Container_base* _Pvector)
+    internal static unsafe std.PointIterator* PointIterator_Construct(std.PointIterator* iterator, SSinglePoint* _Ptr, std._Container_base* _Pvector)
     {
         *(int*)iterator = 0;
         // A null container or a pointer outside [first, last] is reported as an invalid parameter;
@@ -853,7 +853,7 @@ internal partial class Module1
         return iterator;
     }
 
-    internal static unsafe std.sb* PointConstIterator_Construct(std.sb* iterator, SSinglePoint* _Ptr, std._Container_base* _Pvector)
+    internal static unsafe std.PointConstIterator* PointConstIterator_Construct(std.PointConstIterator* iterator, SSinglePoint* _Ptr, std._Container_base* _Pvector)
     {
         *(int*)iterator = 0;
         if (_Pvector == null || (uint)*(int*)((nint)_Pvector + 4) > (nuint)_Ptr || (nuint)_Ptr > (uint)*(int*)((nint)_Pvector + 8))
@@ -878,12 +878,12 @@ internal partial class Module1
 
     internal static unsafe int Menu_CreatePopupMenu(CMenu* menu)
     {
-        return abdg(menu, CreatePopupMenu());
+        return Menu_Attach(menu, CreatePopupMenu());
     }
 
     internal static unsafe void Wnd_OnMouseDefault(CWnd* window, uint nFlags, CPoint point)
     {
-        aauz(window);
+        CWnd_Default(window);
     }
 
     internal static unsafe int Rect_Union(CRect* rect, tagRECT* lpRect1, tagRECT* lpRect2)
@@ -930,7 +930,7 @@ internal partial class Module1
 
     internal static unsafe sbyte* AxisProps_GetTitle(CAxisProps* axis)
     {
-        return aaup((ATL.at*)axis);
+        return CSimpleString_GetString((ATL.CSimpleString*)axis);
     }
 
     internal static unsafe int AxisProps_GetPrecision(CAxisProps* axis)
@@ -950,17 +950,17 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* GraphWnd_GetMessageMap(CGraphWnd* window)
     {
-        return zys();
+        return CGraphWnd_GetThisMessageMap();
     }
 
     internal static unsafe void GraphWnd_OnSize(CGraphWnd* window, uint nType, int cx, int cy)
     {
-        aauz((CWnd*)window);
+        CWnd_Default((CWnd*)window);
         uint frame = (uint)*(int*)((nint)window + 88);
         if (frame != 0u)
         {
             // The child frame is stretched to fill the whole client area on every resize.
-            yba((CWnd*)frame, 0, 0, cx, cy, 1);
+            CWnd_MoveWindow((CWnd*)frame, 0, 0, cx, cy, 1);
         }
     }
 
@@ -975,7 +975,7 @@ internal partial class Module1
     internal static unsafe int GraphWnd_Create(CGraphWnd* window, sbyte* lpszWindowName, tagRECT* rect, CWnd* pParentWnd, uint nID, uint dwStyle, int bAutoUpdateTimer)
     {
         *(int*)((nint)window + 184) = bAutoUpdateTimer;
-        return abdo((CWnd*)window, 0, lpszWindowName, dwStyle, rect, pParentWnd, nID, 0);
+        return CWnd_Create((CWnd*)window, 0, lpszWindowName, dwStyle, rect, pParentWnd, nID, 0);
     }
 
     internal static unsafe uint GraphWnd_GetGraphFlags(CGraphWnd* window)
@@ -1068,7 +1068,7 @@ internal partial class Module1
         }
         try
         {
-            return (CObject*)aabe(memory);
+            return (CObject*)Ruler_Construct(memory);
         }
         catch
         {
@@ -1079,7 +1079,7 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* Ruler_GetBaseClass()
     {
-        return abds();
+        return CWnd_GetThisClass();
     }
 
     internal static unsafe void Ruler_SetRange(FRuler* ruler, double minv, double maxv, int bRedraw)
@@ -1095,31 +1095,31 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* Ruler_GetMessageMap(FRuler* ruler)
     {
-        return aabj();
+        return FRuler_GetThisMessageMap();
     }
 
     internal static unsafe int Ruler_PreTranslateMessage(FRuler* ruler, tagMSG* pMsg)
     {
         // TTM_RELAYEVENT
         SendMessageA(*(int*)((nint)ruler + 200), 1031u, 0u, pMsg);
-        return aawt((CWnd*)ruler, pMsg);
+        return CWnd_PreTranslateMessage((CWnd*)ruler, pMsg);
     }
 
     internal static unsafe void Ruler_SetLabels(FRuler* ruler, sbyte* newUOM, sbyte* newTitle)
     {
-        aatd((ATL.aj*)((nint)ruler + 160), newUOM);
+        CString_Assign((ATL.CString*)((nint)ruler + 160), newUOM);
         FRuler* title = (FRuler*)((nint)ruler + 164);
-        aatd((ATL.aj*)title, newTitle);
+        CString_Assign((ATL.CString*)title, newTitle);
         // The tooltip text is taken from the stored title string after assignment, not from the
         // caller's pointer.
-        aaxm((CToolTipCtrl*)((nint)ruler + 168), aaup((ATL.at*)title), (CWnd*)ruler, 0u);
+        CToolTipCtrl_UpdateTipText((CToolTipCtrl*)((nint)ruler + 168), CSimpleString_GetString((ATL.CSimpleString*)title), (CWnd*)ruler, 0u);
     }
 
     internal static unsafe void Ruler_OnMouseMove(FRuler* ruler, uint nFlags, CPoint point)
     {
         // TTM_ACTIVATE
         SendMessageA(*(int*)((nint)ruler + 200), 1025u, 1u, 0);
-        aauz((CWnd*)ruler);
+        CWnd_Default((CWnd*)ruler);
     }
 
     /// <summary>
@@ -1144,7 +1144,7 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* HRuler_GetBaseClass()
     {
-        return aabc();
+        return FRuler_GetThisClass();
     }
 
     internal static unsafe int HRuler_GetMinSize(FHRuler* ruler, CDC* dest_dc)
@@ -1156,12 +1156,12 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* HRuler_GetMessageMap(FHRuler* ruler)
     {
-        return aabz();
+        return FHRuler_GetThisMessageMap();
     }
 
     internal static unsafe CRuntimeClass* VRuler_GetBaseClass()
     {
-        return aabc();
+        return FRuler_GetThisClass();
     }
 
     internal static unsafe int VRuler_GetMinSize(FVRuler* ruler, CDC* dest_dc)
@@ -1172,12 +1172,12 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* VRuler_GetMessageMap(FVRuler* ruler)
     {
-        return aacj();
+        return FVRuler_GetThisMessageMap();
     }
 
     internal static unsafe AFX_MSGMAP* Led_GetMessageMap(CLed* led)
     {
-        return aaco();
+        return CLed_GetThisMessageMap();
     }
 
     internal static unsafe void Led_SetLed(CLed* led, int nLedColor, int nMode, int nShape)
@@ -1186,8 +1186,8 @@ internal partial class Module1
         *(int*)((nint)led + 88) = nMode;
         *(int*)((nint)led + 92) = nShape;
         // The DC is borrowed only for this drawing call and released right after.
-        CDC* dc = aaxp(GetDC(*(int*)((nint)led + 32)));
-        aacq(led, dc, *(int*)((nint)led + 84), *(int*)((nint)led + 88), *(int*)((nint)led + 92));
+        CDC* dc = DC_FromHandle(GetDC(*(int*)((nint)led + 32)));
+        Led_DrawLed(led, dc, *(int*)((nint)led + 84), *(int*)((nint)led + 88), *(int*)((nint)led + 92));
         ReleaseDC(*(int*)((nint)led + 32), *(int*)((nint)dc + 4));
     }
 

@@ -22,7 +22,7 @@ internal partial class Module1
         // In OLE automation, flag 2 is a property get and 0x0C is VT_VARIANT. The result must
         // point at storage the caller owns, because the value is written there and not allocated
         // here.
-        aayn((COleDispatchDriver*)target, 846, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 846, 2, 0x0C, result, null);
         // The same pointer the caller passed is returned, so the caller keeps ownership of the
         // variant and must clear it.
         return result;
@@ -30,7 +30,7 @@ internal partial class Module1
 
     internal unsafe static tagVARIANT* GetLabels1121(Labels* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1121, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1121, 2, 0x0C, result, null);
         return result;
     }
 
@@ -42,17 +42,17 @@ internal partial class Module1
     {
         // No argument list is passed, so this works only for members that take no required
         // parameters.
-        aayn((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeScenario117(Scenario* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeScenario496(Scenario* target)
     {
-        aayn((COleDispatchDriver*)target, 496, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 496, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -62,17 +62,17 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeGroupObject602(GroupObject* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeGroupObject551(GroupObject* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeGroupObject565(GroupObject* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -81,7 +81,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeGroupObject117(GroupObject* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -89,48 +89,48 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetGroupObject617(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeGroupObject605(GroupObject* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetGroupObject611(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObject612(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObject613(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObject136(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObject134(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObject137(GroupObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
@@ -141,198 +141,198 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeGroupObjects602(GroupObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeGroupObjects551(GroupObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeGroupObjects565(GroupObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeGroupObjects117(GroupObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects617(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeGroupObjects605(GroupObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects611(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects612(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects613(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects136(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects134(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetGroupObjects137(GroupObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeLine602(Line* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLine551(Line* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLine565(Line* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLine117(Line* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetLine617(Line* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeLine605(Line* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetLine611(Line* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetLine612(Line* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetLine613(Line* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeLines602(Lines* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLines551(Lines* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLines565(Lines* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeLines117(Lines* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetLines617(Lines* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeLines605(Lines* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetLines611(Lines* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 611, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetLines612(Lines* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 612, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetLines613(Lines* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 613, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeRectangle602(Rectangle* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangle551(Rectangle* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangle565(Rectangle* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangle117(Rectangle* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetRectangle617(Rectangle* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeRectangle605(Rectangle* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -341,7 +341,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetRectangle1525(Rectangle* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
@@ -351,294 +351,294 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetRectangle136(Rectangle* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetRectangle134(Rectangle* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetRectangle137(Rectangle* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeRectangles602(Rectangles* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangles551(Rectangles* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangles565(Rectangles* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeRectangles117(Rectangles* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetRectangles617(Rectangles* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeRectangles605(Rectangles* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetRectangles1525(Rectangles* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetRectangles136(Rectangles* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetRectangles134(Rectangles* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetRectangles137(Rectangles* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeOval602(Oval* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOval551(Oval* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOval565(Oval* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOval117(Oval* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetOval617(Oval* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeOval605(Oval* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetOval1525(Oval* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOval136(Oval* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOval134(Oval* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOval137(Oval* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeOvals602(Ovals* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOvals551(Ovals* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOvals565(Ovals* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOvals117(Ovals* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetOvals617(Ovals* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeOvals605(Ovals* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetOvals1525(Ovals* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOvals136(Ovals* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOvals134(Ovals* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetOvals137(Ovals* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeArc602(Arc* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArc551(Arc* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArc565(Arc* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArc117(Arc* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetArc617(Arc* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeArc605(Arc* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetArc1525(Arc* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArc136(Arc* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArc134(Arc* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArc137(Arc* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeArcs602(Arcs* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArcs551(Arcs* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArcs565(Arcs* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeArcs117(Arcs* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetArcs617(Arcs* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeArcs605(Arcs* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetArcs1525(Arcs* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArcs136(Arcs* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArcs134(Arcs* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetArcs137(Arcs* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
@@ -648,12 +648,12 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObjectEvents1541(OLEObjectEvents* target)
     {
-        aayn((COleDispatchDriver*)target, 1541, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1541, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOleObjectEvents1542(OLEObjectEvents* target)
     {
-        aayn((COleDispatchDriver*)target, 1542, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1542, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -662,7 +662,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject8001025A(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417510, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417510, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -670,7 +670,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject80010227(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417561, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417561, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -678,7 +678,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject80010235(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417547, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417547, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -686,7 +686,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject80010075(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417995, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417995, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -695,7 +695,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetOleObject80010269(_OLEObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, -2147417495, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417495, 2, 0x0C, result, null);
         return result;
     }
 
@@ -704,7 +704,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject8001025D(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417507, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417507, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -712,7 +712,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject80010130(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417808, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417808, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -720,7 +720,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetOleObject8001041E(_OLEObject* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, -2147417058, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417058, 2, 0x0C, result, null);
         return result;
     }
 
@@ -729,7 +729,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObject800102A8(_OLEObject* target)
     {
-        aayn((COleDispatchDriver*)target, -2147417432, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, -2147417432, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -738,142 +738,142 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeOleObjects602(OLEObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOleObjects551(OLEObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOleObjects565(OLEObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeOleObjects117(OLEObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetOleObjects617(OLEObjects* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeOleObjects605(OLEObjects* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBox602(TextBox* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBox551(TextBox* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBox565(TextBox* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBox117(TextBox* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetTextBox617(TextBox* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeTextBox605(TextBox* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetTextBox1525(TextBox* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBox136(TextBox* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBox134(TextBox* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBox137(TextBox* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeTextBoxes602(TextBoxes* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBoxes551(TextBoxes* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBoxes565(TextBoxes* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeTextBoxes117(TextBoxes* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetTextBoxes617(TextBoxes* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeTextBoxes605(TextBoxes* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetTextBoxes1525(TextBoxes* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBoxes136(TextBoxes* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBoxes134(TextBoxes* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetTextBoxes137(TextBoxes* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
@@ -882,173 +882,173 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokePicture602(Picture* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePicture551(Picture* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePicture565(Picture* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePicture117(Picture* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetPicture617(Picture* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokePicture605(Picture* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePictures602(Pictures* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePictures551(Pictures* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePictures565(Pictures* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokePictures117(Pictures* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetPictures617(Pictures* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokePictures605(Pictures* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawing602(Drawing* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawing551(Drawing* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawing565(Drawing* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawing117(Drawing* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetDrawing617(Drawing* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeDrawing605(Drawing* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetDrawing1525(Drawing* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawing136(Drawing* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawing134(Drawing* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawing137(Drawing* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeDrawings602(Drawings* target)
     {
-        aayn((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 602, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawings551(Drawings* target)
     {
-        aayn((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 551, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawings565(Drawings* target)
     {
-        aayn((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 565, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDrawings117(Drawings* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetDrawings617(Drawings* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 617, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeDrawings605(Drawings* target)
     {
-        aayn((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 605, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetDrawings1525(Drawings* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1525, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawings136(Drawings* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 136, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawings134(Drawings* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 134, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static tagVARIANT* GetDrawings137(Drawings* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 137, 2, 0x0C, result, null);
         return result;
     }
 
@@ -1058,18 +1058,18 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetRoutingSlip954(RoutingSlip* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 954, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 954, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeRoutingSlip555(RoutingSlip* target)
     {
-        aayn((COleDispatchDriver*)target, 555, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 555, 1, 0x00, null, null);
     }
 
     internal unsafe static tagVARIANT* GetRoutingSlip953(RoutingSlip* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 953, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 953, 2, 0x0C, result, null);
         return result;
     }
 
@@ -1078,17 +1078,17 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeModule304(Module* target)
     {
-        aayn((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeModule117(Module* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeModules117(Modules* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -1097,18 +1097,18 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetModules558(Modules* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 558, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 558, 2, 0x0C, result, null);
         return result;
     }
 
     internal unsafe static void InvokeDialogSheet304(DialogSheet* target)
     {
-        aayn((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 304, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDialogSheet117(DialogSheet* target)
     {
-        aayn((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 117, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -1117,17 +1117,17 @@ internal partial class Module1
     /// </summary>
     internal unsafe static void InvokeDialogSheet1426(DialogSheet* target)
     {
-        aayn((COleDispatchDriver*)target, 1426, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1426, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDialogSheet1436(DialogSheet* target)
     {
-        aayn((COleDispatchDriver*)target, 1436, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1436, 1, 0x00, null, null);
     }
 
     internal unsafe static void InvokeDialogSheet1437(DialogSheet* target)
     {
-        aayn((COleDispatchDriver*)target, 1437, 1, 0x00, null, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 1437, 1, 0x00, null, null);
     }
 
     /// <summary>
@@ -1135,7 +1135,7 @@ internal partial class Module1
     /// </summary>
     internal unsafe static tagVARIANT* GetDialogSheet857(DialogSheet* target, tagVARIANT* result)
     {
-        aayn((COleDispatchDriver*)target, 857, 2, 0x0C, result, null);
+        COleDispatchDriver_InvokeHelper((COleDispatchDriver*)target, 857, 2, 0x0C, result, null);
         return result;
     }
 }

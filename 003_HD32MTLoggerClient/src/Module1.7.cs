@@ -5,7 +5,7 @@ internal partial class Module1
 	/// then replaces the selection with it, allowing undo (EM_REPLACESEL). Without clipboard access
 	/// it only beeps.
 	/// </summary>
-	internal static unsafe int wzm(CFocusEditCtrl* edit, uint wParam, int lParam)
+	internal static unsafe int CFocusEditCtrl_OnPaste(CFocusEditCtrl* edit, uint wParam, int lParam)
 	{
 		if (OpenClipboard(*(int*)((nint)edit + 32)) != 0)
 		{
@@ -20,7 +20,7 @@ internal partial class Module1
 				{
 					// The buffer is sized by GlobalSize, which is at least the text length plus
 					// its terminator, so the copy loop cannot run past it.
-					buffer = (sbyte*)aaud(GlobalSize(clipboardHandle));
+					buffer = (sbyte*)NewArray(GlobalSize(clipboardHandle));
 					if (buffer != null)
 					{
 						source = clipboardText;
@@ -40,7 +40,7 @@ internal partial class Module1
 						SendMessageA(*(int*)((nint)edit + 32), 194u, 1u, buffer);
 						// The copy is freed before the unlock. The clipboard is closed on every
 						// path where it was opened.
-						aatf((void*)buffer);
+						DeleteArray((void*)buffer);
 					}
 					GlobalUnlock((void*)clipboardText);
 				}
@@ -56,63 +56,63 @@ internal partial class Module1
 
 	internal static unsafe int wzn(CFocusEditCtrl* edit, uint wParam, int lParam)
 	{
-		return aauz((CWnd*)edit);
+		return CWnd_Default((CWnd*)edit);
 	}
 
 	internal static unsafe int wzo(CFocusEditCtrl* edit, uint wParam, int lParam)
 	{
-		return aauz((CWnd*)edit);
+		return CWnd_Default((CWnd*)edit);
 	}
 
 	internal static unsafe int wzp(CFocusEditCtrl* edit, uint wParam, int lParam)
 	{
-		return aauz((CWnd*)edit);
+		return CWnd_Default((CWnd*)edit);
 	}
 
 	internal static unsafe int wzq(CFocusEditCtrl* edit, uint wParam, int lParam)
 	{
-		return aauz((CWnd*)edit);
+		return CWnd_Default((CWnd*)edit);
 	}
 
 	internal static unsafe void wzs(CFocusEditCtrl* edit, uint nChar, uint nRepCnt, uint nFlags)
 	{
-		aauz((CWnd*)edit);
+		CWnd_Default((CWnd*)edit);
 	}
 
 	internal static unsafe void wzt(CWnd* wnd, uint nChar, uint nRepCnt, uint nFlags)
 	{
-		aauz(wnd);
+		CWnd_Default(wnd);
 	}
 
-	internal static unsafe void wzu(CEdit* edit, sbyte* lpszNewText, int bCanUndo)
+	internal static unsafe void CEdit_ReplaceSel(CEdit* edit, sbyte* lpszNewText, int bCanUndo)
 	{
 		SendMessageA(*(int*)((nint)edit + 32), 194u, (uint)bCanUndo, lpszNewText);
 	}
 
-	internal static unsafe int wzv(CWnd* wnd)
+	internal static unsafe int CWnd_OpenClipboard(CWnd* wnd)
 	{
 		return OpenClipboard(*(int*)((nint)wnd + 32));
 	}
 
 	internal static unsafe sbyte* strpbrk(sbyte* _Str, sbyte* _Control)
 	{
-		return abfw(_Str, _Control);
+		return CrtStrpbrk(_Str, _Control);
 	}
 
-	internal static unsafe void wzw(CEdit* edit)
+	internal static unsafe void CEdit_Paste(CEdit* edit)
 	{
 		SendMessageA(*(int*)((nint)edit + 32), 770u, 0u, 0);
 	}
 
-	internal static unsafe int wzx(CWnd* wnd, CDC* pDC)
+	internal static unsafe int CWnd_OnEraseBkgnd(CWnd* wnd, CDC* pDC)
 	{
-		return aauz(wnd);
+		return CWnd_Default(wnd);
 	}
 
 	/// <summary>
 	/// A null brush gives a null handle rather than being dereferenced.
 	/// </summary>
-	internal static unsafe HBRUSH__* wzy(CBrush* brush)
+	internal static unsafe HBRUSH__* Brush_GetSafeHandle(CBrush* brush)
 	{
 		int handle;
 		if (brush == null)
@@ -126,27 +126,27 @@ internal partial class Module1
 		return (HBRUSH__*)handle;
 	}
 
-	internal static unsafe CWnd* wzz()
+	internal static unsafe CWnd* CWnd_GetFocus()
 	{
-		return aaxq(GetFocus());
+		return CWnd_FromHandle(GetFocus());
 	}
 
-	internal static unsafe void xaa(CWnd* wnd, int bAccept)
+	internal static unsafe void CWnd_DragAcceptFiles(CWnd* wnd, int bAccept)
 	{
 		DragAcceptFiles(*(int*)((nint)wnd + 32), bAccept);
 	}
 
-	internal static unsafe int xab(CBrush* brush, uint crColor)
+	internal static unsafe int Brush_CreateSolidBrush(CBrush* brush, uint crColor)
 	{
-		return aavg((CGdiObject*)brush, (void*)CreateSolidBrush(crColor));
+		return CGdiObject_Attach((CGdiObject*)brush, (void*)CreateSolidBrush(crColor));
 	}
 
-	internal static unsafe void xbd(CGraphSettingDataFile* dialog)
+	internal static unsafe void CGraphSettingDataFile_Destruct(CGraphSettingDataFile* dialog)
 	{
-		aatx((CDialog*)dialog);
+		CDialog_Destruct((CDialog*)dialog);
 	}
 
-	internal static unsafe void xbe(CGraphSettingDataFile* dialog, CDataExchange* pDX)
+	internal static unsafe void CGraphSettingDataFile_DoDataExchange(CGraphSettingDataFile* dialog, CDataExchange* pDX)
 	{
 		DDX_Check(pDX, 1138, (int*)((nint)dialog + 116));
 		DDX_Check(pDX, 1141, (int*)((nint)dialog + 120));
@@ -166,18 +166,18 @@ internal partial class Module1
 		DDX_Check(pDX, 1172, (int*)((nint)dialog + 176));
 	}
 
-	internal static unsafe AFX_MSGMAP* xbf(CGraphSettingDataFile* dialog)
+	internal static unsafe AFX_MSGMAP* CGraphSettingDataFile_GetMessageMap(CGraphSettingDataFile* dialog)
 	{
-		return xbg();
+		return CGraphSettingDataFile_GetThisMessageMap();
 	}
 
 	/// <summary>
 	/// Loads the dialog icon once, keeps it at 180, and sets it as both the large (1) and small (0)
 	/// icon.
 	/// </summary>
-	internal static unsafe int xbh(CGraphSettingDataFile* dialog)
+	internal static unsafe int CGraphSettingDataFile_OnInitDialog(CGraphSettingDataFile* dialog)
 	{
-		aawj((CDialog*)dialog);
+		CDialog_OnInitDialog((CDialog*)dialog);
 		AfxGetModuleState();
 		HICON__* icon = LoadIconA(AfxFindResourceHandle(166, 14), 166);
 		*(int*)((nint)dialog + 180) = (int)icon;
@@ -186,9 +186,9 @@ internal partial class Module1
 		return 1;
 	}
 
-	internal static unsafe AFX_MSGMAP* xbl(CHeaderCtrlEx* header)
+	internal static unsafe AFX_MSGMAP* CHeaderCtrlEx_GetMessageMap(CHeaderCtrlEx* header)
 	{
-		return xbm();
+		return CHeaderCtrlEx_GetThisMessageMap();
 	}
 
 	internal static unsafe int DrawText(HDC__* hdc, sbyte* lpchText, int cchText, tagRECT* lprc, uint format)
@@ -196,12 +196,12 @@ internal partial class Module1
 		return DrawTextA(hdc, lpchText, cchText, lprc, format);
 	}
 
-	internal static unsafe AFX_MSGMAP* xcr(CHeaderCtrlMy* header)
+	internal static unsafe AFX_MSGMAP* CHeaderCtrlMy_GetMessageMap(CHeaderCtrlMy* header)
 	{
-		return xcs();
+		return CHeaderCtrlMy_GetThisMessageMap();
 	}
 
-	internal static unsafe void xdy(CLoopPeriod* dialog, CDataExchange* pDX)
+	internal static unsafe void CLoopPeriod_DoDataExchange(CLoopPeriod* dialog, CDataExchange* pDX)
 	{
 		DDX_Control(pDX, 1227, (CWnd*)((nint)dialog + 136));
 		DDX_Control(pDX, 1226, (CWnd*)((nint)dialog + 220));
@@ -209,9 +209,9 @@ internal partial class Module1
 		DDX_Control(pDX, 1196, (CWnd*)((nint)dialog + 388));
 	}
 
-	internal static unsafe AFX_MSGMAP* xdz(CLoopPeriod* dialog)
+	internal static unsafe AFX_MSGMAP* CLoopPeriod_GetMessageMap(CLoopPeriod* dialog)
 	{
-		return xea();
+		return CLoopPeriod_GetThisMessageMap();
 	}
 
 	/// <summary>
@@ -220,51 +220,51 @@ internal partial class Module1
 	internal static unsafe void xed(CLoopPeriod* dialog)
 	{
 		*(sbyte*)((nint)dialog + 116) = 0;
-		aauz((CWnd*)dialog);
+		CWnd_Default((CWnd*)dialog);
 	}
 
-	internal static unsafe int xef(CComboBox* comboBox, sbyte* lpszString)
+	internal static unsafe int ComboBox_AddString(CComboBox* comboBox, sbyte* lpszString)
 	{
 		return SendMessageA(*(int*)((nint)comboBox + 32), 323u, 0u, lpszString);
 	}
 
 	internal static unsafe void xeg(CWnd* wnd, CWnd* pWnd)
 	{
-		aauz(wnd);
+		CWnd_Default(wnd);
 	}
 
 	internal static unsafe void xeh(CWnd* wnd, uint nChar, uint nRepCnt, uint nFlags)
 	{
-		aauz(wnd);
+		CWnd_Default(wnd);
 	}
 
-	internal static unsafe void xei(CWnd* wnd, int x, int y)
+	internal static unsafe void CWnd_OnMove(CWnd* wnd, int x, int y)
 	{
-		aauz(wnd);
+		CWnd_Default(wnd);
 	}
 
 	/// <summary>
 	/// The whole bar is invalidated so that the pane change is repainted.
 	/// </summary>
-	internal static unsafe void xej(XStatusBar* statusBar, int ix, sbyte* on, sbyte* off)
+	internal static unsafe void XStatusBar_SetPaneText(XStatusBar* statusBar, int ix, sbyte* on, sbyte* off)
 	{
-		aake(aaku(statusBar, ix), on, off);
+		XPaneInfo_SetText(XStatusBar_GetPaneInfo(statusBar, ix), on, off);
 		InvalidateRect(*(int*)((nint)statusBar + 32), 0, 0);
 	}
 
-	internal static unsafe void xek(XStatusBar* statusBar, int ix, int newMode)
+	internal static unsafe void XStatusBar_SetPaneMode(XStatusBar* statusBar, int ix, int newMode)
 	{
-		aaka(aaku(statusBar, ix), newMode);
+		XPaneInfo_SetMode(XStatusBar_GetPaneInfo(statusBar, ix), newMode);
 		InvalidateRect(*(int*)((nint)statusBar + 32), 0, 0);
 	}
 
-	internal static unsafe sbyte* xeo(std.runtime_error* error)
+	internal static unsafe sbyte* RuntimeError_What(std.runtime_error* error)
 	{
-		return aawn((std.aq*)((nint)error + 12));
+		return BasicString_CStr((std.basic_string*)((nint)error + 12));
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
-	internal static unsafe bool xet(CSerial* serial)
+	internal static unsafe bool CSerial_IsOpen(CSerial* serial)
 	{
 		int isOpen;
 		if (*(int*)((nint)serial + 12) == 0)
@@ -282,7 +282,7 @@ internal partial class Module1
 	/// Creates the main frame. If the constructor throws, the finally block frees the raw
 	/// allocation, because constructed is still false at that point.
 	/// </summary>
-	internal static unsafe CObject* xfz()
+	internal static unsafe CObject* CMainFrame_CreateObject()
 	{
 		CMainFrame* memory = (CMainFrame*)@new(28312u);
 		bool constructed = false;
@@ -291,7 +291,7 @@ internal partial class Module1
 		{
 			if (memory != null)
 			{
-				frame = xgf(memory);
+				frame = CMainFrame_Construct(memory);
 			}
 			else
 			{
@@ -303,31 +303,31 @@ internal partial class Module1
 		{
 			if (!constructed)
 			{
-				___CxxCallUnwindDelDtor((delegate*<void*, void>)(&LoggerClient.Module1.lam), (void*)memory);
+				___CxxCallUnwindDelDtor((delegate*<void*, void>)(&LoggerClient.Module1.CObject_Delete), (void*)memory);
 			}
 		}
 		return (CObject*)frame;
 	}
 
-	internal static unsafe CRuntimeClass* xga()
+	internal static unsafe CRuntimeClass* CMainFrame_GetBaseClass()
 	{
-		return abag();
+		return CFrameWnd_GetThisClass();
 	}
 
-	internal static unsafe AFX_MSGMAP* xgd(CMainFrame* frame)
+	internal static unsafe AFX_MSGMAP* CMainFrame_GetMessageMap(CMainFrame* frame)
 	{
-		return xge();
+		return CMainFrame_GetThisMessageMap();
 	}
 
 	/// <summary>
 	/// Sets the starting window size to 900×600 before the base class handles the create structure.
 	/// </summary>
-	internal static unsafe int xgn(CMainFrame* frame, tagCREATESTRUCTA* cs)
+	internal static unsafe int CMainFrame_PreCreateWindow(CMainFrame* frame, tagCREATESTRUCTA* cs)
 	{
 		*(int*)((nint)cs + 20) = 900;
 		*(int*)((nint)cs + 16) = 600;
 		int result;
-		if (aazu((CFrameWnd*)frame, cs) != 0)
+		if (CFrameWnd_PreCreateWindow((CFrameWnd*)frame, cs) != 0)
 		{
 			result = 1;
 		}
@@ -370,23 +370,23 @@ internal partial class Module1
 	/// LED state 1 and state 3 are fixed settings. State 2 changes with tick parity, so calling
 	/// this every tick makes the LED blink.
 	/// </summary>
-	internal static unsafe void xhf(CMainFrame* frame, CWaitMergeM* waitDialog, int state, int tick)
+	internal static unsafe void CMainFrame_SetWaitLed(CMainFrame* frame, CWaitMergeM* waitDialog, int state, int tick)
 	{
 		switch (state)
 		{
 		case 1:
-			aacr((CLed*)((nint)waitDialog + 376), 0, 0, 64);
+			Led_SetLed((CLed*)((nint)waitDialog + 376), 0, 0, 64);
 			break;
 		case 2:
 			if (tick % 2 != 0)
 			{
-				aacr((CLed*)((nint)waitDialog + 376), 0, 0, 64);
+				Led_SetLed((CLed*)((nint)waitDialog + 376), 0, 0, 64);
 				break;
 			}
-			aacr((CLed*)((nint)waitDialog + 376), 0, 1, 64);
+			Led_SetLed((CLed*)((nint)waitDialog + 376), 0, 1, 64);
 			break;
 		case 3:
-			aacr((CLed*)((nint)waitDialog + 376), 16, 0, 64);
+			Led_SetLed((CLed*)((nint)waitDialog + 376), 16, 0, 64);
 			break;
 		}
 	}
@@ -409,9 +409,9 @@ internal partial class Module1
 	{
 	}
 
-	internal static unsafe void xhw(CWaitExportingToExcelDlg* dialog)
+	internal static unsafe void CWaitExportingToExcelDlg_Destruct(CWaitExportingToExcelDlg* dialog)
 	{
-		aatx((CDialog*)dialog);
+		CDialog_Destruct((CDialog*)dialog);
 	}
 
 	internal static unsafe void xid(CMainFrame* frame)
@@ -436,7 +436,7 @@ internal partial class Module1
 
 	internal static unsafe void xjj(CMainFrame* frame, uint nChar, uint nRepCnt, uint nFlags)
 	{
-		aauz((CWnd*)frame);
+		CWnd_Default((CWnd*)frame);
 	}
 
 	internal static unsafe void xjm(CMainFrame* frame, CCmdUI* cmdUI)
@@ -453,15 +453,15 @@ internal partial class Module1
 		return 1;
 	}
 
-	internal static unsafe int xka(CMainFrame* frame, ATL.aj* text)
+	internal static unsafe int xka(CMainFrame* frame, ATL.CString* text)
 	{
-		aath(text);
+		CString_Destruct(text);
 		return 1;
 	}
 
-	internal static unsafe int xkb(CMainFrame* frame, ATL.aj* text)
+	internal static unsafe int xkb(CMainFrame* frame, ATL.CString* text)
 	{
-		aath(text);
+		CString_Destruct(text);
 		return 1;
 	}
 
@@ -471,9 +471,9 @@ internal partial class Module1
 		*(int*)((nint)frame + 1032) = 1;
 	}
 
-	internal static unsafe void xki(CMainFrame* frame, uint fwSide, tagRECT* pRect)
+	internal static unsafe void CMainFrame_OnSizing(CMainFrame* frame, uint fwSide, tagRECT* pRect)
 	{
-		aauz((CWnd*)frame);
+		CWnd_Default((CWnd*)frame);
 		*(int*)((nint)frame + 1032) = 1;
 	}
 
@@ -481,7 +481,7 @@ internal partial class Module1
 	/// Whitespace test: control characters and space count, but NUL, CR and LF do not, so the
 	/// parser can still see line ends and the terminator.
 	/// </summary>
-	internal static unsafe sbyte xlx(CMainFrame* frame, sbyte ch)
+	internal static unsafe sbyte CMainFrame_IsWhite(CMainFrame* frame, sbyte ch)
 	{
 		if (ch <= 32 && ch != 0 && ch != 13 && ch != 10)
 		{
@@ -493,13 +493,13 @@ internal partial class Module1
 	/// <summary>
 	/// Adjusts the counter at 28256 and always reports success (0).
 	/// </summary>
-	internal static unsafe sbyte xly(CMainFrame* frame, int count)
+	internal static unsafe sbyte CMainFrame_MoveForward(CMainFrame* frame, int count)
 	{
 		*(int*)((nint)frame + 28256) = *(int*)((nint)frame + 28256) + count;
 		return 0;
 	}
 
-	internal static unsafe sbyte xlz(CMainFrame* frame, int count)
+	internal static unsafe sbyte CMainFrame_MoveBack(CMainFrame* frame, int count)
 	{
 		*(int*)((nint)frame + 28256) = *(int*)((nint)frame + 28256) - count;
 		return 0;
@@ -510,19 +510,19 @@ internal partial class Module1
 	/// subexpression. The depth counter at 28252 goes up before the nested parse and comes down on
 	/// every exit path, so an error return leaves the depth balanced.
 	/// </summary>
-	internal static unsafe sbyte xmi(CMainFrame* frame, float* value)
+	internal static unsafe sbyte CMainFrame_ParseParenthesized(CMainFrame* frame, float* value)
 	{
 		sbyte error;
 		if (*(sbyte*)((nint)frame + 27924) == 40 && *(sbyte*)((nint)frame + 28004) == 1)
 		{
 			*(int*)((nint)frame + 28252) = *(int*)((nint)frame + 28252) + 1;
-			error = xlw(frame);
+			error = CMainFrame_GetToken(frame);
 			if (error != 0)
 			{
 				*(int*)((nint)frame + 28252) = *(int*)((nint)frame + 28252) + -1;
 				return error;
 			}
-			error = xme(frame, value);
+			error = CMainFrame_ParseExpression(frame, value);
 			if (error != 0)
 			{
 				*(int*)((nint)frame + 28252) = *(int*)((nint)frame + 28252) + -1;
@@ -536,11 +536,11 @@ internal partial class Module1
 				*(int*)((nint)frame + 28012) = 1;
 				return 1;
 			}
-			error = xlw(frame);
+			error = CMainFrame_GetToken(frame);
 			return error;
 		}
 		// Anything other than a bracketed group is parsed as a plain value.
-		error = xmj(frame, value);
+		error = CMainFrame_ParseAtom(frame, value);
 		return error;
 	}
 
@@ -549,7 +549,7 @@ internal partial class Module1
 	/// go through double and are then narrowed to float. Codes that have no case leave left
 	/// unchanged. Logical and comparison cases store 1 or 0.
 	/// </summary>
-	internal static unsafe void xmk(CMainFrame* frame, sbyte op, float* left, float* right)
+	internal static unsafe void CMainFrame_ApplyOperator(CMainFrame* frame, sbyte op, float* left, float* right)
 	{
 		int equal;
 		int both;
@@ -795,7 +795,7 @@ internal partial class Module1
 	/// Applies a one-argument function chosen by code minus 1. Domain errors such as the square
 	/// root or log of a negative number give NaN. They do not raise an error.
 	/// </summary>
-	internal static unsafe void xml(CMainFrame* frame, sbyte function, float* value)
+	internal static unsafe void CMainFrame_ApplyFunction(CMainFrame* frame, sbyte function, float* value)
 	{
 		int isZero;
 		float tanArg;
@@ -942,17 +942,18 @@ internal partial class Module1
 	}
 
 	/// <summary>
-	/// Calls xlz once for each character left in the expression buffer at 27924, and stops at the
-	/// first nonzero return. With the xlz shown, the counter drops by the remaining length.
+	/// Calls CMainFrame_MoveBack once for each character left in the expression buffer at 27924,
+	/// and stops at the first nonzero return. With the CMainFrame_MoveBack shown, the counter drops
+	/// by the remaining length.
 	/// </summary>
-	internal static unsafe sbyte xmn(CMainFrame* frame)
+	internal static unsafe sbyte CMainFrame_PutBack(CMainFrame* frame)
 	{
 		sbyte* cursor = (sbyte*)((nint)frame + 27924);
 		if (*cursor != 0)
 		{
 			do
 			{
-				if (xlz(frame, 1) != 0)
+				if (CMainFrame_MoveBack(frame, 1) != 0)
 				{
 					return 1;
 				}
@@ -964,23 +965,23 @@ internal partial class Module1
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
-	internal static unsafe bool xmu(ATL.aj* str1, ATL.aj* str2)
+	internal static unsafe bool CString_Less(ATL.CString* str1, ATL.CString* str2)
 	{
-		return (byte)(aasz(str1, aaup((ATL.at*)str2)) < 0 ? 1 : 0) != 0;
+		return (byte)(CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) < 0 ? 1 : 0) != 0;
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
-	internal static unsafe bool xmv(ATL.aj* str1, ATL.aj* str2)
+	internal static unsafe bool CString_Greater(ATL.CString* str1, ATL.CString* str2)
 	{
-		return (byte)(aasz(str1, aaup((ATL.at*)str2)) > 0 ? 1 : 0) != 0;
+		return (byte)(CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) > 0 ? 1 : 0) != 0;
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
-	internal static unsafe bool kww(ATL.aj* str1, sbyte ch2)
+	internal static unsafe bool CString_Equal(ATL.CString* str1, sbyte ch2)
 	{
 		int matches;
 		// True only for a string of exactly one character equal to ch2.
-		if (aauf((ATL.at*)str1) == 1 && aawo((ATL.at*)str1, 0) == ch2)
+		if (CSimpleString_GetLength((ATL.CSimpleString*)str1) == 1 && CSimpleString_GetAt((ATL.CSimpleString*)str1, 0) == ch2)
 		{
 			matches = 1;
 		}
@@ -991,7 +992,7 @@ internal partial class Module1
 		return (byte)matches != 0;
 	}
 
-	internal static unsafe int xna(bd* array)
+	internal static unsafe int SocketServerArray_GetSize(SocketServerArray* array)
 	{
 		return *(int*)((nint)array + 8);
 	}
@@ -1000,7 +1001,7 @@ internal partial class Module1
 	/// Bounds-checked element access. An index below 0 or at or past the count at 8 throws an
 	/// invalid-argument exception instead of returning a pointer.
 	/// </summary>
-	internal static unsafe CSocketServer** xnb(bd* array, int nIndex)
+	internal static unsafe CSocketServer** SocketServerArray_ElementAt(SocketServerArray* array, int nIndex)
 	{
 		if (nIndex >= 0 && nIndex < *(int*)((nint)array + 8))
 		{
@@ -1014,25 +1015,25 @@ internal partial class Module1
 	/// Stores the count and then the items. On load it reads the count and resizes the array before
 	/// the raw read fills it.
 	/// </summary>
-	internal static unsafe void xne(sd* array, CArchive* archive)
+	internal static unsafe void DataItemArray_Serialize(DataItemArray* array, CArchive* archive)
 	{
 		if ((*(int*)((nint)archive + 24) & 1) == 0)
 		{
-			aatr(archive, (uint)(*(int*)((nint)array + 8)));
+			CArchive_WriteCount(archive, (uint)(*(int*)((nint)array + 8)));
 		}
 		else
 		{
-			uint count = aatq(archive);
-			xnl(array, (int)count, -1);
+			uint count = CArchive_ReadCount(archive);
+			DataItemArray_SetSize(array, (int)count, -1);
 		}
-		xnn(archive, (CDataItem*)(*(int*)((nint)array + 4)), *(int*)((nint)array + 8));
+		SerializeDataItemElements(archive, (CDataItem*)(*(int*)((nint)array + 4)), *(int*)((nint)array + 8));
 	}
 
 	/// <summary>
 	/// Walks to the end of the node chain and then resets the counts and the head, tail and free
 	/// pointers. The block chain at 20 is released once.
 	/// </summary>
-	internal static unsafe void xnj(bc* list)
+	internal static unsafe void CList_RemoveAll(bc* list)
 	{
 		bc.CNode* node = (bc.CNode*)(*(int*)((nint)list + 4));
 		if (node != null)
@@ -1047,7 +1048,7 @@ internal partial class Module1
 		*(int*)((nint)list + 16) = 0;
 		*(int*)((nint)list + 8) = 0;
 		*(int*)((nint)list + 4) = 0;
-		aaza(*(int*)((nint)list + 20));
+		CPlex_FreeDataChain(*(int*)((nint)list + 20));
 		*(int*)((nint)list + 20) = 0;
 	}
 
@@ -1055,7 +1056,7 @@ internal partial class Module1
 	/// Serialises raw pointer-sized entries. Storing or loading is chosen by bit 1 of the archive
 	/// mode. Chunks of at most 536,870,911 items keep the byte count 4*n below 2^31.
 	/// </summary>
-	internal static unsafe void xnm(CArchive* ar, CCommand** pElements, int nCount)
+	internal static unsafe void SerializeCommandElements(CArchive* ar, CCommand** pElements, int nCount)
 	{
 		if (nCount != 0 && pElements == null)
 		{
@@ -1082,7 +1083,7 @@ internal partial class Module1
 					{
 						chunkOut = 536870911u;
 					}
-					aatt(ar, (void*)writePtr, chunkOut * 4u);
+					CArchive_Write(ar, (void*)writePtr, chunkOut * 4u);
 					remainingOut = remainingOut - chunkOut;
 					writePtr = (CCommand**)((int)(chunkOut * 4u) + (nint)writePtr);
 				}
@@ -1108,7 +1109,7 @@ internal partial class Module1
 					uint bytes = chunkIn * 4u;
 					// A short read raises an archive end-of-file error rather than leaving a
 					// partly filled array unreported.
-					if (aats(ar, (void*)readPtr, bytes) != bytes)
+					if (CArchive_Read(ar, (void*)readPtr, bytes) != bytes)
 					{
 						AfxThrowArchiveException(3, 0);
 						break;
@@ -1125,7 +1126,7 @@ internal partial class Module1
 	/// Same chunked raw copy for 76-byte items. The limit 28,256,363 * 76 = 2,147,483,588 stays
 	/// below 2^31.
 	/// </summary>
-	internal static unsafe void xnn(CArchive* ar, CDataItem* pElements, int nCount)
+	internal static unsafe void SerializeDataItemElements(CArchive* ar, CDataItem* pElements, int nCount)
 	{
 		if (nCount != 0 && pElements == null)
 		{
@@ -1156,7 +1157,7 @@ internal partial class Module1
 						chunkOut = 28256363u;
 					}
 					uint writeBytes = chunkOut * 76u;
-					aatt(ar, (void*)writePtr, writeBytes);
+					CArchive_Write(ar, (void*)writePtr, writeBytes);
 					remainingOut = remainingOut - chunkOut;
 					writePtr = (CDataItem*)((int)writeBytes + (nint)writePtr);
 				}
@@ -1181,7 +1182,7 @@ internal partial class Module1
 					}
 					readBytes = chunkIn * 76u;
 					bytesToRead = readBytes;
-					if (aats(ar, (void*)readPtr, bytesToRead) != bytesToRead)
+					if (CArchive_Read(ar, (void*)readPtr, bytesToRead) != bytesToRead)
 					{
 						AfxThrowArchiveException(3, 0);
 						break;
@@ -1198,12 +1199,12 @@ internal partial class Module1
 	{
 	}
 
-	internal static unsafe void* xno(CPlex* plex)
+	internal static unsafe void* CPlex_Data(CPlex* plex)
 	{
 		return (void*)((nint)plex + 4);
 	}
 
-	internal static unsafe ATL.IAtlStringMgr* xnp()
+	internal static unsafe ATL.IAtlStringMgr* StrTraitMFC_GetDefaultManager()
 	{
 		return AfxGetStringManager();
 	}
@@ -1213,7 +1214,7 @@ internal partial class Module1
 		return MoveFileA(lpExistingFileName, lpNewFileName);
 	}
 
-	internal static unsafe double xnq(ATL.COleDateTime* date)
+	internal static unsafe double COleDateTime_GetDate(ATL.COleDateTime* date)
 	{
 		return *(double*)date;
 	}
@@ -1224,7 +1225,7 @@ internal partial class Module1
 	/// linear: -1.25 becomes -1 - (-1.25 - -1) = -0.75. The span is then marked invalid when it
 	/// leaves roughly ±3,615,897 days.
 	/// </summary>
-	internal static unsafe ATL.COleDateTimeSpan* xnr(ATL.COleDateTime* self, ATL.COleDateTimeSpan* span, ATL.COleDateTime* date)
+	internal static unsafe ATL.COleDateTimeSpan* COleDateTime_Subtract(ATL.COleDateTime* self, ATL.COleDateTimeSpan* span, ATL.COleDateTime* date)
 	{
 		double otherValue;
 		double value = *(double*)self;
@@ -1268,7 +1269,7 @@ internal partial class Module1
 	/// <summary>
 	/// Sets the span from a raw day count, with the same valid/invalid rule as the subtraction.
 	/// </summary>
-	internal static unsafe ATL.COleDateTimeSpan* xns(ATL.COleDateTimeSpan* span, double dblSpanSrc)
+	internal static unsafe ATL.COleDateTimeSpan* COleDateTimeSpan_Construct(ATL.COleDateTimeSpan* span, double dblSpanSrc)
 	{
 		*(double*)span = dblSpanSrc;
 		*(int*)((nint)span + 8) = 0;
@@ -1282,7 +1283,7 @@ internal partial class Module1
 	/// <summary>
 	/// Only ever raises the invalid flag here and never clears it.
 	/// </summary>
-	internal static unsafe void xnt(ATL.COleDateTimeSpan* span)
+	internal static unsafe void COleDateTimeSpan_CheckRange(ATL.COleDateTimeSpan* span)
 	{
 		if (*(double*)span < -3.615897E+06 || *(double*)span > 3.615897E+06)
 		{
@@ -1293,7 +1294,7 @@ internal partial class Module1
 	/// <summary>
 	/// Same linearisation as in the span subtraction: -2.5 gives ceil -2, then -2 - (-0.5) = -1.5.
 	/// </summary>
-	internal static double xnu(double date)
+	internal static double COleDateTime_DoubleFromDate(double date)
 	{
 		if (date >= 0.0)
 		{
@@ -1303,7 +1304,7 @@ internal partial class Module1
 		return ceiled - (date - ceiled);
 	}
 
-	internal static unsafe double xnv(ATL.COleDateTimeSpan* span)
+	internal static unsafe double COleDateTimeSpan_GetTotalDays(ATL.COleDateTimeSpan* span)
 	{
 		return *(double*)span;
 	}
@@ -1311,7 +1312,7 @@ internal partial class Module1
 	/// <summary>
 	/// Stores the date value and sets its status to valid without any range check.
 	/// </summary>
-	internal static unsafe ATL.COleDateTime* lad(ATL.COleDateTime* date, double dtSrc)
+	internal static unsafe ATL.COleDateTime* COleDateTime_Construct(ATL.COleDateTime* date, double dtSrc)
 	{
 		*(double*)date = dtSrc;
 		*(int*)((nint)date + 8) = 0;
@@ -1438,12 +1439,12 @@ internal partial class Module1
 		return (float)System.Math.Pow((double)_X, (double)_Y);
 	}
 
-	internal static unsafe tm* xnx(long* _Time)
+	internal static unsafe tm* gmtime(long* _Time)
 	{
 		return _gmtime64(_Time);
 	}
 
-	internal static unsafe long xny(long* _Time)
+	internal static unsafe long time(long* _Time)
 	{
 		return _time64(_Time);
 	}
@@ -1466,19 +1467,19 @@ internal partial class Module1
 	/// <summary>
 	/// Appends at the current count and returns the new element's index.
 	/// </summary>
-	internal static unsafe int xoa(CStringArray* array, ATL.aj* newElement)
+	internal static unsafe int CStringArray_Add(CStringArray* array, ATL.CString* newElement)
 	{
 		int index = *(int*)((nint)array + 8);
-		aazg(array, index, newElement);
+		CStringArray_SetAtGrow(array, index, newElement);
 		return index;
 	}
 
-	internal static unsafe void xob(CStringArray* array)
+	internal static unsafe void CStringArray_RemoveAll(CStringArray* array)
 	{
-		aazh(array, 0, -1);
+		CStringArray_SetSize(array, 0, -1);
 	}
 
-	internal static unsafe int xoc(CListCtrl* listCtrl)
+	internal static unsafe int CListCtrl_DeleteAllItems(CListCtrl* listCtrl)
 	{
 		return SendMessageA(*(int*)((nint)listCtrl + 32), 4105u, 0u, 0);
 	}
@@ -1486,7 +1487,7 @@ internal partial class Module1
 	/// <summary>
 	/// Maps SOCKET_ERROR (-1) to 0 and success to 1, which fits a BOOL-returning caller.
 	/// </summary>
-	internal static unsafe int xod(CAsyncSocket* socket, int nHow)
+	internal static unsafe int CAsyncSocket_ShutDown(CAsyncSocket* socket, int nHow)
 	{
 		int result;
 		if (-1 == shutdown((uint)(*(int*)((nint)socket + 4)), nHow))
@@ -1500,12 +1501,12 @@ internal partial class Module1
 		return result;
 	}
 
-	internal static unsafe int xoe(CWnd* wnd, uint message, uint wParam, int lParam)
+	internal static unsafe int CWnd_PostMessage(CWnd* wnd, uint message, uint wParam, int lParam)
 	{
 		return PostMessageA(*(int*)((nint)wnd + 32), message, wParam, lParam);
 	}
 
-	internal static unsafe int xof(CWnd* wnd, uint nIDEvent)
+	internal static unsafe int CWnd_KillTimer(CWnd* wnd, uint nIDEvent)
 	{
 		return KillTimer(*(int*)((nint)wnd + 32), nIDEvent);
 	}
@@ -1513,7 +1514,7 @@ internal partial class Module1
 	/// <summary>
 	/// Same -1 to 0 mapping as the shutdown wrapper.
 	/// </summary>
-	internal static unsafe int xog(CAsyncSocket* socket, int nConnectionBacklog)
+	internal static unsafe int CAsyncSocket_Listen(CAsyncSocket* socket, int nConnectionBacklog)
 	{
 		int result;
 		if (-1 == listen((uint)(*(int*)((nint)socket + 4)), nConnectionBacklog))
@@ -1527,28 +1528,28 @@ internal partial class Module1
 		return result;
 	}
 
-	internal static unsafe uint xoh(CAsyncSocket* socket)
+	internal static unsafe uint CAsyncSocket_GetSocketHandle(CAsyncSocket* socket)
 	{
 		return (uint)(*(int*)((nint)socket + 4));
 	}
 
-	internal static unsafe int xoi(CSocket* socket, uint nSocketPort, int nSocketType, sbyte* lpszSocketAddress)
+	internal static unsafe int CSocket_Create(CSocket* socket, uint nSocketPort, int nSocketType, sbyte* lpszSocketAddress)
 	{
 		// Passes 63 as the event mask, which enables every network event that mask covers.
-		return aazt((CAsyncSocket*)socket, nSocketPort, nSocketType, 63, lpszSocketAddress);
+		return CAsyncSocket_Create((CAsyncSocket*)socket, nSocketPort, nSocketType, 63, lpszSocketAddress);
 	}
 
-	internal static unsafe uint xoj(CControlBar* controlBar)
+	internal static unsafe uint CControlBar_GetBarStyle(CControlBar* controlBar)
 	{
 		return (uint)(*(int*)((nint)controlBar + 128));
 	}
 
-	internal static unsafe int xok(CToolBar* toolBar, uint nIDResource)
+	internal static unsafe int CToolBar_LoadToolBar(CToolBar* toolBar, uint nIDResource)
 	{
-		return xok(toolBar, (ushort)nIDResource);
+		return CToolBar_LoadToolBar(toolBar, (ushort)nIDResource);
 	}
 
-	internal static unsafe CRect* lgo(CRect* rect, int left, int top, int right, int bottom)
+	internal static unsafe CRect* Rect_Construct(CRect* rect, int left, int top, int right, int bottom)
 	{
 		*(int*)rect = left;
 		*(int*)((nint)rect + 4) = top;
@@ -1557,12 +1558,12 @@ internal partial class Module1
 		return rect;
 	}
 
-	internal static unsafe int xol(CProgressCtrl* progress, int nPos)
+	internal static unsafe int CProgressCtrl_SetPos(CProgressCtrl* progress, int nPos)
 	{
 		return SendMessageA(*(int*)((nint)progress + 32), 1026u, (uint)nPos, 0);
 	}
 
-	internal static unsafe void xom(CProgressCtrl* progress, short nLower, short nUpper)
+	internal static unsafe void CProgressCtrl_SetRange(CProgressCtrl* progress, short nLower, short nUpper)
 	{
 		// The range is packed with the upper bound in the high word and the lower bound in the low
 		// word. Both are truncated to 16 bits.

@@ -1,8 +1,9 @@
 internal unsafe partial class Module1
 {
     /// <summary>
-    /// nType 0 flips the 2/4 pair and nType 1 the 8/16 pair, depending on xyj. Any other value does
-    /// nothing. The count is read once, so items added during the loop are skipped.
+    /// nType 0 flips the 2/4 pair and nType 1 the 8/16 pair, depending on
+    /// CReportCtrl_ExamItemStates. Any other value does nothing. The count is read once, so items
+    /// added during the loop are skipped.
     /// </summary>
     internal static void InvertItems(CReportCtrl* b, int nType)
     {
@@ -17,7 +18,7 @@ internal unsafe partial class Module1
                 do
                 {
                     int p;
-                    if (Module1.xyj(b, f, 2) == 0)
+                    if (Module1.CReportCtrl_ExamItemStates(b, f, 2) == 0)
                     {
                         p = 2;
                     }
@@ -40,7 +41,7 @@ internal unsafe partial class Module1
                 do
                 {
                     int q;
-                    if (Module1.xyj(b, c, 8) == 0)
+                    if (Module1.CReportCtrl_ExamItemStates(b, c, 8) == 0)
                     {
                         q = 8;
                     }
@@ -73,7 +74,7 @@ internal unsafe partial class Module1
             f = 2;
         }
         uint c = (uint)f;
-        if (Module1.abar((CListCtrl*)b, nItem) > 0)
+        if (Module1.CListCtrl_GetCheck((CListCtrl*)b, nItem) > 0)
         {
             c = c | 8;
         }
@@ -119,7 +120,7 @@ internal unsafe partial class Module1
             {
                 do
                 {
-                    if (dwOldStates == 1 || Module1.xyj(b, c, dwOldStates) != 0)
+                    if (dwOldStates == 1 || Module1.CReportCtrl_ExamItemStates(b, c, dwOldStates) != 0)
                     {
                         Module1.SetItemStates(b, c, dwNewStates);
                         f = f + 1;
@@ -128,8 +129,8 @@ internal unsafe partial class Module1
                 }
                 while (c < h);
             }
-            // SetItemStates already ran the check rule per item. This final pass from xyl's result
-            // enforces it once more over the whole list.
+            // SetItemStates already ran the check rule per item. This final pass from
+            // CReportCtrl_GetFirstItem's result enforces it once more over the whole list.
             if ((dwNewStates & 8) != 0)
             {
                 Module1.EnsureSingleCheck(b, -1);
@@ -141,7 +142,7 @@ internal unsafe partial class Module1
 
     /// <summary>
     /// Acts only when the field at +104 is 2. Every item other than the start item is unchecked
-    /// through abam.
+    /// through CListCtrl_SetCheck.
     /// </summary>
     internal static void EnsureSingleCheck(CReportCtrl* b, int nItem)
     {
@@ -149,11 +150,11 @@ internal unsafe partial class Module1
         int f;
         if (*(int*)((byte*)b + 104) == 2)
         {
-            // A negative nItem starts from whatever xyl(b, 8, -1) returns. If that is negative
-            // too, nothing changes.
+            // A negative nItem starts from whatever CReportCtrl_GetFirstItem(b, 8, -1) returns. If
+            // that is negative too, nothing changes.
             if (nItem < 0)
             {
-                f = Module1.xyl(b, 8, -1);
+                f = Module1.CReportCtrl_GetFirstItem(b, 8, -1);
             }
             else
             {
@@ -167,9 +168,9 @@ internal unsafe partial class Module1
                 {
                     do
                     {
-                        if (c != f && Module1.abar((CListCtrl*)b, c) != 0)
+                        if (c != f && Module1.CListCtrl_GetCheck((CListCtrl*)b, c) != 0)
                         {
-                            Module1.abam((CListCtrl*)b, c, 0);
+                            Module1.CListCtrl_SetCheck((CListCtrl*)b, c, 0);
                         }
                         c = c + 1;
                     }
@@ -180,9 +181,9 @@ internal unsafe partial class Module1
     }
 
     /// <summary>
-    /// Each pair of flags sets and clears the same thing: 2/4 for state bit 2, 8/16 via abam, 32/64
-    /// for state bit 1. The set runs before the clear, so passing both flags of a pair (for example
-    /// 2|4) leaves that bit cleared.
+    /// Each pair of flags sets and clears the same thing: 2/4 for state bit 2, 8/16 via
+    /// CListCtrl_SetCheck, 32/64 for state bit 1. The set runs before the clear, so passing both
+    /// flags of a pair (for example 2|4) leaves that bit cleared.
     /// </summary>
     internal static int SetItemStatesNoVerify(CReportCtrl* b, int nItem, uint dwNewStates)
     {
@@ -196,27 +197,27 @@ internal unsafe partial class Module1
         c = 1;
         if ((dwNewStates & 2) != 0)
         {
-            c = Module1.abal((CListCtrl*)b, nItem, 2, 2) & 1;
+            c = Module1.CListCtrl_SetItemState((CListCtrl*)b, nItem, 2, 2) & 1;
         }
         if ((dwNewStates & 4) != 0)
         {
-            c = c & Module1.abal((CListCtrl*)b, nItem, 0, 2);
+            c = c & Module1.CListCtrl_SetItemState((CListCtrl*)b, nItem, 0, 2);
         }
         if ((dwNewStates & 8) != 0)
         {
-            c = c & Module1.abam((CListCtrl*)b, nItem, 1);
+            c = c & Module1.CListCtrl_SetCheck((CListCtrl*)b, nItem, 1);
         }
         if ((dwNewStates & 16) != 0)
         {
-            c = c & Module1.abam((CListCtrl*)b, nItem, 0);
+            c = c & Module1.CListCtrl_SetCheck((CListCtrl*)b, nItem, 0);
         }
         if ((dwNewStates & 32) != 0)
         {
-            c = c & Module1.abal((CListCtrl*)b, nItem, 1, 1);
+            c = c & Module1.CListCtrl_SetItemState((CListCtrl*)b, nItem, 1, 1);
         }
         if ((dwNewStates & 64) != 0)
         {
-            c = c & Module1.abal((CListCtrl*)b, nItem, 0, 1);
+            c = c & Module1.CListCtrl_SetItemState((CListCtrl*)b, nItem, 0, 1);
         }
         return c;
     }
@@ -224,7 +225,7 @@ internal unsafe partial class Module1
     internal static int CheckItem(CReportCtrl* b, int nItem, int bCheck)
     {
         int c;
-        c = Module1.abam((CListCtrl*)b, nItem, bCheck);
+        c = Module1.CListCtrl_SetCheck((CListCtrl*)b, nItem, bCheck);
         if (c != 0 && bCheck != 0)
         {
             Module1.EnsureSingleCheck(b, nItem);
@@ -246,7 +247,7 @@ internal unsafe partial class Module1
         {
             c = *(int*)((byte*)b + 32);
         }
-        return (CHeaderCtrl*)Module1.aaxq(SendMessageA(c, 4127, 0, 0));
+        return (CHeaderCtrl*)Module1.CWnd_FromHandle(SendMessageA(c, 4127, 0, 0));
     }
 
     /// <summary>
@@ -258,20 +259,20 @@ internal unsafe partial class Module1
         int c;
         int f;
         CItemData* h;
-        f = Module1.xyk(b, 1);
+        f = Module1.CReportCtrl_GetItemCount(b, 1);
         c = 0;
         if (0 < f)
         {
             do
             {
-                h = Module1.abaw((CListCtrl*)b, c);
+                h = Module1.CListCtrl_GetItemData((CListCtrl*)b, c);
                 if (bInsert != 0)
                 {
-                    Module1.xvl(h, nColumn);
+                    Module1.CItemData_InsertColumn(h, nColumn);
                 }
                 else
                 {
-                    Module1.xvm(h, nColumn);
+                    Module1.CItemData_DeleteColumn(h, nColumn);
                 }
                 c = c + 1;
             }
@@ -286,13 +287,13 @@ internal unsafe partial class Module1
     internal static int SetItemData(CReportCtrl* b, int nItem, uint dwData)
     {
         CItemData* c;
-        c = Module1.abaw((CListCtrl*)b, nItem);
+        c = Module1.CListCtrl_GetItemData((CListCtrl*)b, nItem);
         if (c == null)
         {
             return 0;
         }
         *(int*)c = (int)dwData;
-        return Module1.yak((CListCtrl*)b, nItem, 0, 4, null, 0, 0, 0, (int)c);
+        return Module1.CListCtrl_SetItem((CListCtrl*)b, nItem, 0, 4, null, 0, 0, 0, (int)c);
     }
 
     /// <summary>
@@ -302,7 +303,7 @@ internal unsafe partial class Module1
     {
         CItemData* c;
         int f;
-        c = Module1.abaw((CListCtrl*)b, nItem);
+        c = Module1.CListCtrl_GetItemData((CListCtrl*)b, nItem);
         if (c == null)
         {
             f = 0;
@@ -341,14 +342,14 @@ internal unsafe partial class Module1
         CItemData* c;
         if ((nMask & 4) != 0)
         {
-            c = Module1.abaw((CListCtrl*)b, nItem);
+            c = Module1.CListCtrl_GetItemData((CListCtrl*)b, nItem);
             if (c != null)
             {
                 *(int*)c = lParam;
                 lParam = (int)c;
             }
         }
-        return Module1.yak((CListCtrl*)b, nItem, nSubItem, nMask, lpszItem, nImage, nState, nStateMask, lParam);
+        return Module1.CListCtrl_SetItem((CListCtrl*)b, nItem, nSubItem, nMask, lpszItem, nImage, nState, nStateMask, lParam);
     }
 
     /// <summary>
@@ -375,42 +376,43 @@ internal unsafe partial class Module1
                 // reversed, so the same scan sorts descending.
                 if (*(int*)l != 0)
                 {
-                    // These scans have no index bound. They stop only because xzo returns 0 when
-                    // the pivot value meets itself, so xzo must be consistent.
-                    if (Module1.xzo(b, *(pArr + c), h) < 0)
+                    // These scans have no index bound. They stop only because
+                    // CReportCtrl_CompareItems returns 0 when the pivot value meets itself, so
+                    // CReportCtrl_CompareItems must be consistent.
+                    if (Module1.CReportCtrl_CompareItems(b, *(pArr + c), h) < 0)
                     {
                         do
                         {
                             c = c + 1;
                         }
-                        while (Module1.xzo(b, *(pArr + c), h) < 0);
+                        while (Module1.CReportCtrl_CompareItems(b, *(pArr + c), h) < 0);
                     }
-                    if (Module1.xzo(b, *(pArr + f), h) > 0)
+                    if (Module1.CReportCtrl_CompareItems(b, *(pArr + f), h) > 0)
                     {
                         do
                         {
                             f = f - 1;
                         }
-                        while (Module1.xzo(b, *(pArr + f), h) > 0);
+                        while (Module1.CReportCtrl_CompareItems(b, *(pArr + f), h) > 0);
                     }
                 }
                 else
                 {
-                    if (Module1.xzo(b, *(pArr + c), h) > 0)
+                    if (Module1.CReportCtrl_CompareItems(b, *(pArr + c), h) > 0)
                     {
                         do
                         {
                             c = c + 1;
                         }
-                        while (Module1.xzo(b, *(pArr + c), h) > 0);
+                        while (Module1.CReportCtrl_CompareItems(b, *(pArr + c), h) > 0);
                     }
-                    if (Module1.xzo(b, *(pArr + f), h) < 0)
+                    if (Module1.CReportCtrl_CompareItems(b, *(pArr + f), h) < 0)
                     {
                         do
                         {
                             f = f - 1;
                         }
-                        while (Module1.xzo(b, *(pArr + f), h) < 0);
+                        while (Module1.CReportCtrl_CompareItems(b, *(pArr + f), h) < 0);
                     }
                 }
                 // Once the two indices cross, [nLow, f] and [c, nHigh] are the two parts still to
@@ -441,7 +443,7 @@ internal unsafe partial class Module1
         }
     }
 
-    internal static int* IntArrayElementAt(tx* b, int nIndex)
+    internal static int* IntArrayElementAt(IntArray* b, int nIndex)
     {
         int c;
         // Valid range is 0 <= nIndex < the size at +8; anything else throws. Elements are 4 bytes
@@ -458,24 +460,24 @@ internal unsafe partial class Module1
         return null;
     }
 
-    internal static void SerializeIntArray(tx* b, CArchive* c)
+    internal static void SerializeIntArray(IntArray* b, CArchive* c)
     {
         // Bit 1 at +24 marks a loading archive. The count comes before the elements, so store and
         // load must keep this order.
         if ((*(int*)((byte*)c + 24) & 1) == 0)
         {
-            Module1.aatr(c, (uint)(*(int*)((byte*)b + 8)));
+            Module1.CArchive_WriteCount(c, (uint)(*(int*)((byte*)b + 8)));
         }
         else
         {
-            uint f = Module1.aatq(c);
+            uint f = Module1.CArchive_ReadCount(c);
             // The array is resized to the count read before any element is read into it.
-            Module1.xzs(b, (int)f, -1);
+            Module1.IntArray_SetSize(b, (int)f, -1);
         }
         Module1.SerializeIntElements(c, (int*)(*(int*)((byte*)b + 4)), *(int*)((byte*)b + 8));
     }
 
-    internal static uint* UIntArrayElementAt(ty* b, int nIndex)
+    internal static uint* UIntArrayElementAt(UIntArray* b, int nIndex)
     {
         int c;
         if (nIndex >= 0)
@@ -494,7 +496,7 @@ internal unsafe partial class Module1
     /// Example: size 10, nIndex 2, nCount 3 gives c = 5. Five elements move from index 5 to index 2
     /// and the size becomes 7. The buffer is not shrunk.
     /// </summary>
-    internal static void RemoveUIntAt(ty* b, int nIndex, int nCount)
+    internal static void RemoveUIntAt(UIntArray* b, int nIndex, int nCount)
     {
         int c;
         int f;
@@ -529,21 +531,21 @@ internal unsafe partial class Module1
         AfxThrowInvalidArgException();
     }
 
-    internal static void SerializeUIntArray(ty* b, CArchive* c)
+    internal static void SerializeUIntArray(UIntArray* b, CArchive* c)
     {
         if ((*(int*)((byte*)c + 24) & 1) == 0)
         {
-            Module1.aatr(c, (uint)(*(int*)((byte*)b + 8)));
+            Module1.CArchive_WriteCount(c, (uint)(*(int*)((byte*)b + 8)));
         }
         else
         {
-            uint f = Module1.aatq(c);
-            Module1.xzx(b, (int)f, -1);
+            uint f = Module1.CArchive_ReadCount(c);
+            Module1.UIntArray_SetSize(b, (int)f, -1);
         }
         Module1.SerializeUIntElements(c, (uint*)(*(int*)((byte*)b + 4)), *(int*)((byte*)b + 8));
     }
 
-    internal static int* IntArrayGetAt(tx* b, int nIndex)
+    internal static int* IntArrayGetAt(IntArray* b, int nIndex)
     {
         int c;
         if (nIndex >= 0)
@@ -558,7 +560,7 @@ internal unsafe partial class Module1
         return null;
     }
 
-    internal static uint* UIntArrayGetAt(ty* b, int nIndex)
+    internal static uint* UIntArrayGetAt(UIntArray* b, int nIndex)
     {
         int c;
         if (nIndex >= 0)
@@ -604,7 +606,7 @@ internal unsafe partial class Module1
                     {
                         h = 536870911;
                     }
-                    Module1.aatt(ar, (void*)l, h * 4);
+                    Module1.CArchive_Write(ar, (void*)l, h * 4);
                     c = c - h;
                     l = (int*) ((byte*)l + h * 4);
                 }
@@ -630,7 +632,7 @@ internal unsafe partial class Module1
                     uint p = f * 4;
                     // A short read leaves b nonzero and ends in an archive exception. A partially
                     // filled buffer is never returned silently.
-                    if (Module1.aats(ar, (void*)i, p) != p)
+                    if (Module1.CArchive_Read(ar, (void*)i, p) != p)
                     {
                         break;
                     }
@@ -674,7 +676,7 @@ internal unsafe partial class Module1
                     {
                         h = 536870911;
                     }
-                    Module1.aatt(ar, (void*)l, h * 4);
+                    Module1.CArchive_Write(ar, (void*)l, h * 4);
                     c = c - h;
                     l = (uint*) ((byte*)l + h * 4);
                 }
@@ -698,7 +700,7 @@ internal unsafe partial class Module1
                         f = 536870911;
                     }
                     uint p = f * 4;
-                    if (Module1.aats(ar, (void*)i, p) != p)
+                    if (Module1.CArchive_Read(ar, (void*)i, p) != p)
                     {
                         break;
                     }
@@ -762,7 +764,7 @@ internal unsafe partial class Module1
         {
             c = *(_IMAGELIST**)((byte*)pImageList + 4);
         }
-        return Module1.aban(SendMessageA(*(int*)((byte*)b + 32), 4616, 0, (int)c));
+        return Module1.CImageList_FromHandle(SendMessageA(*(int*)((byte*)b + 32), 4616, 0, (int)c));
     }
 
     internal static _IMAGELIST* GetSafeImageListHandle(CImageList* b)
@@ -781,7 +783,7 @@ internal unsafe partial class Module1
 
     internal static CImageList* GetHeaderImageList(CHeaderCtrl* b)
     {
-        return Module1.aban(SendMessageA(*(int*)((byte*)b + 32), 4617, 0, 0));
+        return Module1.CImageList_FromHandle(SendMessageA(*(int*)((byte*)b + 32), 4617, 0, 0));
     }
 
     /// <summary>
@@ -797,17 +799,17 @@ internal unsafe partial class Module1
 
     internal static CFont* GetWindowFont(CWnd* b)
     {
-        return (CFont*)Module1.abao((void*)SendMessageA(*(int*)((byte*)b + 32), 49, 0, 0));
+        return (CFont*)Module1.CGdiObject_FromHandle((void*)SendMessageA(*(int*)((byte*)b + 32), 49, 0, 0));
     }
 
     internal static CFont* FontFromHandle(HFONT__* hFont)
     {
-        return (CFont*)Module1.abao((void*)hFont);
+        return (CFont*)Module1.CGdiObject_FromHandle((void*)hFont);
     }
 
     internal static CImageList* GetListImageList(CListCtrl* b, int nImageList)
     {
-        return Module1.aban(SendMessageA(*(int*)((byte*)b + 32), 4098, (uint)nImageList, 0));
+        return Module1.CImageList_FromHandle(SendMessageA(*(int*)((byte*)b + 32), 4098, (uint)nImageList, 0));
     }
 
     internal static CImageList* SetListImageList(CListCtrl* b, CImageList* pImageList, int nImageListType)
@@ -821,7 +823,7 @@ internal unsafe partial class Module1
         {
             c = *(_IMAGELIST**)((byte*)pImageList + 4);
         }
-        return Module1.aban(SendMessageA(*(int*)((byte*)b + 32), 4099, (uint)nImageListType, (int)c));
+        return Module1.CImageList_FromHandle(SendMessageA(*(int*)((byte*)b + 32), 4099, (uint)nImageListType, (int)c));
     }
 
     internal static int GetListItem(CListCtrl* b, tagLVITEMA* pItem)
@@ -831,27 +833,27 @@ internal unsafe partial class Module1
 
     internal static void OnLButtonDown(CWnd* b, uint nFlags, CPoint point)
     {
-        Module1.aauz(b);
+        Module1.CWnd_Default(b);
     }
 
     internal static void OnLButtonUp(CWnd* b, uint nFlags, CPoint point)
     {
-        Module1.aauz(b);
+        Module1.CWnd_Default(b);
     }
 
     internal static void OnLButtonDblClk(CWnd* b, uint nFlags, CPoint point)
     {
-        Module1.aauz(b);
+        Module1.CWnd_Default(b);
     }
 
     internal static void OnRButtonDown(CWnd* b, uint nFlags, CPoint point)
     {
-        Module1.aauz(b);
+        Module1.CWnd_Default(b);
     }
 
     internal static void OnRButtonDblClk(CWnd* b, uint nFlags, CPoint point)
     {
-        Module1.aauz(b);
+        Module1.CWnd_Default(b);
     }
 
     internal static int SubItemHitTest(CListCtrl* b, tagLVHITTESTINFO* pInfo)
@@ -869,7 +871,7 @@ internal unsafe partial class Module1
         int f;
         c = *(int*)lpRect;
         f = *(int*)((byte*)lpRect + 4);
-        Module1.yba(b, c, f, *(int*)((byte*)lpRect + 8) - c, *(int*)((byte*)lpRect + 12) - f, bRepaint);
+        Module1.CWnd_MoveWindow(b, c, f, *(int*)((byte*)lpRect + 8) - c, *(int*)((byte*)lpRect + 12) - f, bRepaint);
     }
 
     internal static void CopyRectFrom(CRect* b, tagRECT* srcRect)
@@ -922,7 +924,7 @@ internal unsafe partial class Module1
     /// </summary>
     internal static int SetListItemData(CListCtrl* b, int nItem, uint dwData)
     {
-        return Module1.yak(b, nItem, 0, 4, null, 0, 0, 0, (int)dwData);
+        return Module1.CListCtrl_SetItem(b, nItem, 0, 4, null, 0, 0, 0, (int)dwData);
     }
 
     internal static int InsertColumn(CListCtrl* b, int nCol, tagLVCOLUMNA* pColumn)
@@ -932,7 +934,7 @@ internal unsafe partial class Module1
 
     internal static int InsertItem(CListCtrl* b, int nItem, sbyte* lpszItem, int nImage)
     {
-        return Module1.ybj(b, 3, nItem, lpszItem, 0, 0, nImage, 0);
+        return Module1.CListCtrl_InsertItem(b, 3, nItem, lpszItem, 0, 0, nImage, 0);
     }
 
     internal static int InsertItem(CListCtrl* b, tagLVITEMA* pItem)
@@ -961,10 +963,10 @@ internal unsafe partial class Module1
 
     internal static int InsertItem(CListCtrl* b, int nItem, sbyte* lpszItem)
     {
-        return Module1.ybj(b, 1, nItem, lpszItem, 0, 0, 0, 0);
+        return Module1.CListCtrl_InsertItem(b, 1, nItem, lpszItem, 0, 0, 0, 0);
     }
 
-    internal static ATL.aj* StringArrayElementAt(CStringArray* b, int nIndex)
+    internal static ATL.CString* StringArrayElementAt(CStringArray* b, int nIndex)
     {
         int c;
         if (nIndex >= 0)
@@ -972,14 +974,14 @@ internal unsafe partial class Module1
             c = *(int*)((byte*)b + 8);
             if (nIndex < c)
             {
-                return (ATL.aj*) (nIndex * 4 + *(int*)((byte*)b + 4));
+                return (ATL.CString*) (nIndex * 4 + *(int*)((byte*)b + 4));
             }
         }
         AfxThrowInvalidArgException();
         return null;
     }
 
-    internal static ATL.aj* StringArrayGetAt(CStringArray* b, int nIndex)
+    internal static ATL.CString* StringArrayGetAt(CStringArray* b, int nIndex)
     {
         int c;
         if (nIndex >= 0)
@@ -987,7 +989,7 @@ internal unsafe partial class Module1
             c = *(int*)((byte*)b + 8);
             if (nIndex < c)
             {
-                return (ATL.aj*) (nIndex * 4 + *(int*)((byte*)b + 4));
+                return (ATL.CString*) (nIndex * 4 + *(int*)((byte*)b + 4));
             }
         }
         AfxThrowInvalidArgException();
@@ -1116,24 +1118,24 @@ internal unsafe partial class Module1
 
     internal static void SelDocToPrintDoDataExchange(CSelDocToPrintDlg* b, CDataExchange* pDX)
     {
-        Module1.DDX_Text(pDX, 1128, (ATL.aj*)((byte*)b + 116));
+        Module1.DDX_Text(pDX, 1128, (ATL.CString*)((byte*)b + 116));
         Module1.DDX_Radio(pDX, 1129, (int*)((byte*)b + 120));
         Module1.DDX_Radio(pDX, 1131, (int*)((byte*)b + 124));
     }
 
     internal static AFX_MSGMAP* SelDocToPrintGetMessageMap(CSelDocToPrintDlg* b)
     {
-        return Module1.ycy();
+        return Module1.CSelDocToPrintDlg_GetThisMessageMap();
     }
 
     /// <summary>
     /// Both radio groups start on their second button (index 1). The fields are written before the
-    /// aatz call. Returning 1 leaves focus to the system.
+    /// CWnd_UpdateData call. Returning 1 leaves focus to the system.
     /// </summary>
     internal static int SelDocToPrintOnInitDialog(CSelDocToPrintDlg* b)
     {
         HICON__* c;
-        Module1.aawj((CDialog*)b);
+        Module1.CDialog_OnInitDialog((CDialog*)b);
         Module1.AfxGetModuleState();
         c = LoadIconA(Module1.AfxFindResourceHandle((sbyte*) 172, (sbyte*) 14), (sbyte*) 172);
         *(HICON__**)((byte*)b + 128) = c;
@@ -1142,20 +1144,20 @@ internal unsafe partial class Module1
         SendMessageA(*(int*)((byte*)b + 32), 128, 0, *(int*)((byte*)b + 128));
         *(int*)((byte*)b + 120) = 1;
         *(int*)((byte*)b + 124) = 1;
-        Module1.aatz((CWnd*)b, 0);
+        Module1.CWnd_UpdateData((CWnd*)b, 0);
         return 1;
     }
 
     internal static void SelDocToPrintSelectSecondOption(CSelDocToPrintDlg* b)
     {
         *(int*)((byte*)b + 120) = 1;
-        Module1.aatz((CWnd*)b, 0);
+        Module1.CWnd_UpdateData((CWnd*)b, 0);
     }
 
     internal static void SelDocToPrintSelectFirstOption(CSelDocToPrintDlg* b)
     {
         *(int*)((byte*)b + 120) = 0;
-        Module1.aatz((CWnd*)b, 0);
+        Module1.CWnd_UpdateData((CWnd*)b, 0);
     }
 
     internal static void SelExcelIntervalDoDataExchange(CSelExcelInterval* b, CDataExchange* pDX)
@@ -1165,12 +1167,12 @@ internal unsafe partial class Module1
 
     internal static AFX_MSGMAP* SelExcelIntervalGetMessageMap(CSelExcelInterval* b)
     {
-        return Module1.yeg();
+        return Module1.CSelExcelInterval_GetThisMessageMap();
     }
 
     /// <summary>
     /// The handle at +160 belongs to the control bound at +128 in SelExcelIntervalDoDataExchange.
-    /// Finding no item leaves the window from aatw(b, 1) as it is.
+    /// Finding no item leaves the window from CWnd_GetDlgItem(b, 1) as it is.
     /// </summary>
     internal static void SelExcelIntervalOnListClick(CSelExcelInterval* b, tagNMHDR* pNMHDR, int* pResult)
     {
@@ -1178,7 +1180,7 @@ internal unsafe partial class Module1
         c = Module1.SendMessageA(*(int*)((byte*)b + 160), 4108, uint.MaxValue, 0x00000002);
         if (c != -1)
         {
-            Module1.aaua(Module1.aatw((CWnd*)b, 1), 1);
+            Module1.CWnd_EnableWindow(Module1.CWnd_GetDlgItem((CWnd*)b, 1), 1);
         }
         *pResult = 0;
     }
@@ -1193,7 +1195,7 @@ internal unsafe partial class Module1
     /// </summary>
     internal static void SetPaneOnOff(XStatusBar* b, int ix, uint on, uint off)
     {
-        Module1.aakb(Module1.aaku(b, ix), on, off);
+        Module1.XPaneInfo_SetFgColor(Module1.XStatusBar_GetPaneInfo(b, ix), on, off);
         InvalidateRect(*(int*)((byte*)b + 32), null, 0);
     }
 
@@ -1234,7 +1236,7 @@ internal unsafe partial class Module1
         Module1.DDX_Control(pDX, 1193, (CWnd*)((byte*)b + 1596));
         Module1.DDX_Control(pDX, 1178, (CWnd*)((byte*)b + 1732));
         Module1.DDX_Control(pDX, 1192, (CWnd*)((byte*)b + 1820));
-        Module1.DDX_Text(pDX, 1226, (ATL.aj*)((byte*)b + 1940));
+        Module1.DDX_Text(pDX, 1226, (ATL.CString*)((byte*)b + 1940));
         Module1.DDX_Control(pDX, 1227, (CWnd*)((byte*)b + 2628));
         Module1.DDX_Control(pDX, 1265, (CWnd*)((byte*)b + 1956));
         // Control 1265 is bound both as a control and as a check state stored at +2040.
@@ -1250,7 +1252,7 @@ internal unsafe partial class Module1
 
     internal static AFX_MSGMAP* SelfPrgGetMessageMap(CSelfPrgDlg* b)
     {
-        return Module1.yft();
+        return Module1.CSelfPrgDlg_GetThisMessageMap();
     }
 
     internal static void SelfPrgOnListNotify(CSelfPrgDlg* b, tagNMHDR* pNMHDR, int* pResult)
@@ -1261,17 +1263,17 @@ internal unsafe partial class Module1
     internal static int SelfPrgPreTranslateMessage(CSelfPrgDlg* b, tagMSG* pMsg)
     {
         // Escape pressed (WM_KEYDOWN 256 with VK_ESCAPE 27) is swallowed, so it does not close the
-        // dialog; every other message goes through abba.
+        // dialog; every other message goes through CDialog_PreTranslateMessage.
         if (*(int*)((byte*)pMsg + 4) == 256 && *(int*)((byte*)pMsg + 8) == 27)
         {
             return 1;
         }
-        return Module1.abba((CDialog*)b, pMsg);
+        return Module1.CDialog_PreTranslateMessage((CDialog*)b, pMsg);
     }
 
     internal static void SelfPrgOnDestroy(CSelfPrgDlg* b)
     {
-        Module1.aawh((CWnd*)b);
+        Module1.CWnd_OnDestroy((CWnd*)b);
     }
 
     internal static void SelfPrgOnListClick(CSelfPrgDlg* b, tagNMHDR* pNMHDR, int* pResult)

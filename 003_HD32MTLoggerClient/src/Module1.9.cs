@@ -30,7 +30,7 @@ internal partial class Module1
                 {
                     // The first nonzero result stops the scan. That page number is stored as the
                     // current page, so later code works on the page that failed.
-                    result = yiz(dialog, 1);
+                    result = SelfPrgDlg_CheckPage(dialog, 1);
                     if (result != 0)
                     {
                         *(int*)((nint)dialog + 1816) = page;
@@ -50,14 +50,14 @@ internal partial class Module1
         {
             SendMessageA((HWND__*)*(int*)((nint)dialog + 1764), 4912u, (uint)previousFocus, 0);
         }
-        aatz((CWnd*)dialog, 0);
+        CWnd_UpdateData((CWnd*)dialog, 0);
         return result;
     }
 
     internal static unsafe void SelfPrgDlg_RefreshAllPages(CSelfPrgDlg* dialog)
     {
         *(int*)((nint)dialog + 41140) = 1;
-        yhi(dialog, -1);
+        SelfPrgDlg_RefreshPage(dialog, -1);
         *(int*)((nint)dialog + 41140) = 0;
     }
 
@@ -78,7 +78,7 @@ internal partial class Module1
             // The page index comes from the table at 42404 using the current page, and picks the
             // 24-byte page record whose text field receives the edit text.
             int pageIndex = *(int*)(currentPage * 4 + (nint)dialog + 42404);
-            aavd((CWnd*)((nint)dialog + 284), (ATL.aj*)((nint)dialog + pageIndex * 24 + 42452));
+            CWnd_SetWindowText((CWnd*)((nint)dialog + 284), (ATL.CString*)((nint)dialog + pageIndex * 24 + 42452));
             yhq(dialog);
         }
     }
@@ -87,9 +87,9 @@ internal partial class Module1
     {
     }
 
-    internal static unsafe void PrintDialog_CallDialogBase(CPrintDialog* dialog)
+    internal static unsafe void PrintDialog_Destruct(CPrintDialog* dialog)
     {
-        aatx((CDialog*)dialog);
+        CDialog_Destruct((CDialog*)dialog);
     }
 
     /// <summary>
@@ -103,44 +103,44 @@ internal partial class Module1
         {
             case 0:
                 *(int*)((nint)dialog + 42692) = 0;
-                aaua((CWnd*)((nint)dialog + 956), 1);
-                aaua((CWnd*)((nint)dialog + 1040), 1);
-                aaua((CWnd*)((nint)dialog + 1376), 1);
-                aaua((CWnd*)((nint)dialog + 1596), 1);
-                aaua((CWnd*)((nint)dialog + 284), 1);
-                aaua((CWnd*)((nint)dialog + 872), 1);
-                aaua((CWnd*)((nint)dialog + 1124), 1);
-                aaua((CWnd*)((nint)dialog + 1208), 1);
-                aaua((CWnd*)((nint)dialog + 1292), 1);
-                aaua((CWnd*)((nint)dialog + 1460), 1);
-                aaua((CWnd*)((nint)dialog + 1732), 1);
-                aaua((CWnd*)((nint)dialog + 1820), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 956), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1040), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1376), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1596), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 284), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 872), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1124), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1208), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1292), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1460), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1732), 1);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1820), 1);
                 break;
             case 1:
                 *(int*)((nint)dialog + 42692) = 1;
-                aaua((CWnd*)((nint)dialog + 956), 0);
-                aaua((CWnd*)((nint)dialog + 1040), 0);
-                aaua((CWnd*)((nint)dialog + 1376), 0);
-                aaua((CWnd*)((nint)dialog + 1596), 0);
-                aaua((CWnd*)((nint)dialog + 1124), 0);
-                aaua((CWnd*)((nint)dialog + 1208), 0);
-                aaua((CWnd*)((nint)dialog + 1292), 0);
-                aaua((CWnd*)((nint)dialog + 1460), 0);
-                aaua((CWnd*)((nint)dialog + 1732), 0);
-                aaua((CWnd*)((nint)dialog + 1820), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 956), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1040), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1376), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1596), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1124), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1208), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1292), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1460), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1732), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1820), 0);
                 break;
             case 2:
                 *(int*)((nint)dialog + 42692) = 1;
-                aaua((CWnd*)((nint)dialog + 284), 0);
-                aaua((CWnd*)((nint)dialog + 872), 0);
-                aaua((CWnd*)((nint)dialog + 1124), 0);
-                aaua((CWnd*)((nint)dialog + 1208), 0);
-                aaua((CWnd*)((nint)dialog + 1292), 0);
-                aaua((CWnd*)((nint)dialog + 1460), 0);
-                aaua((CWnd*)((nint)dialog + 1732), 0);
-                aaua((CWnd*)((nint)dialog + 1820), 0);
-                aaua((CWnd*)((nint)dialog + 1596), 0);
-                aaua((CWnd*)((nint)dialog + 1376), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 284), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 872), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1124), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1208), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1292), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1460), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1732), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1820), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1596), 0);
+                CWnd_EnableWindow((CWnd*)((nint)dialog + 1376), 0);
                 break;
         }
     }
@@ -150,7 +150,7 @@ internal partial class Module1
         HWND__* comboWindow = (HWND__*)*(int*)((nint)dialog + 2076);
         // CB_GETCURSEL gives the selected index. A combo with no selection yields -1, which is
         // passed on unchanged.
-        aava((CComboBox*)((nint)dialog + 2044), SendMessageA(comboWindow, 327u, 0u, 0), (ATL.aj*)((nint)dialog + 38680));
+        ComboBox_GetLBText((CComboBox*)((nint)dialog + 2044), SendMessageA(comboWindow, 327u, 0u, 0), (ATL.CString*)((nint)dialog + 38680));
         yit(dialog);
     }
 
@@ -176,9 +176,9 @@ internal partial class Module1
         return AbortDoc((HDC__*)*(int*)((nint)dc + 4));
     }
 
-    internal static unsafe void CommonDialog_CallDialogBase(CCommonDialog* dialog)
+    internal static unsafe void CommonDialog_Destruct(CCommonDialog* dialog)
     {
-        aatx((CDialog*)dialog);
+        CDialog_Destruct((CDialog*)dialog);
     }
 
     internal static unsafe int TabCtrl_DeleteItem(CTabCtrl* tabCtrl, int nItem)
@@ -193,7 +193,7 @@ internal partial class Module1
 
     internal static unsafe int TabCtrl_InsertItem(CTabCtrl* tabCtrl, int nItem, sbyte* lpszItem)
     {
-        return yji(tabCtrl, 1u, nItem, lpszItem, 0, 0);
+        return TabCtrl_InsertItem(tabCtrl, 1u, nItem, lpszItem, 0, 0);
     }
 
     internal static unsafe int TabCtrl_DeleteAllItems(CTabCtrl* tabCtrl)
@@ -233,86 +233,86 @@ internal partial class Module1
         {
             if (*(int*)((nint)button + 116) != 0)
             {
-                lxb((CCeXDib*)((nint)button + 1432), dc, 1u, 1u);
+                CCeXDib_Draw((CCeXDib*)((nint)button + 1432), dc, 1u, 1u);
             }
             else
             {
-                lxb((CCeXDib*)((nint)button + 1432), dc, 0u, 0u);
+                CCeXDib_Draw((CCeXDib*)((nint)button + 1432), dc, 0u, 0u);
             }
         }
         else
         {
-            lxb((CCeXDib*)((nint)button + 1228), dc, 0u, 0u);
+            CCeXDib_Draw((CCeXDib*)((nint)button + 1228), dc, 0u, 0u);
         }
         return 0u;
     }
 
     internal static unsafe uint ShadeButton_OnDrawBorder(CShadeButtonST* button, CDC* pDC, CRect* pRect)
     {
-        lvc((CButtonST*)button, pDC, pRect);
+        CButtonST_OnDrawBorder((CButtonST*)button, pDC, pRect);
         return 0u;
     }
 
     internal static unsafe void SocketClient_OnClose(CSocketClient* socket, int nErrorCode)
     {
-        abbj((CAsyncSocket*)socket, nErrorCode);
+        CAsyncSocket_OnClose((CAsyncSocket*)socket, nErrorCode);
     }
 
     internal static unsafe void SocketClient_OnConnect(CSocketClient* socket, int nErrorCode)
     {
-        abbi((CAsyncSocket*)socket, nErrorCode);
+        CAsyncSocket_OnConnect((CAsyncSocket*)socket, nErrorCode);
     }
 
     internal static unsafe void SocketClient_OnReceive(CSocketClient* socket, int nErrorCode)
     {
-        abbf((CAsyncSocket*)socket, nErrorCode);
+        CAsyncSocket_OnReceive((CAsyncSocket*)socket, nErrorCode);
     }
 
     internal static unsafe void SockListener_OnAccept(CSockListener* listener, int nErrorCode)
     {
-        abbm((CAsyncSocket*)listener, nErrorCode);
+        CAsyncSocket_OnAccept((CAsyncSocket*)listener, nErrorCode);
     }
 
     internal static unsafe void SockListener_OnClose(CSockListener* listener, int nErrorCode)
     {
-        abbj((CAsyncSocket*)listener, nErrorCode);
+        CAsyncSocket_OnClose((CAsyncSocket*)listener, nErrorCode);
     }
 
     internal static unsafe void SockListener_OnSend(CSockListener* listener, int nErrorCode)
     {
-        abbg((CAsyncSocket*)listener, nErrorCode);
+        CAsyncSocket_OnSend((CAsyncSocket*)listener, nErrorCode);
     }
 
     internal static unsafe int SockListener_Send(CSockListener* listener, void* lpBuf, int nBufLen, int nFlags)
     {
-        return abbh((CSocket*)listener, lpBuf, nBufLen, nFlags);
+        return CSocket_Send((CSocket*)listener, lpBuf, nBufLen, nFlags);
     }
 
     internal static unsafe int SockListener_Receive(CSockListener* listener, void* lpBuf, int nBufLen, int nFlags)
     {
-        return aazi((CSocket*)listener, lpBuf, nBufLen, nFlags);
+        return CSocket_Receive((CSocket*)listener, lpBuf, nBufLen, nFlags);
     }
 
     internal static unsafe void SockListener_OnReceive(CSockListener* listener, int nErrorCode)
     {
-        abbf((CAsyncSocket*)listener, nErrorCode);
+        CAsyncSocket_OnReceive((CAsyncSocket*)listener, nErrorCode);
     }
 
-    internal static unsafe void SocketServerArray_RemoveAll(bd* array)
+    internal static unsafe void SocketServerArray_RemoveAll(SocketServerArray* array)
     {
-        kzp(array, 0, -1);
+        SocketServerArray_SetSize(array, 0, -1);
     }
 
-    internal static unsafe int SocketServerArray_Add(bd* array, CSocketServer* newElement)
+    internal static unsafe int SocketServerArray_Add(SocketServerArray* array, CSocketServer* newElement)
     {
         int index = *(int*)((nint)array + 8);
-        ynl(array, index, newElement);
+        SocketServerArray_SetAtGrow(array, index, newElement);
         return index;
     }
 
     internal static unsafe AFX_MSGMAP* StaticDraw_GetMessageMap(CStaticDraw* control)
     {
-        return ynq();
+        return CStaticDraw_GetThisMessageMap();
     }
 
     /// <summary>
@@ -328,13 +328,13 @@ internal partial class Module1
         double range = dUpper - dLower;
         *(double*)((nint)control + 184) = range;
         *(double*)((nint)control + 192) = *(int*)((nint)control + 160) / range;
-        ynz(control);
+        StaticDraw_InvalidateCtrl(control);
     }
 
     internal static unsafe void StaticDraw_SetGridColor(CStaticDraw* control, uint color)
     {
         *(int*)((nint)control + 104) = (int)color;
-        ynz(control);
+        StaticDraw_InvalidateCtrl(control);
     }
 
     internal static unsafe void StaticDraw_SetPlotColor(CStaticDraw* control, uint color)
@@ -343,10 +343,10 @@ internal partial class Module1
         CGdiObject* pen = (CGdiObject*)((nint)control + 232);
         // The old pen is deleted before a new solid pen is made in the stored color. This keeps
         // one GDI pen alive per control.
-        aavv(pen);
+        CGdiObject_DeleteObject(pen);
         uint penColor = (uint)(*(int*)((nint)control + 108));
-        aavg(pen, (void*)CreatePen(0, 0, penColor));
-        ynz(control);
+        CGdiObject_Attach(pen, (void*)CreatePen(0, 0, penColor));
+        StaticDraw_InvalidateCtrl(control);
     }
 
     internal static unsafe void StaticDraw_SetBackgroundColor(CStaticDraw* control, uint color)
@@ -354,26 +354,26 @@ internal partial class Module1
         *(int*)((nint)control + 100) = (int)color;
         CGdiObject* brush = (CGdiObject*)((nint)control + 240);
         // The old brush is deleted before the new one is made, as with the plot pen.
-        aavv(brush);
+        CGdiObject_DeleteObject(brush);
         uint brushColor = (uint)(*(int*)((nint)control + 100));
-        aavg(brush, (void*)CreateSolidBrush(brushColor));
-        ynz(control);
+        CGdiObject_Attach(brush, (void*)CreateSolidBrush(brushColor));
+        StaticDraw_InvalidateCtrl(control);
     }
 
     internal static unsafe double StaticDraw_AppendPoint(CStaticDraw* control, double dNewPoint)
     {
         // Only the newest point is kept here. The previous value is returned so the caller can
-        // join the two, and yoc draws the step before the full repaint.
+        // join the two, and StaticDraw_DrawPoint draws the step before the full repaint.
         double previousPoint = *(double*)((nint)control + 112);
         *(double*)((nint)control + 112) = dNewPoint;
-        yoc(control);
+        StaticDraw_DrawPoint(control);
         InvalidateRect((HWND__*)*(int*)((nint)control + 32), null, 1);
         return previousPoint;
     }
 
     internal static unsafe void StaticDraw_OnSize(CStaticDraw* control, uint nType, int cx, int cy)
     {
-        aauz((CWnd*)control);
+        CWnd_Default((CWnd*)control);
         CRect* clientRect = (CRect*)((nint)control + 200);
         GetClientRect((HWND__*)*(int*)((nint)control + 32), (tagRECT*)clientRect);
         *(int*)((nint)control + 152) = *(int*)((nint)clientRect + 12) - *(int*)((nint)clientRect + 4);
@@ -390,19 +390,19 @@ internal partial class Module1
 
     internal static unsafe void StaticDraw_Reset(CStaticDraw* control)
     {
-        ynz(control);
+        StaticDraw_InvalidateCtrl(control);
     }
 
     internal static unsafe AFX_MSGMAP* GroupBox_GetMessageMap(CSxGroupBox* groupBox)
     {
-        return yoj();
+        return CSxGroupBox_GetThisMessageMap();
     }
 
     internal static unsafe void GroupBox_PreSubclassWindow(CSxGroupBox* groupBox)
     {
-        aavd((CWnd*)groupBox, (ATL.aj*)((nint)groupBox + 116));
-        uint style = aayr((CWnd*)groupBox);
-        uint exStyle = abbs((CWnd*)groupBox);
+        CWnd_SetWindowText((CWnd*)groupBox, (ATL.CString*)((nint)groupBox + 116));
+        uint style = CWnd_GetStyle((CWnd*)groupBox);
+        uint exStyle = CWnd_GetExStyle((CWnd*)groupBox);
         // BS_LEFT, BS_RIGHT and BS_CENTER share bits 0x300. No alignment bits (0) counts as left,
         // so the stored alignment is always one of 256, 512 or 768.
         uint alignment = style & 768u;
@@ -421,7 +421,7 @@ internal partial class Module1
         tagRECT* frame = (tagRECT*)((nint)groupBox + 136);
         GetWindowRect((HWND__*)*(int*)((nint)groupBox + 32), frame);
         // The window rect is changed to the parent's coordinates before the frame is made smaller.
-        aams((CWnd*)groupBox, frame);
+        CWnd_ScreenToClient((CWnd*)groupBox, frame);
         uint modalFrame = exStyle & 1u;
         // WS_EX_DLGMODALFRAME draws a double edge, so the frame shrinks by twice
         // SM_CXEDGE/SM_CYEDGE. Left is then pulled back 1 px.
@@ -472,7 +472,7 @@ internal partial class Module1
         }
         // The base class runs only after the frame and styles are recorded, so it sees the window
         // already set up.
-        aaxt((CWnd*)groupBox);
+        CWnd_PreSubclassWindow((CWnd*)groupBox);
     }
 
     internal static unsafe void GroupBox_SetBackgroundColors(CSxGroupBox* groupBox, uint color1, uint color2, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool redraw)
@@ -572,7 +572,7 @@ internal partial class Module1
 
     internal static unsafe int Pen_CreateExtended(CPen* pen, int nPenStyle, int nWidth, tagLOGBRUSH* pLogBrush, int nStyleCount, uint* lpStyle)
     {
-        return aavg((CGdiObject*)pen, (void*)ExtCreatePen((uint)nPenStyle, (uint)nWidth, pLogBrush, (uint)nStyleCount, lpStyle));
+        return CGdiObject_Attach((CGdiObject*)pen, (void*)ExtCreatePen((uint)nPenStyle, (uint)nWidth, pLogBrush, (uint)nStyleCount, lpStyle));
     }
 
     internal static unsafe int Brush_GetLogBrush(CBrush* brush, tagLOGBRUSH* pLogBrush)
@@ -593,7 +593,7 @@ internal partial class Module1
         DDX_Control(pDX, 1177, (CWnd*)((nint)page + 288));
         DDX_Control(pDX, 1, (CWnd*)((nint)page + 372));
         DDX_Control(pDX, 1099, (CWnd*)((nint)page + 456));
-        DDX_Text(pDX, 1159, (ATL.aj*)((nint)page + 540));
+        DDX_Text(pDX, 1159, (ATL.CString*)((nint)page + 540));
         // DDX_Radio starts its group at control 1176, so 0 means the first radio and 1 the second.
         // The two handlers below set that index.
         DDX_Radio(pDX, 1176, (int*)((nint)page + 544));
@@ -602,28 +602,28 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* TablePage_GetMessageMap(TablePage* page)
     {
-        return yqd();
+        return TablePage_GetThisMessageMap();
     }
 
     internal static unsafe void TablePage_OnSecondRadio(TablePage* page)
     {
-        aaua((CWnd*)((nint)page + 372), 1);
+        CWnd_EnableWindow((CWnd*)((nint)page + 372), 1);
         *(int*)((nint)page + 544) = 1;
     }
 
     internal static unsafe void TablePage_OnFirstRadio(TablePage* page)
     {
-        aaua((CWnd*)((nint)page + 372), 1);
+        CWnd_EnableWindow((CWnd*)((nint)page + 372), 1);
         *(int*)((nint)page + 544) = 0;
     }
 
-    internal static unsafe ATL.aj* StringArray_ElementAt(CStringArray* array, int nIndex)
+    internal static unsafe ATL.CString* StringArray_ElementAt(CStringArray* array, int nIndex)
     {
         // Indexes outside 0..count-1 throw through AfxThrowInvalidArgException. The null return
         // after it is never reached.
         if (nIndex >= 0 && nIndex < *(int*)((nint)array + 8))
         {
-            return (ATL.aj*)(nIndex * 4 + *(int*)((nint)array + 4));
+            return (ATL.CString*)(nIndex * 4 + *(int*)((nint)array + 4));
         }
         AfxThrowInvalidArgException();
         return null;
@@ -657,8 +657,8 @@ internal partial class Module1
         DDX_Control(pDX, 1253, (CWnd*)((nint)dialog + 4376));
         DDX_Control(pDX, 1254, (CWnd*)((nint)dialog + 4460));
         DDX_Control(pDX, 1255, (CWnd*)((nint)dialog + 4544));
-        DDX_Text(pDX, 1160, (ATL.aj*)((nint)dialog + 5460));
-        DDX_Text(pDX, 1161, (ATL.aj*)((nint)dialog + 5464));
+        DDX_Text(pDX, 1160, (ATL.CString*)((nint)dialog + 5460));
+        DDX_Text(pDX, 1161, (ATL.CString*)((nint)dialog + 5464));
         DDX_Control(pDX, 1266, (CWnd*)((nint)dialog + 5484));
         DDX_Control(pDX, 1267, (CWnd*)((nint)dialog + 6712));
         DDX_Control(pDX, 1268, (CWnd*)((nint)dialog + 7940));
@@ -671,63 +671,63 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* TestOScopeDlg_GetMessageMap(CTestOScopeDlg* dialog)
     {
-        return yrp();
+        return CTestOScopeDlg_GetThisMessageMap();
     }
 
     internal static unsafe void TestOScopeDlg_OnDestroy(CTestOScopeDlg* dialog)
     {
         yrt(dialog);
-        aawh((CWnd*)dialog);
+        CWnd_OnDestroy((CWnd*)dialog);
     }
 
     internal static unsafe void TestOScopeDlg_OnMouseEvent(CTestOScopeDlg* dialog, uint nFlags, CPoint point)
     {
-        aauz((CWnd*)dialog);
+        CWnd_Default((CWnd*)dialog);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel0(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 0);
+        TestOScopeDlg_SelectChannel(dialog, 0);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel1(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 1);
+        TestOScopeDlg_SelectChannel(dialog, 1);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel2(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 2);
+        TestOScopeDlg_SelectChannel(dialog, 2);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel3(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 3);
+        TestOScopeDlg_SelectChannel(dialog, 3);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel4(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 4);
+        TestOScopeDlg_SelectChannel(dialog, 4);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel5(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 5);
+        TestOScopeDlg_SelectChannel(dialog, 5);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel6(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 6);
+        TestOScopeDlg_SelectChannel(dialog, 6);
     }
 
     internal static unsafe void TestOScopeDlg_SelectChannel7(CTestOScopeDlg* dialog)
     {
-        yse(dialog, 7);
+        TestOScopeDlg_SelectChannel(dialog, 7);
     }
 
     internal static unsafe void Wnd_OnMouseEvent(CWnd* window, uint nFlags, CPoint point)
     {
-        aauz(window);
+        CWnd_Default(window);
     }
 
     internal static unsafe CObject* ToolBarImage_CreateObject()
@@ -739,14 +739,14 @@ internal partial class Module1
         CToolBarImage* toolBar;
         try
         {
-            toolBar = memory != null ? ytj(memory) : null;
+            toolBar = memory != null ? ToolBarImage_Construct(memory) : null;
             constructed = true;
         }
         finally
         {
             if (!constructed)
             {
-                ___CxxCallUnwindDelDtor((delegate*<void*, void>)&LoggerClient.Module1.lam, (void*)memory);
+                ___CxxCallUnwindDelDtor((delegate*<void*, void>)&LoggerClient.Module1.CObject_Delete, (void*)memory);
             }
         }
         return (CObject*)toolBar;
@@ -754,12 +754,12 @@ internal partial class Module1
 
     internal static unsafe CRuntimeClass* ToolBarImage_GetBaseClass()
     {
-        return abag();
+        return CFrameWnd_GetThisClass();
     }
 
     internal static unsafe AFX_MSGMAP* ToolBarImage_GetMessageMap(CToolBarImage* toolBar)
     {
-        return ytn();
+        return CToolBarImage_GetThisMessageMap();
     }
 
     internal static unsafe void ToolBarImage_LoadImages(CToolBarImage* toolBar, uint normalBitmap, uint disabledBitmap, uint hotBitmap, uint imageWidth, uint maskColor)
@@ -767,19 +767,19 @@ internal partial class Module1
         CImageList* normalImages = (CImageList*)((nint)toolBar + 228);
         CImageList* disabledImages = (CImageList*)((nint)toolBar + 212);
         CImageList* hotImages = (CImageList*)((nint)toolBar + 220);
-        ytp(normalBitmap, normalImages, imageWidth, maskColor);
-        ytp(disabledBitmap, disabledImages, imageWidth, maskColor);
-        ytp(hotBitmap, hotImages, imageWidth, maskColor);
+        ToolBarImage_LoadImageList(normalBitmap, normalImages, imageWidth, maskColor);
+        ToolBarImage_LoadImageList(disabledBitmap, disabledImages, imageWidth, maskColor);
+        ToolBarImage_LoadImageList(hotBitmap, hotImages, imageWidth, maskColor);
         // The toolbar control window sits at offset 236, and its HWND at 32 within it.
         HWND__* toolBarWindow = (HWND__*)*(int*)((nint)toolBar + 236 + 32);
         // The three lists are handed to the toolbar as normal, disabled and hot images. The
         // previous lists it returns are only wrapped and not destroyed here.
         int normalHandle = normalImages == null ? 0 : *(int*)((nint)normalImages + 4);
-        aban((_IMAGELIST*)SendMessageA(toolBarWindow, 1072u, 0u, normalHandle));
+        CImageList_FromHandle((_IMAGELIST*)SendMessageA(toolBarWindow, 1072u, 0u, normalHandle));
         int disabledHandle = disabledImages == null ? 0 : *(int*)((nint)disabledImages + 4);
-        aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBar + 236 + 32), 1078u, 0u, disabledHandle));
+        CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBar + 236 + 32), 1078u, 0u, disabledHandle));
         int hotHandle = hotImages == null ? 0 : *(int*)((nint)hotImages + 4);
-        aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBar + 236 + 32), 1076u, 0u, hotHandle));
+        CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBar + 236 + 32), 1076u, 0u, hotHandle));
     }
 
     internal static unsafe void ToolBarImage_EnableButton(CToolBarImage* toolBar, int buttonId, int enable)
@@ -805,19 +805,19 @@ internal partial class Module1
     internal static unsafe CImageList* ToolBarCtrl_SetHotImageList(CToolBarCtrl* toolBarCtrl, CImageList* pImageList)
     {
         int imageListHandle = pImageList == null ? 0 : *(int*)((nint)pImageList + 4);
-        return aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1076u, 0u, imageListHandle));
+        return CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1076u, 0u, imageListHandle));
     }
 
     internal static unsafe CImageList* ToolBarCtrl_SetDisabledImageList(CToolBarCtrl* toolBarCtrl, CImageList* pImageList)
     {
         int imageListHandle = pImageList == null ? 0 : *(int*)((nint)pImageList + 4);
-        return aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1078u, 0u, imageListHandle));
+        return CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1078u, 0u, imageListHandle));
     }
 
     internal static unsafe CImageList* ToolBarCtrl_SetImageList(CToolBarCtrl* toolBarCtrl, CImageList* pImageList)
     {
         int imageListHandle = pImageList == null ? 0 : *(int*)((nint)pImageList + 4);
-        return aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1072u, 0u, imageListHandle));
+        return CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)toolBarCtrl + 32), 1072u, 0u, imageListHandle));
     }
 
     internal static unsafe CToolBarCtrl* ToolBar_GetToolBarCtrl(CToolBar* toolBar)
@@ -838,12 +838,12 @@ internal partial class Module1
         // only a module loaded here is marked.
         if (*(int*)((nint)wrapper + 4) == 0)
         {
-            ATL.at* moduleName = (ATL.at*)((nint)wrapper + 12);
-            HINSTANCE__* module = GetModuleHandleA(abbu(moduleName));
+            ATL.CSimpleString* moduleName = (ATL.CSimpleString*)((nint)wrapper + 12);
+            HINSTANCE__* module = GetModuleHandleA(CSimpleString_GetString(moduleName));
             *(int*)((nint)wrapper + 4) = (int)module;
             if (module == null)
             {
-                HINSTANCE__* loadedModule = LoadLibraryA(abbu(moduleName));
+                HINSTANCE__* loadedModule = LoadLibraryA(CSimpleString_GetString(moduleName));
                 *(int*)((nint)wrapper + 4) = (int)loadedModule;
                 int loaded;
                 if ((nint)loadedModule == 0)
@@ -864,7 +864,7 @@ internal partial class Module1
 
     internal static unsafe AFX_MSGMAP* TreeListCtrl_GetMessageMap(CTreeListCtrl* listCtrl)
     {
-        return yuh();
+        return CTreeListCtrl_GetThisMessageMap();
     }
 
     internal static unsafe void TreeListCtrl_PreSubclassWindow(CTreeListCtrl* listCtrl)
@@ -876,18 +876,18 @@ internal partial class Module1
         // state list (LVSIL_STATE) so items can be indented.
         if (imageList == null || *(int*)((nint)imageList + 4) == 0)
         {
-            abaq(imageList, 875u, 16, 1, 255u);
+            CImageList_Create(imageList, 875u, 16, 1, 255u);
         }
         int imageListHandle = imageList == null ? 0 : *(int*)((nint)imageList + 4);
-        aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)listCtrl + 32), 4099u, 2u, imageListHandle));
-        aaxt((CWnd*)listCtrl);
+        CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)listCtrl + 32), 4099u, 2u, imageListHandle));
+        CWnd_PreSubclassWindow((CWnd*)listCtrl);
     }
 
     internal static unsafe int TreeListCtrl_Create(CTreeListCtrl* listCtrl, uint dwStyle, tagRECT* rect, CWnd* pParentWnd, uint nID)
     {
         // Returns 0 without any setup when the base create fails. Otherwise it applies the same
         // full-row select and image list as PreSubclassWindow.
-        if (abas((CListCtrl*)listCtrl, dwStyle, rect, pParentWnd, nID) == 0)
+        if (CListCtrl_Create((CListCtrl*)listCtrl, dwStyle, rect, pParentWnd, nID) == 0)
         {
             return 0;
         }
@@ -895,10 +895,10 @@ internal partial class Module1
         CImageList* imageList = (CImageList*)((nint)listCtrl + 84);
         if (imageList == null || *(int*)((nint)imageList + 4) == 0)
         {
-            abaq(imageList, 875u, 16, 1, 255u);
+            CImageList_Create(imageList, 875u, 16, 1, 255u);
         }
         int imageListHandle = imageList == null ? 0 : *(int*)((nint)imageList + 4);
-        aban((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)listCtrl + 32), 4099u, 2u, imageListHandle));
+        CImageList_FromHandle((_IMAGELIST*)SendMessageA((HWND__*)*(int*)((nint)listCtrl + 32), 4099u, 2u, imageListHandle));
         return 1;
     }
 
@@ -907,7 +907,7 @@ internal partial class Module1
     {
         // The vector's first, last and end pointers all start at null, so an empty vector needs no
         // storage.
-        std.vw* subItemTexts = (std.vw*)((nint)info + 8);
+        std.StringVector* subItemTexts = (std.StringVector*)((nint)info + 8);
         *(int*)((nint)subItemTexts + 4) = 0;
         *(int*)((nint)subItemTexts + 8) = 0;
         *(int*)((nint)subItemTexts + 12) = 0;
@@ -918,12 +918,12 @@ internal partial class Module1
     internal static unsafe void TreeListInfo_Destruct(tree_list_info* info)
     {
         // Frees the per-column text vector.
-        yvm((std.vw*)((nint)info + 8));
+        StringVector_Destruct((std.StringVector*)((nint)info + 8));
     }
 
     internal static unsafe int TreeListCtrl_ModifyItem(CTreeListCtrl* listCtrl, int nItem, int nSubItem, sbyte* lpszText)
     {
-        std.vw* subItemTexts = (std.vw*)((nint)yvh((std.vx*)((nint)listCtrl + 92), (uint)nItem) + 8);
+        std.StringVector* subItemTexts = (std.StringVector*)((nint)TreeListInfoVector_At((std.TreeListInfoVector*)((nint)listCtrl + 92), (uint)nItem) + 8);
         uint first = (uint)(*(int*)((nint)subItemTexts + 4));
         // An item with no texts, or a column past the vector's size, goes to the invalid-parameter
         // handler. The element count is (last-first)/4.
@@ -933,7 +933,7 @@ internal partial class Module1
         }
         // The stored text is updated before the list control, so the two agree when the control
         // repaints.
-        aatd((ATL.aj*)(nSubItem * 4 + *(int*)((nint)subItemTexts + 4)), lpszText);
-        return abav((CListCtrl*)listCtrl, nItem, nSubItem, lpszText);
+        CString_Assign((ATL.CString*)(nSubItem * 4 + *(int*)((nint)subItemTexts + 4)), lpszText);
+        return CListCtrl_SetItemText((CListCtrl*)listCtrl, nItem, nSubItem, lpszText);
     }
 }

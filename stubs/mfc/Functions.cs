@@ -1,7 +1,7 @@
 // Declarations-only stand-in of the native MFC host of 003_HD32MTLoggerClient: the MFC, Win32, C
 // run-time and the program's own native functions that the managed half calls, as extern
-// declarations in the decompiler's pattern, with the parameter and return types of their call sites.
-// The host is a 32-bit Windows program that cannot run here: nothing is implemented.
+// declarations in the decompiler's pattern, with the parameter and return types of their call
+// sites. The host is a 32-bit Windows program that cannot run here: nothing is implemented.
 
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
@@ -75,6 +75,126 @@ internal partial class Module1
     public unsafe static extern int AppendMenuA(int p0, uint p1, uint p2, sbyte* p3);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int AtlConvertSystemTimeToVariantTime(_SYSTEMTIME* p0, double* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte* BasicString_CStr(std.basic_string* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CBrush* Brush_Construct(CBrush* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* C3DListCtrl_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CAboutDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern uint CArchive_Read(CArchive* p0, void* p1, uint p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern uint CArchive_ReadCount(CArchive* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CArchive_Write(CArchive* p0, void* p1, uint p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CArchive_WriteCount(CArchive* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CAsyncSocket_Create(CAsyncSocket* p0, uint p1, int p2, int p3, sbyte* p4);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CAsyncSocket_OnAccept(CAsyncSocket* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CAsyncSocket_OnClose(CAsyncSocket* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CAsyncSocket_OnConnect(CAsyncSocket* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CAsyncSocket_OnReceive(CAsyncSocket* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CAsyncSocket_OnSend(CAsyncSocket* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CAxisPropertyPage* CAxisPropertyPage_Construct(CAxisPropertyPage* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CAxisPropertyPage_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CButtonST_OnDrawBorder(CButtonST* p0, CDC* p1, CRect* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CCeXDib_Draw(CCeXDib* p0, HDC__* p1, uint p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* CControlBar_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CControlBar_OnDestroy(CControlBar* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CControlBar_OnWindowPosChanging(CControlBar* p0, tagWINDOWPOS* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CDialog_Create(CDialog* p0, sbyte* p1, CWnd* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CDialog_Destruct(CDialog* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern CRuntimeClass* CDialog_GetThisClass();
@@ -98,6 +218,11 @@ internal partial class Module1
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void CDialog_OnOK(CDialog* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CDialog_PreTranslateMessage(CDialog* p0, tagMSG* p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -143,6 +268,11 @@ internal partial class Module1
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern AFX_MSGMAP* CDlgFormula_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CDlgGPS_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -245,24 +375,514 @@ internal partial class Module1
     public unsafe static extern AFX_MSGMAP* CDllgSelPhotMeas_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* CDocument_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CDocument_OnNewDocument(CDocument* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CEdit_Destruct(CEdit* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern AFX_MSGMAP* CErrDlg_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
+    [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void COleDispatchDriver_CopyConstruct(COleDispatchDriver* p0, COleDispatchDriver* p1);
+    public unsafe static extern AFX_MSGMAP* CFocusEditCtrl_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int CSimpleString_GetString(ATL.CSimpleString* p0);
+    public unsafe static extern CRuntimeClass* CFormView_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CFormView_PreTranslateMessage(CFormView* p0, tagMSG* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CFrameWnd_Create(CFrameWnd* p0, int p1, sbyte* p2, uint p3, tagRECT* p4, CWnd* p5, int p6, uint p7, int p8);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* CFrameWnd_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CFrameWnd_PreCreateWindow(CFrameWnd* p0, tagCREATESTRUCTA* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CFrameWnd_ShowControlBar(CFrameWnd* p0, CControlBar* p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CFrameWnd_ShowControlBar(int p0, CControlBar* p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CGdiObject_Attach(CGdiObject* p0, void* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CGdiObject_DeleteObject(CGdiObject* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CFont* CGdiObject_FromHandle(void* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphComboBox_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphContainer_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphFrame_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphPanel_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphPropertyPage_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphSettingDataFile_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphTitlePrompt_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphWnd_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CGraphicsPropertyPage_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CHeaderCtrlEx_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CHeaderCtrlMy_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CImageList_Create(CImageList* p0, uint p1, int p2, int p3, uint p4);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CImageList* CImageList_FromHandle(_IMAGELIST* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CImageList* CImageList_FromHandle(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CItemData_DeleteColumn(CItemData* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CItemData_InsertColumn(CItemData* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CLed_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_Create(CListCtrl* p0, uint p1, tagRECT* p2, CWnd* p3, uint p4);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_GetCheck(CListCtrl* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CItemData* CListCtrl_GetItemData(CListCtrl* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_InsertItem(CListCtrl* p0, int p1, int p2, sbyte* p3, int p4, int p5, int p6, int p7);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_SetCheck(CListCtrl* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_SetItem(CListCtrl* p0, int p1, int p2, uint p3, sbyte* p4, int p5, uint p6, uint p7, int p8);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_SetItemState(CListCtrl* p0, int p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CListCtrl_SetItemText(CListCtrl* p0, int p1, int p2, sbyte* p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CLoopPeriod_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CMainFrame* CMainFrame_Construct(CMainFrame* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CMainFrame_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte CMainFrame_GetToken(CMainFrame* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte CMainFrame_ParseAtom(CMainFrame* p0, float* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte CMainFrame_ParseExpression(CMainFrame* p0, float* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleDispatchDriver_Assign(COleDispatchDriver* p0, COleDispatchDriver* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleDispatchDriver_InvokeHelper(COleDispatchDriver* p0, int p1, int p2, int p3, int p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleDispatchDriver_InvokeHelper(COleDispatchDriver* p0, int p1, int p2, int p3, void* p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleDispatchDriver_InvokeHelper(COleDispatchDriver* p0, int p1, int p2, int p3, void* p4, void* p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleDispatchDriver_ReleaseDispatch(COleDispatchDriver* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void COleVariant_Assign(COleVariant* p0, sbyte* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CPlex_FreeDataChain(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CPointViewBar_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* CPropertyPage_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CPtrArray_Destruct(CPtrArray* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CPtrArray_SetAtGrow(CPtrArray* p0, int p1, void* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CPtrArray_SetSize(CPtrArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CRalriRiaApp_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRalriRiaDoc* CRalriRiaDoc_Construct(CRalriRiaDoc* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CRalriRiaDoc_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRalriRiaView* CRalriRiaView_Construct(CRalriRiaView* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CRalriRiaView_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CReportCtrl_CompareItems(CReportCtrl* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CReportCtrl_ExamItemStates(CReportCtrl* p0, int p1, uint p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CReportCtrl_GetFirstItem(CReportCtrl* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CReportCtrl_GetItemCount(CReportCtrl* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CScrollView_OnSize(CScrollView* p0, uint p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CSelDocToPrintDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CSelExcelInterval_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CSelfPrgDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CSerialWnd_Destruct(CSerialWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CSerialWnd_Open(CSerialWnd* p0, sbyte* p1, HWND__* p2, uint p3, int p4, uint p5, uint p6);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte CSimpleString_GetAt(ATL.CSimpleString* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CSimpleString_GetLength(ATL.CSimpleString* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte* CSimpleString_GetString(ATL.CSimpleString* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern bool CSimpleString_IsEmpty(ATL.CSimpleString* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CSizingControlBar_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CSocket_Receive(CSocket* p0, void* p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CSocket_Send(CSocket* p0, void* p1, int p2, int p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CStaticDraw_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CStringArray_SetAtGrow(CStringArray* p0, int p1, ATL.CString* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CStringArray_SetSize(CStringArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CString_Assign(ATL.CString* p0, void* p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int CString_Compare(ATL.CString* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CString_Compare(ATL.CString* p0, sbyte* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CString_Construct(ATL.CString* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CString_Destruct(ATL.CString* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CSxGroupBox_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CTestOScopeDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CToolBarImage_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CToolTipCtrl_UpdateTipText(CToolTipCtrl* p0, sbyte* p1, CWnd* p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CTreeListCtrl_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CViewFileDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CView_DoPreparePrinting(CView* p0, CPrintInfo* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CView_PreCreateWindow(CView* p0, tagCREATESTRUCTA* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CWaitDownload_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CWaitExportingToExcelDlg_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CWaitMergeM_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* CWaitUpload_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWinApp_BeginWaitCursor(HINSTANCE__* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_Create(CWnd* p0, int p1, sbyte* p2, uint p3, tagRECT* p4, CWnd* p5, uint p6, int p7);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
@@ -282,7 +902,42 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CWnd* CWnd_FromHandle(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CWnd* CWnd_FromHandle(uint p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_GetDlgCtrlID(CWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int CWnd_GetDlgItem(CWnd* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern uint CWnd_GetExStyle(CWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern uint CWnd_GetStyle(CWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* CWnd_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_GetWindowedChildCount(CWnd* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
@@ -297,7 +952,62 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_ModifyStyle(CWnd* p0, uint p1, uint p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_MoveWindow(CWnd* p0, int p1, int p2, int p3, int p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_MoveWindow(int p0, int p1, int p2, int p3, int p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_OnCommand(CWnd* p0, uint p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int CWnd_OnCompareItem(CWnd* p0, int p1, tagCOMPAREITEMSTRUCT* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_OnDestroy(CWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_OnSettingChange(CWnd* p0, uint p1, sbyte* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_PreCreateWindow(CWnd* p0, tagCREATESTRUCTA* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_PreSubclassWindow(CWnd* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_PreTranslateMessage(CWnd* p0, tagMSG* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_ScreenToClient(CWnd* p0, tagRECT* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CWnd_SetWindowText(CWnd* p0, ATL.CString* p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
@@ -308,6 +1018,26 @@ internal partial class Module1
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void CWnd_UpdateData(CWnd* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_accHitTest(CWnd* p0, int p1, int p2, tagVARIANT* p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_accLocation(CWnd* p0, tagVARIANT p1, int* p2, int* p3, int* p4, int* p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_get_accChild(CWnd* p0, tagVARIANT p1, IDispatch** p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CWnd_get_accName(CWnd* p0, tagVARIANT p1, ushort** p2);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -323,6 +1053,11 @@ internal partial class Module1
     [DllImport(Kernel32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void CloseHandle(void* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void ComboBox_GetLBText(CComboBox* p0, int p1, ATL.CString* p2);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Kernel32)]
@@ -370,6 +1105,26 @@ internal partial class Module1
     public unsafe static extern void* CreateSolidBrush(uint p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Crt, EntryPoint = "strpbrk")]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte* CrtStrpbrk(sbyte* p0, sbyte* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int CtrlSizeList_Buynode(std.CtrlSizeList* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void CtrlSizeList_Tidy(std.CtrlSizeList* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CDC* DC_FromHandle(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Mfc)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void DDV_MinMaxLong(CDataExchange* p0, int p1, int p2, int p3);
@@ -395,6 +1150,16 @@ internal partial class Module1
     public unsafe static extern void DDX_Text(CDataExchange* p0, int p1, void* p2);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void DataItemArray_SetSize(DataItemArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void DeleteArray(void* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Kernel32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int DeleteFileA(sbyte* p0);
@@ -403,6 +1168,21 @@ internal partial class Module1
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern AFX_MSGMAP* DlgAlarm_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void DlgResizeHelper_OnSize(DlgResizeHelper* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern double* DoubleAllocator_Allocate(std.DoubleAllocator* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void DoubleVector_Xlen();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Shell32)]
@@ -423,6 +1203,26 @@ internal partial class Module1
     [DllImport(Gdi32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void* ExtCreatePen(uint p0, uint p1, tagLOGBRUSH* p2, uint p3, uint* p4);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* FHRuler_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CRuntimeClass* FRuler_GetThisClass();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* FRuler_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* FVRuler_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -472,7 +1272,7 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Kernel32)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern HINSTANCE__* GetModuleHandleA(int p0);
+    public unsafe static extern HINSTANCE__* GetModuleHandleA(sbyte* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Gdi32)]
@@ -540,9 +1340,94 @@ internal partial class Module1
     public unsafe static extern void GlobalUnlock(void* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphComboBox_Destruct(CGraphComboBox* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphContainer_BroadcastMessage(CGraphContainer* p0, uint p1, void* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphContainer_DrawToDC(CGraphContainer* p0, CDC* p1, CRect* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphContainer_UpdateWindows(CGraphContainer* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CObject* GraphFrame_Construct(CGraphFrame* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern double GraphPanel_GetX1(CGraphPanel* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern double GraphPanel_GetX2(CGraphPanel* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern double GraphPanel_GetY1(CGraphPanel* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern double GraphPanel_GetY2(CGraphPanel* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphPanel_Redraw(CGraphPanel* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphPanel_SetAxisRange(CGraphPanel* p0, double p1, double p2, double p3, double p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CObject* GraphPropertyPage_Construct(CGraphPropertyPage* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphPropsArray_SetAtGrow(GraphPropsArray* p0, int p1, CGraphProps* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphPropsArray_SetSize(GraphPropsArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void GraphProps_SetColor(CGraphProps* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CObject* GraphicsPropertyPage_Construct(CGraphicsPropertyPage* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void InflateRect(tagRECT* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void IntArray_SetSize(IntArray* p0, int p1, int p2);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -585,6 +1470,11 @@ internal partial class Module1
     public unsafe static extern int KillTimer(int p0, uint p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void Led_DrawLed(CLed* p0, CDC* p1, int p2, int p3, int p4);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void* LoadBitmapA(int p0, sbyte* p1);
@@ -602,12 +1492,17 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Kernel32)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern HINSTANCE__* LoadLibraryA(int p0);
+    public unsafe static extern HINSTANCE__* LoadLibraryA(sbyte* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int LockWindowUpdate(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int Menu_Attach(CMenu* p0, int p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -620,14 +1515,49 @@ internal partial class Module1
     public unsafe static extern int MoveFileA(sbyte* p0, sbyte* p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern sbyte* NewArray(int p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void OffScreen_SetPixel(FOffScreen* p0, int p1, int p2, byte p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int OpenClipboard(int p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void PaneInfoArray_SetSize(PaneInfoArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void PaneInfoMap_RemoveAll(PaneInfoMap* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Gdi32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int PatBlt(int p0, int p1, int p2, int p3, int p4, uint p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Mfc)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CPen* Pen_Construct(CPen* p0, int p1, int p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern SSinglePoint* PointAllocator_Allocate(std.PointAllocator* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void PointVector_Xlen();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -670,9 +1600,29 @@ internal partial class Module1
     public unsafe static extern int ReleaseDC(int p0, int p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CObject* Ruler_Construct(FRuler* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void Ruler_Destruct(FRuler* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void ScreenToClient(int p0, tagPOINT* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int SelfPrgDlg_CheckPage(CSelfPrgDlg* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void SelfPrgDlg_RefreshPage(CSelfPrgDlg* p0, int p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -735,9 +1685,34 @@ internal partial class Module1
     public unsafe static extern void SetTimer(int p0, uint p1, uint p2, int p3);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void SocketServerArray_SetAtGrow(SocketServerArray* p0, int p1, CSocketServer* p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void SocketServerArray_SetSize(SocketServerArray* p0, int p1, int p2);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void StaticDraw_DrawPoint(CStaticDraw* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void StaticDraw_InvalidateCtrl(CStaticDraw* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Gdi32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int StretchBlt(int p0, int p1, int p2, int p3, int p4, HDC__* p5, int p6, int p7, int p8, int p9, uint p10);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void StringVector_Destruct(std.StringVector* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(OleAut32)]
@@ -748,6 +1723,41 @@ internal partial class Module1
     [DllImport(User32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void SystemParametersInfoA(uint p0, uint p1, void* p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern int TabCtrl_InsertItem(CTabCtrl* p0, uint p1, int p2, sbyte* p3, int p4, int p5);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* TablePage_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void TestOScopeDlg_SelectChannel(CTestOScopeDlg* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern CToolBarImage* ToolBarImage_Construct(CToolBarImage* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void ToolBarImage_LoadImageList(uint p0, CImageList* p1, uint p2, uint p3);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern nint TreeListInfoVector_At(std.TreeListInfoVector* p0, uint p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void UIntArray_SetSize(UIntArray* p0, int p1, int p2);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(User32)]
@@ -763,6 +1773,31 @@ internal partial class Module1
     [DllImport(OleAut32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int VariantTimeToSystemTime(double p0, _SYSTEMTIME* p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* WaitDumping_GetThisMessageMap();
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void XPaneInfo_Construct(XPaneInfo* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void XPaneInfo_Destruct(XPaneInfo* p0);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern void XPaneInfo_SetMode(XPaneInfo* p0, int p1);
+
+    [MethodImpl(MethodImplOptions.Unmanaged)]
+    [DllImport(Native)]
+    [SuppressUnmanagedCodeSecurity]
+    public unsafe static extern AFX_MSGMAP* XStatusBar_GetThisMessageMap();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Crt)]
@@ -787,77 +1822,12 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* aabc();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CObject* aabe(FRuler* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aabg(FRuler* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aabj();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aabz();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aacj();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aaco();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aacq(CLed* p0, CDC* p1, int p2, int p3, int p4);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aacr(CLed* p0, int p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aacs(CLed* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int aacx(CPointsCollection* p0, double p1, double p2, int p3, int* p4);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aadk(std.rd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aadu();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern SSinglePoint* aadv(std.xs* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aafa();
+    public unsafe static extern void aadk(std.PointVector* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -867,327 +1837,7 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aafx();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aagy();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aajv(XPaneInfo* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aajx(XPaneInfo* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaka(XPaneInfo* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* aakm();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aalr(ba* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aame(bb* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aams(CWnd* p0, tagRECT* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaqc(CSerialWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aaqe(CSerialWnd* p0, sbyte* p1, HWND__* p2, uint p3, int p4, uint p5, uint p6);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aasz(ATL.aj* p0, sbyte* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatd(ATL.aj* p0, void* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aate(ATL.aj* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatf(void* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aath(ATL.aj* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern uint aatq(CArchive* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatr(CArchive* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern uint aats(CArchive* p0, void* p1, uint p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatt(CArchive* p0, void* p1, uint p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aatw(CWnd* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatx(CDialog* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aatz(CWnd* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaua(CWnd* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaua(int p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte* aaud(int p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauf(ATL.at* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte* aaup(ATL.at* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauq(CDocument* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* aaut();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauu(CWnd* p0, int p1, int p2, tagVARIANT* p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauv(CWnd* p0, tagVARIANT p1, int* p2, int* p3, int* p4, int* p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauw(CWnd* p0, tagVARIANT p1, ushort** p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aaux(CWnd* p0, tagVARIANT p1, IDispatch** p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauy(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aauz(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aava(CComboBox* p0, int p1, ATL.aj* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aavd(CWnd* p0, ATL.aj* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aavf(CFormView* p0, tagMSG* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aavg(CGdiObject* p0, void* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aavp(CScrollView* p0, uint p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aavq(CView* p0, CPrintInfo* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aavu(CView* p0, tagCREATESTRUCTA* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aavv(CGdiObject* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* aawd();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aawe(CEdit* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aawh(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aawj(CDialog* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern CRuntimeClass* aawk();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte* aawn(std.aq* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte aawo(ATL.at* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern bool aawp(ATL.at* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aawt(CWnd* p0, tagMSG* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaxm(CToolTipCtrl* p0, sbyte* p1, CWnd* p2, uint p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CDC* aaxp(int p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CWnd* aaxq(int p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CWnd* aaxq(uint p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaxt(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaxu(CWnd* p0, uint p1, uint p2, uint p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aayn(COleDispatchDriver* p0, int p1, int p2, int p3, int p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aayn(COleDispatchDriver* p0, int p1, int p2, int p3, void* p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aayn(COleDispatchDriver* p0, int p1, int p2, int p3, void* p4, void* p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aayp(COleDispatchDriver* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Mfc)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern uint aayr(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aaza(int p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -1197,237 +1847,7 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aazg(CStringArray* p0, int p1, ATL.aj* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aazh(CStringArray* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aazi(CSocket* p0, void* p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aazt(CAsyncSocket* p0, uint p1, int p2, int p3, sbyte* p4);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int aazu(CFrameWnd* p0, tagCREATESTRUCTA* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* abag();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abal(CListCtrl* p0, int p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abam(CListCtrl* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CImageList* aban(_IMAGELIST* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CImageList* aban(int p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CFont* abao(void* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abaq(CImageList* p0, uint p1, int p2, int p3, uint p4);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abar(CListCtrl* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abas(CListCtrl* p0, uint p1, tagRECT* p2, CWnd* p3, uint p4);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abat(CWnd* p0, tagCREATESTRUCTA* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abav(CListCtrl* p0, int p1, int p2, sbyte* p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CItemData* abaw(CListCtrl* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abba(CDialog* p0, tagMSG* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbf(CAsyncSocket* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbg(CAsyncSocket* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abbh(CSocket* p0, void* p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbi(CAsyncSocket* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbj(CAsyncSocket* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbm(CAsyncSocket* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern uint abbs(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abbu(ATL.at* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abbx(COleDispatchDriver* p0, COleDispatchDriver* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abcb(COleVariant* p0, sbyte* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abch(HINSTANCE__* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* abcs();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abcw(CFrameWnd* p0, CControlBar* p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abcw(int p0, CControlBar* p1, int p2, int p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abda(CFrameWnd* p0, int p1, sbyte* p2, uint p3, tagRECT* p4, CWnd* p5, int p6, uint p7, int p8);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abdg(CMenu* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int abdi(int p0, CWnd* p1, uint p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abdo(CWnd* p0, int p1, sbyte* p2, uint p3, tagRECT* p4, CWnd* p5, uint p6, int p7);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* abds();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abdu(CWnd* p0, uint p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abdx(CPtrArray* p0, int p1, void* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abeb(CPtrArray* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abee(CWnd* p0, uint p1, sbyte* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int abei(CWnd* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abej(CControlBar* p0, tagWINDOWPOS* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRuntimeClass* abeq();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void aber(CPtrArray* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void abew(CControlBar* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte* abfw(sbyte* p0, sbyte* p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Crt)]
@@ -1445,89 +1865,9 @@ internal partial class Module1
     public unsafe static extern void @delete(void* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* kyi();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* kyw();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void kzp(bd* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int kzr(CDialog* p0, sbyte* p1, CWnd* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int lai(_SYSTEMTIME* p0, double* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* lbr();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRalriRiaDoc* lbs(CRalriRiaDoc* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* ldg();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CRalriRiaView* ldh(CRalriRiaView* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int leu(std.el* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void lev(std.el* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* lhx();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Ws2_32)]
     [SuppressUnmanagedCodeSecurity]
     public unsafe static extern int listen(uint p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void ljd(DlgResizeHelper* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CPen* lmw(CPen* p0, int p1, int p2, uint p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void lvc(CButtonST* p0, CDC* p1, CRect* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void lxb(CCeXDib* p0, HDC__* p1, uint p2, uint p3);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Crt)]
@@ -1557,147 +1897,7 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* wzc();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void wzl(CFocusEditCtrl* p0, sbyte* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CBrush* xac(CBrush* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* xbg();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* xbm();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* xcs();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* xea();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* xge();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CMainFrame* xgf(CMainFrame* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte xlw(CMainFrame* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte xme(CMainFrame* p0, float* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern sbyte xmj(CMainFrame* p0, float* p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void xnl(sd* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void xvl(CItemData* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void xvm(CItemData* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int xyj(CReportCtrl* p0, int p1, uint p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int xyk(CReportCtrl* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int xyl(CReportCtrl* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int xzo(CReportCtrl* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void xzs(tx* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void xzx(ty* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int yak(CListCtrl* p0, int p1, int p2, uint p3, sbyte* p4, int p5, uint p6, uint p7, int p8);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yba(CWnd* p0, int p1, int p2, int p3, int p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yba(int p0, int p1, int p2, int p3, int p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int ybj(CListCtrl* p0, int p1, int p2, sbyte* p3, int p4, int p5, int p6, int p7);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* ycy();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yeg();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yft();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yhi(CSelfPrgDlg* p0, int p1);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -1717,107 +1917,12 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int yiz(CSelfPrgDlg* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern int yji(CTabCtrl* p0, uint p1, int p2, sbyte* p3, int p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void ynl(bd* p0, int p1, CSocketServer* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* ynq();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void ynz(CStaticDraw* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yoc(CStaticDraw* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yoj();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yqd();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yrp();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void yrt(CTestOScopeDlg* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yse(CTestOScopeDlg* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CToolBarImage* ytj(CToolBarImage* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* ytn();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void ytp(uint p0, CImageList* p1, uint p2, uint p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* yuh();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern nint yvh(std.vx* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void yvm(std.vw* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zbm();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void zbz(CViewFileDlg* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zeo();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zga();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -1832,57 +1937,7 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zhp();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* ziw();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zkb();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zlo();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern double* zlq(std.xj* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void zmx(FOffScreen* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zne(FOffScreen* p0, int p1, int p2, byte p3);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CAxisPropertyPage* znw(CAxisPropertyPage* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zob();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CObject* zoh(CGraphicsPropertyPage* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zop();
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
@@ -1892,120 +1947,10 @@ internal partial class Module1
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zpe();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zpm(xo* p0, int p1, int p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zpn(xo* p0, int p1, CGraphProps* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zpz(CGraphProps* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void zqh(CAxisProps* p0);
 
     [MethodImpl(MethodImplOptions.Unmanaged)]
     [DllImport(Native)]
     [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zqs(CGraphComboBox* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zqu();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zri();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zrm(CGraphContainer* p0, uint p1, void* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zrn(CGraphContainer* p0, uint p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zrr(CGraphContainer* p0, CDC* p1, CRect* p2);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CObject* zrz(CGraphFrame* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zsd();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zuj();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zuq(CGraphPanel* p0, int p1);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern void zva(CGraphPanel* p0, double p1, double p2, double p3, double p4, int p5);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern double zvb(CGraphPanel* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern double zvc(CGraphPanel* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern double zvd(CGraphPanel* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern double zve(CGraphPanel* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
     public unsafe static extern void zvp(CGraphPanel* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern CObject* zwe(CGraphPropertyPage* p0);
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zwj();
-
-    [MethodImpl(MethodImplOptions.Unmanaged)]
-    [DllImport(Native)]
-    [SuppressUnmanagedCodeSecurity]
-    public unsafe static extern AFX_MSGMAP* zys();
 }

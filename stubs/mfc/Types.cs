@@ -13,8 +13,6 @@ namespace ATL {
     internal struct CString { }
     internal struct CTime { }
     internal struct IAtlStringMgr { }
-    internal struct aj { }
-    internal struct at { }
 }
 internal struct AddIn { }
 internal struct AddIns { }
@@ -198,6 +196,7 @@ internal struct ConnectorFormat { }
 internal struct ControlFormat { }
 internal struct Corners { }
 internal struct CustomView { }
+internal struct DataItemArray { }
 internal struct DataLabel { }
 internal struct DataLabels { }
 internal struct DataTable { }
@@ -231,6 +230,7 @@ internal struct Font { }
 internal struct FormatCondition { }
 internal struct FormatConditions { }
 internal struct FreeformBuilder { }
+internal struct GraphPropsArray { }
 internal struct Gridlines { }
 internal struct GroupBox { }
 internal struct GroupBoxes { }
@@ -251,6 +251,7 @@ internal struct HiLoLines { }
 internal struct Hyperlink { }
 internal struct Hyperlinks { }
 internal struct IDispatch { }
+internal struct IntArray { }
 internal struct Interior { }
 internal struct Label { }
 internal struct Labels { }
@@ -284,6 +285,11 @@ internal struct Ovals { }
 internal struct PORT_PARAM { }
 internal struct PageSetup { }
 internal struct Pane { }
+internal struct PaneInfoArray { }
+internal struct PaneInfoMap {
+    internal struct CAssoc { }
+    internal struct CPair { }
+}
 internal struct Parameter { }
 internal struct Parameters { }
 internal struct Phonetic { }
@@ -319,6 +325,8 @@ internal struct ShapeNodes { }
 internal struct ShapeRange { }
 internal struct Shapes { }
 internal struct Sheets { }
+internal struct SizingControlBarArray { }
+internal struct SocketServerArray { }
 internal struct SoundNote { }
 internal struct Spinner { }
 internal struct Spinners { }
@@ -336,6 +344,7 @@ internal struct ToolbarButton { }
 internal struct ToolbarButtons { }
 internal struct Toolbars { }
 internal struct Trendline { }
+internal struct UIntArray { }
 internal struct UpBars { }
 internal struct VPageBreak { }
 internal struct VPageBreaks { }
@@ -361,20 +370,32 @@ internal struct _SECURITY_ATTRIBUTES { }
 internal struct _SYSTEMTIME { }
 internal struct _Workbook { }
 internal struct _Worksheet { }
-internal struct ba { }
-internal struct bb {
-    internal struct CAssoc { }
-    internal struct CPair { }
-}
 internal struct bc {
     internal struct CNode { }
 }
-internal struct bd { }
-internal struct eq {
-    internal struct _Node { }
-}
-internal struct sd { }
 namespace std {
+    internal struct CtrlSizeAllocator { }
+    internal struct CtrlSizeList { }
+    internal struct CtrlSizeListNod {
+        internal struct _Node { }
+    }
+    internal struct CtrlSizeListPtr { }
+    internal struct CtrlSizeListVal { }
+    internal struct CtrlSizeNodeAllocator { }
+    internal struct CtrlSizeNodePtrAllocator { }
+    internal struct DoubleAllocator { }
+    internal struct DoubleConstIterator { }
+    internal struct DoubleIterator { }
+    internal struct DoubleVector { }
+    internal struct DoubleVectorVal { }
+    internal struct PointAllocator { }
+    internal struct PointConstIterator { }
+    internal struct PointIterator { }
+    internal struct PointVector { }
+    internal struct PointVectorVal { }
+    internal struct StringIterator { }
+    internal struct StringVector { }
+    internal struct TreeListInfoVector { }
     internal struct _Container_base { }
     internal struct _Different_checked_iterator_base_type_tag { }
     internal struct _Iterator_base { }
@@ -383,34 +404,12 @@ namespace std {
     internal struct _Scalar_ptr_iterator_tag { }
     internal struct _Unchanged_checked_iterator_base_type_tag { }
     internal struct _Undefined_move_tag { }
-    internal struct aq { }
-    internal struct el { }
-    internal struct em { }
-    internal struct eq {
-        internal struct _Node { }
-    }
-    internal struct er { }
-    internal struct es { }
-    internal struct et { }
-    internal struct eu { }
+    internal struct basic_string { }
     internal struct logic_error { }
     internal struct random_access_iterator_tag { }
-    internal struct rd { }
-    internal struct ru { }
     internal struct runtime_error { }
-    internal struct sb { }
     internal struct sc { }
-    internal struct vv { }
-    internal struct vw { }
-    internal struct vx { }
-    internal struct xh { }
-    internal struct xi { }
-    internal struct xj { }
-    internal struct xl { }
-    internal struct xm { }
     internal struct xn { }
-    internal struct xs { }
-    internal struct yd { }
 }
 internal struct tagCOMPAREITEMSTRUCT { }
 internal struct tagCREATESTRUCTA { }
@@ -430,7 +429,3 @@ internal struct tagVARIANT { }
 internal struct tagWINDOWPOS { }
 internal struct tm { }
 internal struct tree_list_info { }
-internal struct tx { }
-internal struct ty { }
-internal struct xo { }
-internal struct yf { }

@@ -18,33 +18,33 @@ namespace LoggerClient
             return *(int*)((byte*)self + 4);
         }
 
-        internal static unsafe int kwt(CCommand* self)
+        internal static unsafe int CCommand_GetTimeout(CCommand* self)
         {
             return *(int*)((byte*)self + 20);
         }
 
-        internal static unsafe void kwv(CCommand* self, int nTimeout)
+        internal static unsafe void CCommand_SetTimeout(CCommand* self, int nTimeout)
         {
             *(int*)((byte*)self + 20) = nTimeout;
         }
 
         [return: MarshalAs(UnmanagedType.U1)]
-        internal static unsafe bool kww(ATL.aj* str1, sbyte* psz2)
+        internal static unsafe bool CString_Equal(ATL.CString* str1, sbyte* psz2)
         {
-            return aasz(str1, psz2) == 0;
+            return CString_Compare(str1, psz2) == 0;
         }
 
-        internal static unsafe CDataItem* kxb(CDataItem* self, CDataItem* stringSrc)
+        internal static unsafe CDataItem* CDataItem_Assign(CDataItem* self, CDataItem* stringSrc)
         {
             // Copies the eighteen string members at offsets 4 through 72 one by one.
             for (int offset = 4; offset <= 72; offset += 4)
             {
-                aatd((ATL.aj*)((byte*)self + offset), (ATL.aj*)((byte*)stringSrc + offset));
+                CString_Assign((ATL.CString*)((byte*)self + offset), (ATL.CString*)((byte*)stringSrc + offset));
             }
             return self;
         }
 
-        internal static unsafe void kxc(CObject* self, CDumpContext* dc)
+        internal static unsafe void CObject_Dump(CObject* self, CDumpContext* dc)
         {
         }
 
@@ -52,7 +52,7 @@ namespace LoggerClient
         {
         }
 
-        internal static unsafe void kxe(CObject* self, CArchive* ar)
+        internal static unsafe void CObject_Serialize(CObject* self, CArchive* ar)
         {
         }
 
@@ -60,49 +60,49 @@ namespace LoggerClient
         {
         }
 
-        internal static unsafe CObject* kxg(CObject* self)
+        internal static unsafe CObject* CObject_Construct(CObject* self)
         {
             return self;
         }
 
-        internal static unsafe void kxh(XStatusBar* self, int ix, uint on, uint off)
+        internal static unsafe void XStatusBar_SetBkColor(XStatusBar* self, int ix, uint on, uint off)
         {
             // The pane flags change first, then the status bar window is invalidated without
             // erasing the background, so the new state is redrawn.
-            aakc(aaku(self, ix), on, off);
+            XPaneInfo_SetBkColor(XStatusBar_GetPaneInfo(self, ix), on, off);
             InvalidateRect(*(HWND__**)((byte*)self + 32), null, 0);
         }
 
-        internal static unsafe XPaneInfo* kxi(XStatusBar* self, int ix)
+        internal static unsafe XPaneInfo* XStatusBar_GetPane(XStatusBar* self, int ix)
         {
-            return aaku(self, ix);
+            return XStatusBar_GetPaneInfo(self, ix);
         }
 
-        internal static unsafe AFX_MSGMAP* kyh(CRalriRiaApp* self)
+        internal static unsafe AFX_MSGMAP* CRalriRiaApp_GetMessageMap(CRalriRiaApp* self)
         {
-            return kyi();
+            return CRalriRiaApp_GetThisMessageMap();
         }
 
-        internal static unsafe PORT_PARAM* kyl(PORT_PARAM* self)
+        internal static unsafe PORT_PARAM* PORT_PARAM_Construct(PORT_PARAM* self)
         {
             // Constructs only the string member at offset 20.
-            aate((ATL.aj*)((byte*)self + 20));
+            CString_Construct((ATL.CString*)((byte*)self + 20));
             return self;
         }
 
-        internal static unsafe void kym(PORT_PARAM* self)
+        internal static unsafe void PORT_PARAM_Destruct(PORT_PARAM* self)
         {
-            aath((ATL.aj*)((byte*)self + 20));
+            CString_Destruct((ATL.CString*)((byte*)self + 20));
         }
 
-        internal static unsafe void kyt(CAboutDlg* self)
+        internal static unsafe void CAboutDlg_Destruct(CAboutDlg* self)
         {
-            aatx((CDialog*)self);
+            CDialog_Destruct((CDialog*)self);
         }
 
-        internal static unsafe AFX_MSGMAP* kyv(CAboutDlg* self)
+        internal static unsafe AFX_MSGMAP* CAboutDlg_GetMessageMap(CAboutDlg* self)
         {
-            return kyw();
+            return CAboutDlg_GetThisMessageMap();
         }
 
         internal static unsafe void kyy(CRalriRiaApp* self)
@@ -114,32 +114,32 @@ namespace LoggerClient
         }
 
         [return: MarshalAs(UnmanagedType.U1)]
-        internal static unsafe bool kzk(ATL.aj* str1, sbyte* psz2)
+        internal static unsafe bool CString_NotEqual(ATL.CString* str1, sbyte* psz2)
         {
-            return aasz(str1, psz2) != 0;
+            return CString_Compare(str1, psz2) != 0;
         }
 
-        internal static unsafe void kzn(bd* self, CArchive* ar)
+        internal static unsafe void SocketServerArray_Serialize(SocketServerArray* self, CArchive* ar)
         {
             // Bit 1 of the archive mode word is the loading flag; clear means storing, so the
             // element count is written before the pointer data.
             if ((*(int*)((byte*)ar + 24) & 1) == 0)
             {
-                aatr(ar, (uint)(*(int*)((byte*)self + 8)));
+                CArchive_WriteCount(ar, (uint)(*(int*)((byte*)self + 8)));
             }
             else
             {
                 // When loading, the stored count is read first and the array is resized to it
                 // before the raw pointers are read into its buffer.
-                uint count = aatq(ar);
-                kzp(self, (int)count, -1);
+                uint count = CArchive_ReadCount(ar);
+                SocketServerArray_SetSize(self, (int)count, -1);
             }
             // The elements are serialized as raw 4-byte pointer values, so the data only has
             // meaning within the same process layout.
-            kzq(ar, *(CSocketServer***)((byte*)self + 4), *(int*)((byte*)self + 8));
+            SerializeSocketServerElements(ar, *(CSocketServer***)((byte*)self + 4), *(int*)((byte*)self + 8));
         }
 
-        internal static unsafe void kzq(CArchive* ar, CSocketServer** pElements, int nCount)
+        internal static unsafe void SerializeSocketServerElements(CArchive* ar, CSocketServer** pElements, int nCount)
         {
             // A nonzero count with no buffer is rejected; a zero count with a null buffer is
             // allowed and transfers nothing.
@@ -158,7 +158,7 @@ namespace LoggerClient
                     uint chunk = remaining < 536870911u ? remaining : 536870911u;
                     // Each write covers chunk times 4 bytes; for example 3 pointers write 12
                     // bytes.
-                    aatt(ar, (void*)elements, chunk * 4u);
+                    CArchive_Write(ar, (void*)elements, chunk * 4u);
                     remaining -= chunk;
                     elements = (CSocketServer**)((byte*)elements + chunk * 4u);
                 }
@@ -171,7 +171,7 @@ namespace LoggerClient
                     uint bytes = chunk * 4u;
                     // A short read means the archive ended early; it raises an archive exception
                     // instead of leaving part of the array unfilled.
-                    if (aats(ar, (void*)elements, bytes) != bytes)
+                    if (CArchive_Read(ar, (void*)elements, bytes) != bytes)
                     {
                         AfxThrowArchiveException(3, 0);
                         return;
@@ -182,23 +182,23 @@ namespace LoggerClient
             }
         }
 
-        internal static unsafe int kzr(CDialog* self, uint nIDTemplate, CWnd* pParentWnd)
+        internal static unsafe int CDialog_Create(CDialog* self, uint nIDTemplate, CWnd* pParentWnd)
         {
             // The numeric template ID is passed as a pointer-sized resource identifier.
-            return kzr(self, (sbyte*)(ushort)nIDTemplate, pParentWnd);
+            return CDialog_Create(self, (sbyte*)(ushort)nIDTemplate, pParentWnd);
         }
 
-        internal static unsafe void kzs(CWnd* self)
+        internal static unsafe void CWnd_EndModalState(CWnd* self)
         {
             EnableWindow(*(HWND__**)((byte*)self + 32), 1);
         }
 
-        internal static unsafe void kzt(CWnd* self)
+        internal static unsafe void CWnd_BeginModalState(CWnd* self)
         {
             EnableWindow(*(HWND__**)((byte*)self + 32), 0);
         }
 
-        internal static unsafe void kzu(void* _S1, uint _S1max, void* _S2, uint _N)
+        internal static unsafe void CheckedMemcpy(void* _S1, uint _S1max, void* _S2, uint _N)
         {
             // Errors from memcpy_s become MFC exceptions: 12 raises a memory exception, 22, 34 and
             // any other nonzero code raise an invalid-argument exception, and 0 or 80 return
@@ -250,22 +250,22 @@ namespace LoggerClient
             return _Where;
         }
 
-        internal static unsafe void kzv(CArchive* self, void* lpBuf, uint nCount)
+        internal static unsafe void CArchive_EnsureRead(CArchive* self, void* lpBuf, uint nCount)
         {
-            if (aats(self, lpBuf, nCount) != nCount)
+            if (CArchive_Read(self, lpBuf, nCount) != nCount)
             {
                 AfxThrowArchiveException(3, 0);
             }
         }
 
-        internal static unsafe int kzw(CArchive* self)
+        internal static unsafe int CArchive_IsStoring(CArchive* self)
         {
             // Returns 1 when the loading bit is clear, meaning the archive is storing; for example
             // a mode word of 1 gives 0.
             return ~*(int*)((byte*)self + 24) & 1;
         }
 
-        internal static void kzx(int hr)
+        internal static void AfxCheckError(int hr)
         {
             // This HRESULT gets a memory exception; every other code becomes an OLE exception.
             if (hr == -2147024882)
@@ -276,59 +276,59 @@ namespace LoggerClient
         }
 
         [return: MarshalAs(UnmanagedType.U1)]
-        internal static unsafe bool kzz(ATL.COleDateTime* self, _SYSTEMTIME* sysTime)
+        internal static unsafe bool COleDateTime_GetAsSystemTime(ATL.COleDateTime* self, _SYSTEMTIME* sysTime)
         {
             // Conversion is tried only when the status word at offset 8 is 0; any other status
             // gives false without touching sysTime.
             return *(int*)((byte*)self + 8) == 0 && VariantTimeToSystemTime(*(double*)self, sysTime) != 0;
         }
 
-        internal static unsafe ATL.COleDateTime.DateTimeStatus laa(ATL.COleDateTime* self)
+        internal static unsafe ATL.COleDateTime.DateTimeStatus COleDateTime_GetStatus(ATL.COleDateTime* self)
         {
             return (ATL.COleDateTime.DateTimeStatus)(*(int*)((byte*)self + 8));
         }
 
-        internal static unsafe ATL.CTime* lae(ATL.CTime* self, long time)
+        internal static unsafe ATL.CTime* CTime_Construct(ATL.CTime* self, long time)
         {
             *(long*)self = time;
             return self;
         }
 
-        internal static unsafe int lah(ATL.COleDateTime* self, _SYSTEMTIME* systimeSrc)
+        internal static unsafe int COleDateTime_ConvertSystemTimeToVariantTime(ATL.COleDateTime* self, _SYSTEMTIME* systimeSrc)
         {
-            return lai(systimeSrc, (double*)self);
+            return AtlConvertSystemTimeToVariantTime(systimeSrc, (double*)self);
         }
 
         /// <summary>
         /// Sets the date value and the status word to 0.
         /// </summary>
-        internal static unsafe ATL.COleDateTime* lac(ATL.COleDateTime* self)
+        internal static unsafe ATL.COleDateTime* COleDateTime_Construct(ATL.COleDateTime* self)
         {
             *(double*)self = 0d;
             *(int*)((byte*)self + 8) = 0;
             return self;
         }
 
-        internal static unsafe void laj(CWnd* self, CDataExchange* pDX)
+        internal static unsafe void CWnd_DoDataExchange(CWnd* self, CDataExchange* pDX)
         {
         }
 
-        internal static unsafe void* lal(uint nSize)
+        internal static unsafe void* CObject_New(uint nSize)
         {
             return @new(nSize);
         }
 
-        internal static unsafe void lam(void* p)
+        internal static unsafe void CObject_Delete(void* p)
         {
             delete(p);
         }
 
-        internal static unsafe void lan(CWnd* self, int bErase)
+        internal static unsafe void CWnd_Invalidate(CWnd* self, int bErase)
         {
             InvalidateRect(*(HWND__**)((byte*)self + 32), null, bErase);
         }
 
-        internal static unsafe CObject* lbm()
+        internal static unsafe CObject* CRalriRiaDoc_CreateObject()
         {
             // Memory is freed through the unwind helper only if the constructor throws; a null
             // allocation yields a null document with no constructor call.
@@ -337,62 +337,62 @@ namespace LoggerClient
             CRalriRiaDoc* document;
             try
             {
-                document = memory != null ? lbs(memory) : null;
+                document = memory != null ? CRalriRiaDoc_Construct(memory) : null;
                 constructed = true;
             }
             finally
             {
                 if (!constructed)
                 {
-                    ___CxxCallUnwindDelDtor((delegate*<void*, void>)(&lam), (void*)memory);
+                    ___CxxCallUnwindDelDtor((delegate*<void*, void>)(&CObject_Delete), (void*)memory);
                 }
             }
             return (CObject*)document;
         }
 
-        internal static unsafe CRuntimeClass* lbn()
+        internal static unsafe CRuntimeClass* CRalriRiaDoc_GetBaseClass()
         {
-            return aaut();
+            return CDocument_GetThisClass();
         }
 
-        internal static unsafe AFX_MSGMAP* lbq(CRalriRiaDoc* self)
+        internal static unsafe AFX_MSGMAP* CRalriRiaDoc_GetMessageMap(CRalriRiaDoc* self)
         {
-            return lbr();
+            return CRalriRiaDoc_GetThisMessageMap();
         }
 
-        internal static unsafe int lbv(CRalriRiaDoc* self)
+        internal static unsafe int CRalriRiaDoc_OnNewDocument(CRalriRiaDoc* self)
         {
-            return aauq((CDocument*)self) != 0 ? 1 : 0;
+            return CDocument_OnNewDocument((CDocument*)self) != 0 ? 1 : 0;
         }
 
-        internal static unsafe void lbw(CRalriRiaDoc* self, CArchive* ar)
+        internal static unsafe void CRalriRiaDoc_Serialize(CRalriRiaDoc* self, CArchive* ar)
         {
         }
 
-        internal static unsafe void lbx(CDocument* self, int bModified)
+        internal static unsafe void CDocument_SetModifiedFlag(CDocument* self, int bModified)
         {
             *(int*)((byte*)self + 72) = bModified;
         }
 
-        internal static unsafe int lby(CDocument* self)
+        internal static unsafe int CDocument_IsModified(CDocument* self)
         {
             return *(int*)((byte*)self + 72);
         }
 
-        internal static unsafe void lcb(CNumericEdit* self)
+        internal static unsafe void CNumericEdit_Destruct(CNumericEdit* self)
         {
-            aawe((CEdit*)self);
+            CEdit_Destruct((CEdit*)self);
         }
 
-        internal static unsafe int lcc(CSerialMFC* self, sbyte* lpszDevice, CWnd* pwndDest, uint nComMsg, int lParam, uint dwInQueue, uint dwOutQueue)
+        internal static unsafe int CSerialMFC_Open(CSerialMFC* self, sbyte* lpszDevice, CWnd* pwndDest, uint nComMsg, int lParam, uint dwInQueue, uint dwOutQueue)
         {
             // A null destination window is passed on as a null handle, so no window receives the
             // serial port messages.
             HWND__* destination = pwndDest == null ? null : *(HWND__**)((byte*)pwndDest + 32);
-            return aaqe((CSerialWnd*)self, lpszDevice, destination, nComMsg, lParam, dwInQueue, dwOutQueue);
+            return CSerialWnd_Open((CSerialWnd*)self, lpszDevice, destination, nComMsg, lParam, dwInQueue, dwOutQueue);
         }
 
-        internal static unsafe CObject* ldb()
+        internal static unsafe CObject* CRalriRiaView_CreateObject()
         {
             // Same allocate-then-construct pattern as the document factory, with the larger
             // 3808-byte view block.
@@ -401,47 +401,47 @@ namespace LoggerClient
             CRalriRiaView* view;
             try
             {
-                view = memory != null ? ldh(memory) : null;
+                view = memory != null ? CRalriRiaView_Construct(memory) : null;
                 constructed = true;
             }
             finally
             {
                 if (!constructed)
                 {
-                    ___CxxCallUnwindDelDtor((delegate*<void*, void>)(&lam), (void*)memory);
+                    ___CxxCallUnwindDelDtor((delegate*<void*, void>)(&CObject_Delete), (void*)memory);
                 }
             }
             return (CObject*)view;
         }
 
-        internal static unsafe CRuntimeClass* ldc()
+        internal static unsafe CRuntimeClass* CRalriRiaView_GetBaseClass()
         {
-            return aawd();
+            return CFormView_GetThisClass();
         }
 
-        internal static unsafe AFX_MSGMAP* ldf(CRalriRiaView* self)
+        internal static unsafe AFX_MSGMAP* CRalriRiaView_GetMessageMap(CRalriRiaView* self)
         {
-            return ldg();
+            return CRalriRiaView_GetThisMessageMap();
         }
 
-        internal static unsafe void ldk(CSerialMFC* self)
+        internal static unsafe void CSerialMFC_Destruct(CSerialMFC* self)
         {
-            aaqc((CSerialWnd*)self);
+            CSerialWnd_Destruct((CSerialWnd*)self);
         }
 
-        internal static unsafe DlgResizeHelper* ldl(DlgResizeHelper* self)
+        internal static unsafe DlgResizeHelper* DlgResizeHelper_Construct(DlgResizeHelper* self)
         {
-            *(int*)((byte*)self + 4) = (int)leu((std.el*)self);
+            *(int*)((byte*)self + 4) = (int)CtrlSizeList_Buynode((std.CtrlSizeList*)self);
             *(int*)((byte*)self + 8) = 0;
             return self;
         }
 
-        internal static unsafe void ldm(DlgResizeHelper* self)
+        internal static unsafe void DlgResizeHelper_Destruct(DlgResizeHelper* self)
         {
-            lev((std.el*)self);
+            CtrlSizeList_Tidy((std.CtrlSizeList*)self);
         }
 
-        internal static unsafe void ldp(CRalriRiaView* self, CDataExchange* pDX)
+        internal static unsafe void CRalriRiaView_DoDataExchange(CRalriRiaView* self, CDataExchange* pDX)
         {
             // Every control and value is bound by its dialog item ID; the offset of each field
             // inside the view must match the control it is bound to.
@@ -455,14 +455,14 @@ namespace LoggerClient
             DDX_Control(pDX, 1303, (CWnd*)((byte*)self + 776));
             DDX_Control(pDX, 1299, (CWnd*)((byte*)self + 892));
             DDX_Control(pDX, 1157, (CWnd*)((byte*)self + 1324));
-            DDX_Text(pDX, 1154, (ATL.aj*)((byte*)self + 1696));
-            DDX_Text(pDX, 1155, (ATL.aj*)((byte*)self + 1700));
-            DDX_Text(pDX, 1156, (ATL.aj*)((byte*)self + 1704));
-            DDX_Text(pDX, 1158, (ATL.aj*)((byte*)self + 1708));
-            DDX_Text(pDX, 1159, (ATL.aj*)((byte*)self + 1716));
-            DDX_Text(pDX, 1160, (ATL.aj*)((byte*)self + 1720));
-            DDX_Text(pDX, 1161, (ATL.aj*)((byte*)self + 1724));
-            DDX_Text(pDX, 1162, (ATL.aj*)((byte*)self + 1728));
+            DDX_Text(pDX, 1154, (ATL.CString*)((byte*)self + 1696));
+            DDX_Text(pDX, 1155, (ATL.CString*)((byte*)self + 1700));
+            DDX_Text(pDX, 1156, (ATL.CString*)((byte*)self + 1704));
+            DDX_Text(pDX, 1158, (ATL.CString*)((byte*)self + 1708));
+            DDX_Text(pDX, 1159, (ATL.CString*)((byte*)self + 1716));
+            DDX_Text(pDX, 1160, (ATL.CString*)((byte*)self + 1720));
+            DDX_Text(pDX, 1161, (ATL.CString*)((byte*)self + 1724));
+            DDX_Text(pDX, 1162, (ATL.CString*)((byte*)self + 1728));
             // Checkbox states are stored as ints at the offsets that the toggle handlers below
             // flip.
             DDX_Check(pDX, 1163, (int*)((byte*)self + 1732));
@@ -473,18 +473,18 @@ namespace LoggerClient
             DDX_Control(pDX, 1301, (CWnd*)((byte*)self + 1124));
         }
 
-        internal static unsafe int ldq(CRalriRiaView* self, tagCREATESTRUCTA* cs)
+        internal static unsafe int CRalriRiaView_PreCreateWindow(CRalriRiaView* self, tagCREATESTRUCTA* cs)
         {
-            return aavu((CView*)self, cs);
+            return CView_PreCreateWindow((CView*)self, cs);
         }
 
         internal static unsafe void ldu(CRalriRiaView* self)
         {
         }
 
-        internal static unsafe int ldv(CRalriRiaView* self, CPrintInfo* pInfo)
+        internal static unsafe int CRalriRiaView_OnPreparePrinting(CRalriRiaView* self, CPrintInfo* pInfo)
         {
-            return aavq((CView*)self, pInfo);
+            return CView_DoPreparePrinting((CView*)self, pInfo);
         }
 
         internal static unsafe void ldw(CRalriRiaView* self, CDC* pDC, CPrintInfo* pInfo)
@@ -499,17 +499,17 @@ namespace LoggerClient
         {
         }
 
-        internal static unsafe void ldz(CRalriRiaView* self, uint nType, int cx, int cy)
+        internal static unsafe void CRalriRiaView_OnSize(CRalriRiaView* self, uint nType, int cx, int cy)
         {
-            aavp((CScrollView*)self, nType, cx, cy);
+            CScrollView_OnSize((CScrollView*)self, nType, cx, cy);
             // The base scroll view is sized first, then the resize helper moves its child controls
             // to fit the new client area.
-            ljd((DlgResizeHelper*)((byte*)self + 1804));
+            DlgResizeHelper_OnSize((DlgResizeHelper*)((byte*)self + 1804));
         }
 
-        internal static unsafe int leb(CRalriRiaView* self, tagMSG* pMsg)
+        internal static unsafe int CRalriRiaView_PreTranslateMessage(CRalriRiaView* self, tagMSG* pMsg)
         {
-            return aavf((CFormView*)self, pMsg);
+            return CFormView_PreTranslateMessage((CFormView*)self, pMsg);
         }
 
         internal static unsafe void lej(CRalriRiaView* self)
@@ -532,54 +532,54 @@ namespace LoggerClient
             *check = *check != 1 ? 1 : 0;
         }
 
-        internal static unsafe std.el* ler(std.el* self)
+        internal static unsafe std.CtrlSizeList* CtrlSizeList_Construct(std.CtrlSizeList* self)
         {
-            *(int*)((byte*)self + 4) = (int)leu(self);
+            *(int*)((byte*)self + 4) = (int)CtrlSizeList_Buynode(self);
             *(int*)((byte*)self + 8) = 0;
             return self;
         }
 
-        internal static unsafe void les(std.el* self)
+        internal static unsafe void CtrlSizeList_Destruct(std.CtrlSizeList* self)
         {
-            lev(self);
+            CtrlSizeList_Tidy(self);
         }
 
-        internal static unsafe std.er* lew(std.er* self, std.em* _Al)
-        {
-            return self;
-        }
-
-        internal static unsafe std.em* lex(std.em* self)
+        internal static unsafe std.CtrlSizeListPtr* CtrlSizeListPtr_Construct(std.CtrlSizeListPtr* self, std.CtrlSizeAllocator* _Al)
         {
             return self;
         }
 
-        internal static unsafe std.em* lex(std.em* self, std.em* source)
+        internal static unsafe std.CtrlSizeAllocator* CtrlSizeAllocator_Construct(std.CtrlSizeAllocator* self)
         {
             return self;
         }
 
-        internal static unsafe std.eq._Node** ley(std.eq._Node* _Pnode)
-        {
-            return (std.eq._Node**)_Pnode;
-        }
-
-        internal static unsafe std.eq._Node** lez(std.eq._Node* _Pnode)
-        {
-            return (std.eq._Node**)((byte*)_Pnode + 4);
-        }
-
-        internal static unsafe std.es* lfb(std.es* self, std.em* _Al)
+        internal static unsafe std.CtrlSizeAllocator* CtrlSizeAllocator_Construct(std.CtrlSizeAllocator* self, std.CtrlSizeAllocator* source)
         {
             return self;
         }
 
-        internal static unsafe void lfc(std.et* self, std.eq._Node* _Ptr, uint count)
+        internal static unsafe std.CtrlSizeListNod._Node** CtrlSizeList_Nextnode(std.CtrlSizeListNod._Node* _Pnode)
+        {
+            return (std.CtrlSizeListNod._Node**)_Pnode;
+        }
+
+        internal static unsafe std.CtrlSizeListNod._Node** CtrlSizeList_Prevnode(std.CtrlSizeListNod._Node* _Pnode)
+        {
+            return (std.CtrlSizeListNod._Node**)((byte*)_Pnode + 4);
+        }
+
+        internal static unsafe std.CtrlSizeListVal* CtrlSizeListVal_Construct(std.CtrlSizeListVal* self, std.CtrlSizeAllocator* _Al)
+        {
+            return self;
+        }
+
+        internal static unsafe void CtrlSizeNodeAllocator_Deallocate(std.CtrlSizeNodeAllocator* self, std.CtrlSizeListNod._Node* _Ptr, uint count)
         {
             delete((void*)_Ptr);
         }
 
-        internal static unsafe void lfe(std.eu* self, std.eq._Node** _Ptr, std.eq._Node** _Val)
+        internal static unsafe void CtrlSizeNodePtrAllocator_ConstructValue(std.CtrlSizeNodePtrAllocator* self, std.CtrlSizeListNod._Node** _Ptr, std.CtrlSizeListNod._Node** _Val)
         {
             if (_Ptr != null)
             {
@@ -587,25 +587,25 @@ namespace LoggerClient
             }
         }
 
-        internal static unsafe void lff(std.eu* self, std.eq._Node** _Ptr)
+        internal static unsafe void CtrlSizeNodePtrAllocator_Destroy(std.CtrlSizeNodePtrAllocator* self, std.CtrlSizeListNod._Node** _Ptr)
         {
         }
 
-        internal static unsafe std.eq* lfg(std.eq* self, std.em* _Al)
-        {
-            return self;
-        }
-
-        internal static unsafe void lfh(std.et* self, std.eq._Node* _Ptr)
-        {
-        }
-
-        internal static unsafe std.eu* lfi(std.eu* self, std.em* allocator)
+        internal static unsafe std.CtrlSizeListNod* CtrlSizeListNod_Construct(std.CtrlSizeListNod* self, std.CtrlSizeAllocator* _Al)
         {
             return self;
         }
 
-        internal static unsafe void lfk(std.eq._Node** _Ptr, std.eq._Node** _Val)
+        internal static unsafe void CtrlSizeNodeAllocator_Destroy(std.CtrlSizeNodeAllocator* self, std.CtrlSizeListNod._Node* _Ptr)
+        {
+        }
+
+        internal static unsafe std.CtrlSizeNodePtrAllocator* CtrlSizeNodePtrAllocator_Construct(std.CtrlSizeNodePtrAllocator* self, std.CtrlSizeAllocator* allocator)
+        {
+            return self;
+        }
+
+        internal static unsafe void ConstructNodePointer(std.CtrlSizeListNod._Node** _Ptr, std.CtrlSizeListNod._Node** _Val)
         {
             if (_Ptr != null)
             {
@@ -613,51 +613,51 @@ namespace LoggerClient
             }
         }
 
-        internal static unsafe void lfl(std.eq._Node** _Ptr)
+        internal static unsafe void DestroyNodePointer(std.CtrlSizeListNod._Node** _Ptr)
         {
         }
 
-        internal static unsafe std.et* lfm(std.et* self, std.em* allocator)
+        internal static unsafe std.CtrlSizeNodeAllocator* CtrlSizeNodeAllocator_Construct(std.CtrlSizeNodeAllocator* self, std.CtrlSizeAllocator* allocator)
         {
             return self;
         }
 
-        internal static unsafe void lfn(std.eq._Node* _Ptr)
+        internal static unsafe void DestroyNode(std.CtrlSizeListNod._Node* _Ptr)
         {
         }
 
-        internal static unsafe int lfo(CFormView* self, int xLeft, int yTop, tagVARIANT* pvarChild)
+        internal static unsafe int CFormView_accHitTest(CFormView* self, int xLeft, int yTop, tagVARIANT* pvarChild)
         {
-            return aauu((CWnd*)self, xLeft, yTop, pvarChild);
+            return CWnd_accHitTest((CWnd*)self, xLeft, yTop, pvarChild);
         }
 
-        internal static unsafe int lfp(CFormView* self, int* pxLeft, int* pyTop, int* pcxWidth, int* pcyHeight, tagVARIANT varChild)
+        internal static unsafe int CFormView_accLocation(CFormView* self, int* pxLeft, int* pyTop, int* pcxWidth, int* pcyHeight, tagVARIANT varChild)
         {
-            return aauv((CWnd*)self, varChild, pxLeft, pyTop, pcxWidth, pcyHeight);
+            return CWnd_accLocation((CWnd*)self, varChild, pxLeft, pyTop, pcxWidth, pcyHeight);
         }
 
-        internal static unsafe int lfq(CFormView* self, tagVARIANT varChild, ushort** pszName)
+        internal static unsafe int CFormView_get_accName(CFormView* self, tagVARIANT varChild, ushort** pszName)
         {
-            return aauw((CWnd*)self, varChild, pszName);
+            return CWnd_get_accName((CWnd*)self, varChild, pszName);
         }
 
-        internal static unsafe int lfr(CFormView* self, tagVARIANT varChild, IDispatch** ppdispChild)
+        internal static unsafe int CFormView_get_accChild(CFormView* self, tagVARIANT varChild, IDispatch** ppdispChild)
         {
-            return aaux((CWnd*)self, varChild, ppdispChild);
+            return CWnd_get_accChild((CWnd*)self, varChild, ppdispChild);
         }
 
-        internal static unsafe int lfs(CFormView* self, int* pcountChildren)
+        internal static unsafe int CFormView_get_accChildCount(CFormView* self, int* pcountChildren)
         {
-            *pcountChildren = aauy((CWnd*)self);
+            *pcountChildren = CWnd_GetWindowedChildCount((CWnd*)self);
             return 0;
         }
 
         internal static unsafe void lft(CWnd* self, uint nFlags, CPoint point)
         {
-            aauz(self);
+            CWnd_Default(self);
         }
 
-        internal static unsafe int lfu(CComboBox* self)
+        internal static unsafe int ComboBox_GetCurSel(CComboBox* self)
         {
             return SendMessageA(*(HWND__**)((byte*)self + 32), 327u, 0u, 0);
         }
@@ -667,42 +667,42 @@ namespace LoggerClient
             return SendMessageA(hWnd, Msg, wParam, lParam);
         }
 
-        internal static unsafe int lfv(CComboBox* self, int nIndex, sbyte* lpszString)
+        internal static unsafe int ComboBox_InsertString(CComboBox* self, int nIndex, sbyte* lpszString)
         {
             return SendMessageA(*(HWND__**)((byte*)self + 32), 330u, (uint)nIndex, (int)lpszString);
         }
 
-        internal static unsafe void lfw(CComboBox* self)
+        internal static unsafe void ComboBox_ResetContent(CComboBox* self)
         {
             SendMessageA(*(HWND__**)((byte*)self + 32), 331u, 0u, 0);
         }
 
-        internal static unsafe int lfx(CComboBox* self, int nSelect)
+        internal static unsafe int ComboBox_SetCurSel(CComboBox* self, int nSelect)
         {
             return SendMessageA(*(HWND__**)((byte*)self + 32), 334u, (uint)nSelect, 0);
         }
 
-        internal static unsafe uint lfy(CDC* self)
+        internal static unsafe uint DC_RealizePalette(CDC* self)
         {
             return RealizePalette(*(HDC__**)((byte*)self + 4));
         }
 
-        internal static unsafe int lfz(CPalette* self, tagLOGPALETTE* lpLogPalette)
+        internal static unsafe int CPalette_CreatePalette(CPalette* self, tagLOGPALETTE* lpLogPalette)
         {
-            return aavg((CGdiObject*)self, (void*)CreatePalette(lpLogPalette));
+            return CGdiObject_Attach((CGdiObject*)self, (void*)CreatePalette(lpLogPalette));
         }
 
-        internal static unsafe tagRECT* lga(CRect* self)
+        internal static unsafe tagRECT* Rect_ToLPRECT(CRect* self)
         {
             return (tagRECT*)self;
         }
 
-        internal static unsafe void lgb(CWnd* self, tagRECT* lpRect)
+        internal static unsafe void CWnd_GetWindowRect(CWnd* self, tagRECT* lpRect)
         {
             GetWindowRect(*(HWND__**)((byte*)self + 32), lpRect);
         }
 
-        internal static unsafe CRect* lgo(CRect* self)
+        internal static unsafe CRect* Rect_Construct(CRect* self)
         {
             return self;
         }
@@ -712,7 +712,7 @@ namespace LoggerClient
             return aawk();
         }
 
-        internal static unsafe void lhv(CDlgGPS* self, CDataExchange* pDX)
+        internal static unsafe void CDlgGPS_DoDataExchange(CDlgGPS* self, CDataExchange* pDX)
         {
             DDX_Control(pDX, 1058, (CWnd*)((byte*)self + 452));
             DDX_Control(pDX, 1057, (CWnd*)((byte*)self + 368));
@@ -731,37 +731,37 @@ namespace LoggerClient
             // same field the two handlers below set.
             DDX_Radio(pDX, 1375, (int*)((byte*)self + 1460));
             DDX_Control(pDX, 1052, (CWnd*)((byte*)self + 1368));
-            DDX_Text(pDX, 1276, (ATL.aj*)((byte*)self + 1452));
-            DDX_Text(pDX, 1216, (ATL.aj*)((byte*)self + 1456));
+            DDX_Text(pDX, 1276, (ATL.CString*)((byte*)self + 1452));
+            DDX_Text(pDX, 1216, (ATL.CString*)((byte*)self + 1456));
         }
 
-        internal static unsafe AFX_MSGMAP* lhw(CDlgGPS* self)
+        internal static unsafe AFX_MSGMAP* CDlgGPS_GetMessageMap(CDlgGPS* self)
         {
-            return lhx();
+            return CDlgGPS_GetThisMessageMap();
         }
 
         internal static unsafe void lia(CDlgGPS* self)
         {
-            aauz((CWnd*)self);
+            CWnd_Default((CWnd*)self);
         }
 
-        internal static unsafe void lie(CDlgGPS* self)
+        internal static unsafe void CDlgGPS_OnRadio1(CDlgGPS* self)
         {
             *(int*)((byte*)self + 1460) = 0;
-            aatz((CWnd*)self, 0);
+            CWnd_UpdateData((CWnd*)self, 0);
         }
 
-        internal static unsafe void lif(CDlgGPS* self)
+        internal static unsafe void CDlgGPS_OnRadio2(CDlgGPS* self)
         {
             *(int*)((byte*)self + 1460) = 1;
-            aatz((CWnd*)self, 0);
+            CWnd_UpdateData((CWnd*)self, 0);
         }
 
         internal static unsafe void lig(CDlgGPS* self)
         {
         }
 
-        internal static unsafe void lih(CDlgGPS* self)
+        internal static unsafe void CDlgGPS_OnComboSelChange(CDlgGPS* self)
         {
             // The combo's current selection plus one gives the active slot count; with no
             // selection the combo returns -1, so the count is 0.
@@ -773,20 +773,20 @@ namespace LoggerClient
                 switch (slot)
                 {
                     case 0:
-                        aaua((CWnd*)((byte*)self + 884), 0);
-                        aaua((CWnd*)((byte*)self + 200), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 884), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 200), 0);
                         break;
                     case 1:
-                        aaua((CWnd*)((byte*)self + 768), 0);
-                        aaua((CWnd*)((byte*)self + 284), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 768), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 284), 0);
                         break;
                     case 2:
-                        aaua((CWnd*)((byte*)self + 652), 0);
-                        aaua((CWnd*)((byte*)self + 368), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 652), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 368), 0);
                         break;
                     case 3:
-                        aaua((CWnd*)((byte*)self + 536), 0);
-                        aaua((CWnd*)((byte*)self + 452), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 536), 0);
+                        CWnd_EnableWindow((CWnd*)((byte*)self + 452), 0);
                         break;
                 }
             }
@@ -796,50 +796,50 @@ namespace LoggerClient
             {
                 // Dialog data is pushed to the controls both before and after the visibility
                 // changes.
-                aatz((CWnd*)self, 0);
+                CWnd_UpdateData((CWnd*)self, 0);
                 for (int index = 2; index <= count; index++)
                 {
                     switch (index - 2)
                     {
                         case 0:
-                            aaua((CWnd*)((byte*)self + 884), 1);
-                            aaua((CWnd*)((byte*)self + 200), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 884), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 200), 1);
                             break;
                         case 1:
-                            aaua((CWnd*)((byte*)self + 768), 1);
-                            aaua((CWnd*)((byte*)self + 284), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 768), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 284), 1);
                             break;
                         case 2:
-                            aaua((CWnd*)((byte*)self + 652), 1);
-                            aaua((CWnd*)((byte*)self + 368), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 652), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 368), 1);
                             break;
                         case 3:
-                            aaua((CWnd*)((byte*)self + 536), 1);
-                            aaua((CWnd*)((byte*)self + 452), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 536), 1);
+                            CWnd_EnableWindow((CWnd*)((byte*)self + 452), 1);
                             break;
                     }
                 }
-                aatz((CWnd*)self, 0);
+                CWnd_UpdateData((CWnd*)self, 0);
             }
         }
 
         [return: MarshalAs(UnmanagedType.U1)]
-        internal static unsafe bool kww(ATL.aj* str1, ATL.aj* str2)
+        internal static unsafe bool CString_Equal(ATL.CString* str1, ATL.CString* str2)
         {
-            return aasz(str1, aaup((ATL.at*)str2)) == 0;
+            return CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) == 0;
         }
 
         internal static unsafe void lin(CWnd* self)
         {
-            aauz(self);
+            CWnd_Default(self);
         }
 
-        internal static unsafe HBITMAP__* lio(CStatic* self, HBITMAP__* hBitmap)
+        internal static unsafe HBITMAP__* CStatic_SetBitmap(CStatic* self, HBITMAP__* hBitmap)
         {
             return (HBITMAP__*)SendMessageA(*(HWND__**)((byte*)self + 32), 370u, 0u, (int)hBitmap);
         }
 
-        internal static unsafe HICON__* lip(CWnd* self, HICON__* hIcon, int bBigIcon)
+        internal static unsafe HICON__* CWnd_SetIcon(CWnd* self, HICON__* hIcon, int bBigIcon)
         {
             return (HICON__*)SendMessageA(*(HWND__**)((byte*)self + 32), 128u, (uint)bBigIcon, (int)hIcon);
         }
@@ -849,7 +849,7 @@ namespace LoggerClient
             return *(CWinApp**)((byte*)AfxGetModuleState() + 4);
         }
 
-        internal static unsafe HICON__* liq(CWinApp* self, uint nIDResource)
+        internal static unsafe HICON__* CWinApp_LoadIcon(CWinApp* self, uint nIDResource)
         {
             ushort resourceId = (ushort)nIDResource;
             // The integer resource ID is passed in place of a name pointer, and 14 is the
@@ -857,29 +857,29 @@ namespace LoggerClient
             return LoadIconA(AfxFindResourceHandle((sbyte*)resourceId, (sbyte*)14), (sbyte*)resourceId);
         }
 
-        internal static unsafe std._Iterator_base* lir(std._Iterator_base* self)
+        internal static unsafe std._Iterator_base* IteratorBase_Construct(std._Iterator_base* self)
         {
             *(int*)self = 0;
             return self;
         }
 
-        internal static unsafe sbyte* liu(std.logic_error* self)
+        internal static unsafe sbyte* LogicError_What(std.logic_error* self)
         {
-            return aawn((std.aq*)((byte*)self + 12));
+            return BasicString_CStr((std.basic_string*)((byte*)self + 12));
         }
 
-        internal static unsafe DlgResizeHelper.CtrlSize* liz(DlgResizeHelper.CtrlSize* self)
+        internal static unsafe DlgResizeHelper.CtrlSize* CtrlSize_Construct(DlgResizeHelper.CtrlSize* self)
         {
             *(int*)((byte*)self + 20) = 0;
             *(int*)((byte*)self + 24) = 0;
             return self;
         }
 
-        internal static unsafe int lje(DlgResizeHelper* self, int a_itemId, DlgResizeHelper.EHFix a_hFix, DlgResizeHelper.EVFix a_vFix)
+        internal static unsafe int DlgResizeHelper_Fix(DlgResizeHelper* self, int a_itemId, DlgResizeHelper.EHFix a_hFix, DlgResizeHelper.EVFix a_vFix)
         {
             // Looks up the child window by its ID in the dialog handle stored at offset 12, then
             // registers it with the given fix modes.
-            return lje(self, GetDlgItem(*(HWND__**)((byte*)self + 12), a_itemId), a_hFix, a_vFix);
+            return DlgResizeHelper_Fix(self, GetDlgItem(*(HWND__**)((byte*)self + 12), a_itemId), a_hFix, a_vFix);
         }
     }
 }
