@@ -2,8 +2,8 @@ using System;
 
 internal partial class Module1
 {
-    private const int ArchiveEndOfFile = 3;
-    private const uint MaxElementsPerChunk = 536870911u;
+    internal const int ArchiveEndOfFile = 3;
+    internal const uint MaxElementsPerChunk = 536870911u;
 
     internal static unsafe CObject* CreateGraphicsPropertyPage()
     {

@@ -721,7 +721,7 @@ internal unsafe partial class Module1 {
                 // CArchiveException::endOfFile, so a truncated load throws instead of returning
                 // partly filled panes.
                 if (remaining != 0U) {
-                    AfxThrowArchiveException(3, 0);
+                    AfxThrowArchiveException(ArchiveEndOfFile, 0);
                 }
             }
         }

@@ -1075,13 +1075,13 @@ internal partial class Module1
 			{
 				do
 				{
-					if (remainingOut < 536870911u)
+					if (remainingOut < MaxElementsPerChunk)
 					{
 						chunkOut = remainingOut;
 					}
 					else
 					{
-						chunkOut = 536870911u;
+						chunkOut = MaxElementsPerChunk;
 					}
 					CArchive_Write(ar, (void*)writePtr, chunkOut * 4u);
 					remainingOut = remainingOut - chunkOut;
@@ -1098,20 +1098,20 @@ internal partial class Module1
 			{
 				do
 				{
-					if (remainingIn < 536870911u)
+					if (remainingIn < MaxElementsPerChunk)
 					{
 						chunkIn = remainingIn;
 					}
 					else
 					{
-						chunkIn = 536870911u;
+						chunkIn = MaxElementsPerChunk;
 					}
 					uint bytes = chunkIn * 4u;
 					// A short read raises an archive end-of-file error rather than leaving a
 					// partly filled array unreported.
 					if (CArchive_Read(ar, (void*)readPtr, bytes) != bytes)
 					{
-						AfxThrowArchiveException(3, 0);
+						AfxThrowArchiveException(ArchiveEndOfFile, 0);
 						break;
 					}
 					remainingIn = remainingIn - chunkIn;
@@ -1184,7 +1184,7 @@ internal partial class Module1
 					bytesToRead = readBytes;
 					if (CArchive_Read(ar, (void*)readPtr, bytesToRead) != bytesToRead)
 					{
-						AfxThrowArchiveException(3, 0);
+						AfxThrowArchiveException(ArchiveEndOfFile, 0);
 						break;
 					}
 					remainingIn = remainingIn - chunkIn;

@@ -598,13 +598,13 @@ internal unsafe partial class Module1
                 {
                     // 536870911 elements times 4 is 2147483644 bytes, so each chunk's byte count
                     // fits in a positive int.
-                    if (c < 536870911)
+                    if (c < MaxElementsPerChunk)
                     {
                         h = c;
                     }
                     else
                     {
-                        h = 536870911;
+                        h = MaxElementsPerChunk;
                     }
                     Module1.CArchive_Write(ar, (void*)l, h * 4);
                     c = c - h;
@@ -621,13 +621,13 @@ internal unsafe partial class Module1
             {
                 do
                 {
-                    if (b < 536870911)
+                    if (b < MaxElementsPerChunk)
                     {
                         f = b;
                     }
                     else
                     {
-                        f = 536870911;
+                        f = MaxElementsPerChunk;
                     }
                     uint p = f * 4;
                     // A short read leaves b nonzero and ends in an archive exception. A partially
@@ -642,7 +642,7 @@ internal unsafe partial class Module1
                 while (b > 0);
                 if (b != 0)
                 {
-                    Module1.AfxThrowArchiveException(3, 0);
+                    Module1.AfxThrowArchiveException(ArchiveEndOfFile, 0);
                 }
             }
         }
@@ -668,13 +668,13 @@ internal unsafe partial class Module1
             {
                 do
                 {
-                    if (c < 536870911)
+                    if (c < MaxElementsPerChunk)
                     {
                         h = c;
                     }
                     else
                     {
-                        h = 536870911;
+                        h = MaxElementsPerChunk;
                     }
                     Module1.CArchive_Write(ar, (void*)l, h * 4);
                     c = c - h;
@@ -691,13 +691,13 @@ internal unsafe partial class Module1
             {
                 do
                 {
-                    if (b < 536870911)
+                    if (b < MaxElementsPerChunk)
                     {
                         f = b;
                     }
                     else
                     {
-                        f = 536870911;
+                        f = MaxElementsPerChunk;
                     }
                     uint p = f * 4;
                     if (Module1.CArchive_Read(ar, (void*)i, p) != p)
@@ -710,7 +710,7 @@ internal unsafe partial class Module1
                 while (b > 0);
                 if (b != 0)
                 {
-                    Module1.AfxThrowArchiveException(3, 0);
+                    Module1.AfxThrowArchiveException(ArchiveEndOfFile, 0);
                 }
             }
         }

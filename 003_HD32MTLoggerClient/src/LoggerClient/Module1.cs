@@ -155,7 +155,7 @@ namespace LoggerClient
                 {
                     // Each pass moves at most 536870911 pointers, the largest count whose size
                     // times 4 still fits in a 32-bit uint; larger arrays go in several chunks.
-                    uint chunk = remaining < 536870911u ? remaining : 536870911u;
+                    uint chunk = remaining < MaxElementsPerChunk ? remaining : MaxElementsPerChunk;
                     // Each write covers chunk times 4 bytes; for example 3 pointers write 12
                     // bytes.
                     CArchive_Write(ar, (void*)elements, chunk * 4u);
@@ -167,13 +167,13 @@ namespace LoggerClient
             {
                 while (remaining > 0u)
                 {
-                    uint chunk = remaining < 536870911u ? remaining : 536870911u;
+                    uint chunk = remaining < MaxElementsPerChunk ? remaining : MaxElementsPerChunk;
                     uint bytes = chunk * 4u;
                     // A short read means the archive ended early; it raises an archive exception
                     // instead of leaving part of the array unfilled.
                     if (CArchive_Read(ar, (void*)elements, bytes) != bytes)
                     {
-                        AfxThrowArchiveException(3, 0);
+                        AfxThrowArchiveException(ArchiveEndOfFile, 0);
                         return;
                     }
                     remaining -= chunk;
@@ -254,7 +254,7 @@ namespace LoggerClient
         {
             if (CArchive_Read(self, lpBuf, nCount) != nCount)
             {
-                AfxThrowArchiveException(3, 0);
+                AfxThrowArchiveException(ArchiveEndOfFile, 0);
             }
         }
 
