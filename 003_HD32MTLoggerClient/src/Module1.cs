@@ -106,9 +106,7 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void DlgAlarm_OnRf_Dis(DlgAlarm* pThis)
     {
-        nint num = (nint)pThis + 1288;
-        int num2 = (*(int*)((nint)pThis + 1288) != 1) ? 1 : 0;
-        *(int*)num = num2;
+        *(int*)((nint)pThis + 1288) = (*(int*)((nint)pThis + 1288) != 1) ? 1 : 0;
     }
 
     /// <summary>
@@ -249,8 +247,8 @@ internal partial class Module1
     /// </summary>
     internal static unsafe void CWnd_SetFont(CWnd* pThis, CFont* pFont, int bRedraw)
     {
-        int num = (pFont == null) ? 0 : *(int*)((nint)pFont + 4);
-        SendMessageA(*(int*)((nint)pThis + 32), 48u, (uint)num, bRedraw);
+        int hFont = (pFont == null) ? 0 : *(int*)((nint)pFont + 4);
+        SendMessageA(*(int*)((nint)pThis + 32), 48u, (uint)hFont, bRedraw);
     }
 
     internal static unsafe int CListCtrl_SetTextColor(CListCtrl* pThis, uint cr) => 
@@ -515,22 +513,21 @@ internal partial class Module1
     /// <summary>
     /// The current selection is read from the combo box with id 1052, whose CWnd sits at offset
     /// 2752, so its HWND is at offset 2784. CB_GETCURSEL returns -1 when nothing is selected, so
-    /// num ranges from 0 upward.
+    /// count ranges from 0 upward.
     /// </summary>
     internal static unsafe void CDlgMODBUS_Hide(CDlgMODBUS* pThis)
     {
-        int num = SendMessageA(*(int*)((nint)pThis + 2784), 327u, 0u, 0) + 1;
-        int num2 = num + 1;
+        int count = SendMessageA(*(int*)((nint)pThis + 2784), 327u, 0u, 0) + 1;
         // The disable pass runs only when the selection is at most 8. It turns off all nine
         // control pairs, one per case.
-        if (num2 <= 10)
+        if (count + 1 <= 10)
         {
-            int num3 = num2 - 2;
+            int slot = count - 1;
             do
             {
                 // Each case pairs a control from the upper offset block with one from the lower
                 // block. Case k always handles the same pair in both loops.
-                switch (num3)
+                switch (slot)
                 {
                     case 0:
                         CWnd_EnableWindow((CWnd*)((nint)pThis + 2320), 0);
@@ -577,25 +574,26 @@ internal partial class Module1
                         CWnd_EnableWindow((CWnd*)((nint)pThis + 232), 0);
                         break;
                 }
-                num3++;
+                slot++;
             }
-            while (num3 <= 8);
+            while (slot <= 8);
         }
-        // A selection of 0 (num 1) leaves every pair disabled. Otherwise pairs 0 to num-2 are
-        // re-enabled. For example, selection 3 gives num 4 and enables cases 0, 1 and 2, which is
+        // A selection of 0 (count 1) leaves every pair disabled. Otherwise pairs 0 to count-2 are
+        // re-enabled. For example, selection 3 gives count 4 and enables cases 0, 1 and 2, which is
         // three pairs.
-        if (num != 1)
+        if (count != 1)
         {
             // UpdateData(FALSE) is called before and after re-enabling, so the controls show the
             // member values around the state change.
             CWnd_UpdateData((CWnd*)pThis, 0);
-            int num4 = 2;
-            // With no selection (num 0), this loop is skipped but both UpdateData calls still run.
-            if (2 <= num)
+            int index = 2;
+            // With no selection (count 0), this loop is skipped but both UpdateData calls still
+            // run.
+            if (2 <= count)
             {
                 do
                 {
-                    switch (num4 - 2)
+                    switch (index - 2)
                     {
                         case 0:
                             CWnd_EnableWindow((CWnd*)((nint)pThis + 2320), 1);
@@ -642,9 +640,9 @@ internal partial class Module1
                             CWnd_EnableWindow((CWnd*)((nint)pThis + 232), 1);
                             break;
                     }
-                    num4++;
+                    index++;
                 }
-                while (num4 <= num);
+                while (index <= count);
             }
             CWnd_UpdateData((CWnd*)pThis, 0);
         }
