@@ -266,16 +266,7 @@ internal partial class Module1
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
 	internal static unsafe bool CSerial_IsOpen(CSerial* serial)
 	{
-		int isOpen;
-		if (*(int*)((nint)serial + 12) == 0)
-		{
-			isOpen = 0;
-		}
-		else
-		{
-			isOpen = 1;
-		}
-		return (byte)isOpen != 0;
+		return *(int*)((nint)serial + 12) != 0;
 	}
 
 	/// <summary>
@@ -967,29 +958,20 @@ internal partial class Module1
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
 	internal static unsafe bool CString_Less(ATL.CString* str1, ATL.CString* str2)
 	{
-		return (byte)(CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) < 0 ? 1 : 0) != 0;
+		return CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) < 0;
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
 	internal static unsafe bool CString_Greater(ATL.CString* str1, ATL.CString* str2)
 	{
-		return (byte)(CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) > 0 ? 1 : 0) != 0;
+		return CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) > 0;
 	}
 
 	[return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)]
 	internal static unsafe bool CString_Equal(ATL.CString* str1, sbyte ch2)
 	{
-		int matches;
 		// True only for a string of exactly one character equal to ch2.
-		if (CSimpleString_GetLength((ATL.CSimpleString*)str1) == 1 && CSimpleString_GetAt((ATL.CSimpleString*)str1, 0) == ch2)
-		{
-			matches = 1;
-		}
-		else
-		{
-			matches = 0;
-		}
-		return (byte)matches != 0;
+		return CSimpleString_GetLength((ATL.CSimpleString*)str1) == 1 && CSimpleString_GetAt((ATL.CSimpleString*)str1, 0) == ch2;
 	}
 
 	internal static unsafe int SocketServerArray_GetSize(SocketServerArray* array)

@@ -360,8 +360,7 @@ internal partial class Module1
     [return: MarshalAs(UnmanagedType.U1)]
     internal static unsafe bool CString_NotEqual(ATL.CString* str1, ATL.CString* str2)
     {
-        int result = (CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) == 0) ? 0 : 1;
-        return (byte)result != 0;
+        return CString_Compare(str1, CSimpleString_GetString((ATL.CSimpleString*)str2)) != 0;
     }
 
     /// <summary>
