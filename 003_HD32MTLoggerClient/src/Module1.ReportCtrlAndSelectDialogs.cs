@@ -1191,7 +1191,7 @@ internal unsafe partial class Module1
     /// <summary>
     /// The whole bar is invalidated without erasing the background.
     /// </summary>
-    internal static void SetPaneOnOff(XStatusBar* self, int ix, uint on, uint off)
+    internal static void XStatusBar_SetFgColor(XStatusBar* self, int ix, uint on, uint off)
     {
         Module1.XPaneInfo_SetFgColor(Module1.XStatusBar_GetPaneInfo(self, ix), on, off);
         InvalidateRect(*(int*)((byte*)self + 32), null, 0);
