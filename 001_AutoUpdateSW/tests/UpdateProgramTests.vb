@@ -37,6 +37,9 @@ Public Class UpdateProgramTests
             start.Arguments = "-f ""2026-12-15 10:00:00"" mono " & start.Arguments
             start.FileName = "faketime"
             start.EnvironmentVariables("FAKETIME_DONT_FAKE_MONOTONIC") = "1"
+            ' libfaketime still hands mono's monotonic sleeps a negative deadline, so mono may abort as it
+            ' exits, after the update: its crash dump must not land in the application folder.
+            start.EnvironmentVariables("MONO_CRASH_NOFILE") = "1"
         End If
         Using p As Process = Process.Start(start)
             Dim watch As Stopwatch = Stopwatch.StartNew()
