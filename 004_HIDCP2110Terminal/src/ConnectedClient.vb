@@ -47,7 +47,7 @@ Public Class ConnectedClient
                 size = mClient.GetStream.Read(buffer, 0, 8192)
 
                 If size > 0 Then
-                    Dim msg As String = System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, size)
+                    Dim msg As String = Form1.Latin1.GetString(buffer, 0, size)
 
                     If msg.Contains("test00011223344") Then msg = "CONNECT" & vbCrLf
 
@@ -67,7 +67,7 @@ Public Class ConnectedClient
         Try
             SyncLock mClient.GetStream
                 ' Not disposed, because closing the writer would also close the network stream.
-                Dim nw As New StreamWriter(mClient.GetStream, System.Text.Encoding.GetEncoding(28591))
+                Dim nw As New StreamWriter(mClient.GetStream, Form1.Latin1)
                 nw.Write(msg)
                 nw.Flush()
             End SyncLock

@@ -380,7 +380,7 @@ Partial Public Class Form1
     Private rxQueue As New System.Collections.Concurrent.BlockingCollection(Of Byte)
 
     ' Text and bytes map one to one, so every byte value 0-255 passes unchanged.
-    Private Shared ReadOnly Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
+    Friend Shared ReadOnly Latin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding(28591)
 
     Private Sub WriteText(ByVal message As String)
         WriteBytes(Latin1.GetBytes(message))
